@@ -1,0 +1,4 @@
+Partial Class autosettings
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class basset
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class laysystemsettings
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class results
+    Inherits System.Windows.Forms.Form
+
+End Class
