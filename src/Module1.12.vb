@@ -7,17 +7,6 @@ Imports System.Reflection
 
 Partial Module Module1
 
-    Public stringfilter6 As String
-    Public stringfilter7 As String
-    Public stringfilter8 As String
-    Public stringfilter9 As String
-    Public stringfilter10 As String
-    Public stringfilter11 As String
-    Public stringfilter12 As String
-    Public stringfilter13 As String
-    Public stringfilter14 As String
-    Public stringfilter15 As String
-    Public stringfilter16 As String
 
 #Region "Sub New"
 #End Region

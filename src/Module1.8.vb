@@ -664,7 +664,11 @@ Partial Module Module1
             SerialC = VolumeSerialNumber("C:\")
 
         Catch
-            SerialD = VolumeSerialNumber("D:\")
+            ' A failed read of D: leaves SerialD unset, as a failed read of C: leaves SerialC.
+            Try
+                SerialD = VolumeSerialNumber("D:\")
+            Catch
+            End Try
 
         End Try
 

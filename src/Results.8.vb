@@ -508,7 +508,7 @@ Partial Public Class results
         Dim whatSwapDoI As Integer
         Dim whatSwapDoI2 As Integer
        
-        Dim numbers As New Random(Now.Millisecond)
+        Dim numbers As New System.Random(Now.Millisecond)
         Dim item As Integer
 
         For item = 1 To numberOfTimesToShuffle

@@ -265,4 +265,12 @@ Public Class drawdown
         showgraph()
     End Sub
 
+    ''' <summary>
+    ''' Tooltip text for the point under the mouse: the bet number and its drawdown.
+    ''' </summary>
+    Private Function MyPointValueEvent(ByVal control As ZedGraphControl, ByVal pane As GraphPane, ByVal curve As CurveItem, ByVal iPt As Integer) As String
+        Dim pt As PointPair = curve(iPt)
+        Return "Bet " & pt.X & ": " & Math.Round(pt.Y, 2) & "%"
+    End Function
+
 End Class

@@ -969,4 +969,11 @@ Partial Public Class systemsettings
     End Sub
 
 
+    ''' <summary>
+    ''' Writes every user-scoped My.Settings value, as laysystemsettings.save does.
+    ''' </summary>
+    Public Sub save()
+        My.Settings.Save()
+    End Sub
+
 End Class

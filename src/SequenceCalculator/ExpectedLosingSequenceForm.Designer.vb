@@ -27,7 +27,7 @@ Partial Class ExpectedLosingSequenceForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ExpectedLosingSequenceForm))
         Me.evalue = New System.Windows.Forms.NumericUpDown()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.DoubleBufferedTableLayoutPanel2 = New SequenceCalculator.DoubleBufferedTableLayoutPanel()
+        Me.DoubleBufferedTableLayoutPanel2 = New RENTELIO.DoubleBufferedTableLayoutPanel()
         Me.Result500000Label = New System.Windows.Forms.Label()
         Me.Result8000Label = New System.Windows.Forms.Label()
         Me.Result1000Label = New System.Windows.Forms.Label()
@@ -94,10 +94,10 @@ Partial Class ExpectedLosingSequenceForm
         Me.Label35 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.Result100Label = New System.Windows.Forms.Label()
-        Me.DoubleBufferedTableLayoutPanel1 = New SequenceCalculator.DoubleBufferedTableLayoutPanel()
+        Me.DoubleBufferedTableLayoutPanel1 = New RENTELIO.DoubleBufferedTableLayoutPanel()
         Me.GroupPanel1 = New DevComponents.DotNetBar.Controls.GroupPanel()
         Me.GroupPanel2 = New DevComponents.DotNetBar.Controls.GroupPanel()
-        Me.DoubleBufferedTableLayoutPanel3 = New SequenceCalculator.DoubleBufferedTableLayoutPanel()
+        Me.DoubleBufferedTableLayoutPanel3 = New RENTELIO.DoubleBufferedTableLayoutPanel()
         CType(Me.evalue, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.DoubleBufferedTableLayoutPanel2.SuspendLayout()
         Me.DoubleBufferedTableLayoutPanel1.SuspendLayout()
@@ -1123,7 +1123,7 @@ Partial Class ExpectedLosingSequenceForm
 
     End Sub
     Friend WithEvents evalue As System.Windows.Forms.NumericUpDown
-    Friend WithEvents DoubleBufferedTableLayoutPanel2 As SequenceCalculator.DoubleBufferedTableLayoutPanel
+    Friend WithEvents DoubleBufferedTableLayoutPanel2 As RENTELIO.DoubleBufferedTableLayoutPanel
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
@@ -1191,9 +1191,9 @@ Partial Class ExpectedLosingSequenceForm
     Friend WithEvents Result500000Label As System.Windows.Forms.Label
     Friend WithEvents Result8000Label As System.Windows.Forms.Label
     Friend WithEvents Result1000Label As System.Windows.Forms.Label
-    Friend WithEvents DoubleBufferedTableLayoutPanel1 As SequenceCalculator.DoubleBufferedTableLayoutPanel
+    Friend WithEvents DoubleBufferedTableLayoutPanel1 As RENTELIO.DoubleBufferedTableLayoutPanel
     Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
     Friend WithEvents GroupPanel2 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents DoubleBufferedTableLayoutPanel3 As SequenceCalculator.DoubleBufferedTableLayoutPanel
+    Friend WithEvents DoubleBufferedTableLayoutPanel3 As RENTELIO.DoubleBufferedTableLayoutPanel
 End Class
 End Namespace

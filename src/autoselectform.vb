@@ -1,0 +1,3 @@
+Public Class autoselectform
+    Inherits System.Windows.Forms.Form
+End Class

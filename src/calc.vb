@@ -1,0 +1,3 @@
+Public Class calc
+    Inherits System.Windows.Forms.Form
+End Class

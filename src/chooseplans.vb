@@ -1,0 +1,3 @@
+Public Class chooseplans
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class conf
+    Inherits System.Windows.Forms.Form
+End Class

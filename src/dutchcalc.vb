@@ -1,0 +1,3 @@
+Public Class dutchcalc
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class ewgraph
+    Inherits System.Windows.Forms.Form
+End Class

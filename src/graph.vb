@@ -1,0 +1,3 @@
+Public Class graph
+    Inherits System.Windows.Forms.Form
+End Class

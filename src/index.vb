@@ -1,0 +1,3 @@
+Public Class index
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class layconf
+    Inherits System.Windows.Forms.Form
+End Class

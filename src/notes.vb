@@ -1,0 +1,3 @@
+Public Class notes
+    Inherits System.Windows.Forms.Form
+End Class

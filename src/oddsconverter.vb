@@ -1,0 +1,3 @@
+Public Class oddsconverter
+    Inherits System.Windows.Forms.Form
+End Class

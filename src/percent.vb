@@ -1,0 +1,3 @@
+Public Class percent
+    Inherits System.Windows.Forms.Form
+End Class

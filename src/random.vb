@@ -1,0 +1,3 @@
+Public Class random
+    Inherits System.Windows.Forms.Form
+End Class

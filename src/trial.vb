@@ -1,0 +1,3 @@
+Public Class trial
+    Inherits System.Windows.Forms.Form
+End Class
