@@ -1,0 +1,78 @@
+Imports RENTELIO.My
+
+''' <summary>
+''' Test helpers: the main window started as the program starts it, and the answering of modal
+''' dialogs (message boxes and the program's own dialogs) so that no test blocks on one.
+''' </summary>
+Public Module Harness
+
+    ''' <summary>Texts of the dialogs answered so far (caption, then each label's or message's text).</summary>
+    Public Seen As New List(Of String)
+    ''' <summary>Button captions to press, in order, on the next dialogs; empty means close.</summary>
+    Public Answers As New Queue(Of String)
+    ''' <summary>Run on the next dialog instead of pressing a button, when set.</summary>
+    Public OnDialog As Action(Of Form)
+    Private WithEvents closer As Timer
+    Private started As Boolean
+
+    ''' <summary>
+    ''' The main window, loaded and shown as the program does on start-up (the tutorial counted as
+    ''' already seen).
+    ''' </summary>
+    Public Function MainWindow() As results
+        Watch()
+        If Not started Then
+            MySettings.Default.startnumber = 1
+            MyProject.Forms.results.Show()
+            Application.DoEvents()
+            started = True
+        End If
+        Return MyProject.Forms.results
+    End Function
+
+    ''' <summary>Starts answering dialogs; forgets what was seen before.</summary>
+    Public Sub Watch()
+        Seen.Clear()
+        Answers.Clear()
+        OnDialog = Nothing
+        If closer Is Nothing Then
+            closer = New Timer With {.Interval = 50}
+            closer.Start()
+        End If
+    End Sub
+
+    Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.Visible Then
+                ' Mono's message box draws its text itself and keeps it in a private field.
+                Dim message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim texts = AllControls(f).OfType(Of Label)().Select(Function(l) l.Text).ToList()
+                If message IsNot Nothing Then texts.Add(CStr(message.GetValue(f)))
+                Seen.Add(f.Text & "|" & String.Join("|", texts))
+                If OnDialog IsNot Nothing Then
+                    Dim act As Action(Of Form) = OnDialog
+                    OnDialog = Nothing
+                    act(f)
+                ElseIf Answers.Count > 0 Then
+                    Dim caption As String = Answers.Dequeue()
+                    Dim b As Button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = caption)
+                    If b IsNot Nothing Then b.PerformClick() Else f.Close()
+                Else
+                    f.Close()
+                End If
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Every control of a form, nested ones included.</summary>
+    Public Function AllControls(c As Control) As IEnumerable(Of Control)
+        Dim all As New List(Of Control)
+        For Each child As Control In c.Controls
+            all.Add(child)
+            all.AddRange(AllControls(child))
+        Next
+        Return all
+    End Function
+
+End Module
