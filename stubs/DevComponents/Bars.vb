@@ -34,7 +34,7 @@ Namespace DevComponents.DotNetBar
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
@@ -145,6 +145,10 @@ Namespace DevComponents.DotNetBar.Controls
                 ShowPosition()
             End Set
         End Property
+
+        Public Overrides Sub EndInit()
+            ShowPosition()
+        End Sub
 
         Private Function Hook(old As ButtonItem, button As ButtonItem) As ButtonItem
             If old IsNot Nothing Then RemoveHandler old.Click, AddressOf MoveClicked

@@ -97,12 +97,12 @@ Namespace DevComponents.DotNetBar
             Return _separator
         End Function
 
-        Protected Overridable Function CreateToolStripItem() As ToolStripItem
+        Friend Overridable Function CreateToolStripItem() As ToolStripItem
             Return New ToolStripMenuItem
         End Function
 
         ''' <summary>Copies the item's state onto its WinForms item.</summary>
-        Protected Overridable Sub SyncItem(item As ToolStripItem)
+        Friend Overridable Sub SyncItem(item As ToolStripItem)
             item.Name = Name
             If item.Text <> _text Then item.Text = _text
             item.Available = _visible
@@ -112,11 +112,11 @@ Namespace DevComponents.DotNetBar
             If _separator IsNot Nothing Then _separator.Available = _visible
         End Sub
 
-        Protected Sub UpdateItem()
+        Friend Sub UpdateItem()
             If _item IsNot Nothing Then SyncItem(_item)
         End Sub
 
-        Protected Overridable Sub OnItemClick()
+        Friend Overridable Sub OnItemClick()
             RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
 
@@ -202,7 +202,7 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Protected Overrides Sub SyncItem(item As ToolStripItem)
+        Friend Overrides Sub SyncItem(item As ToolStripItem)
             MyBase.SyncItem(item)
             Dim menuItem = TryCast(item, ToolStripMenuItem)
             If menuItem IsNot Nothing Then menuItem.Checked = _checked
@@ -233,7 +233,7 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Protected Overrides Sub OnItemClick()
+        Friend Overrides Sub OnItemClick()
             Using dialog As New ColorDialog With {.Color = _color}
                 If dialog.ShowDialog() = DialogResult.OK Then SelectedColor = dialog.Color
             End Using
@@ -287,11 +287,11 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Protected Overrides Function CreateToolStripItem() As ToolStripItem
+        Friend Overrides Function CreateToolStripItem() As ToolStripItem
             Return New ToolStripLabel
         End Function
 
-        Protected Overrides Sub SyncItem(item As ToolStripItem)
+        Friend Overrides Sub SyncItem(item As ToolStripItem)
             MyBase.SyncItem(item)
             If Not _backColor.IsEmpty Then item.BackColor = _backColor
             If Not _foreColor.IsEmpty Then item.ForeColor = _foreColor
@@ -327,13 +327,13 @@ Namespace DevComponents.DotNetBar
             Return _captionLabel
         End Function
 
-        Protected Overrides Function CreateToolStripItem() As ToolStripItem
+        Friend Overrides Function CreateToolStripItem() As ToolStripItem
             Dim box As New ToolStripTextBox
             AddHandler box.TextChanged, Sub(s, e) If box.Text <> Text Then Text = box.Text
             Return box
         End Function
 
-        Protected Overrides Sub SyncItem(item As ToolStripItem)
+        Friend Overrides Sub SyncItem(item As ToolStripItem)
             MyBase.SyncItem(item)
             Dim box = DirectCast(item, ToolStripTextBox)
             box.TextBox.TextAlign = TextAlign
@@ -357,12 +357,12 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Protected Overrides Sub SyncItem(item As ToolStripItem)
+        Friend Overrides Sub SyncItem(item As ToolStripItem)
             MyBase.SyncItem(item)
             DirectCast(item, ToolStripMenuItem).Checked = _checked
         End Sub
 
-        Protected Overrides Sub OnItemClick()
+        Friend Overrides Sub OnItemClick()
             Checked = Not Checked
             MyBase.OnItemClick()
         End Sub
@@ -390,13 +390,13 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Protected Overrides Sub SyncItem(item As ToolStripItem)
+        Friend Overrides Sub SyncItem(item As ToolStripItem)
             MyBase.SyncItem(item)
             item.Text = Text & If(_value, " [ON]", " [OFF]")
             DirectCast(item, ToolStripMenuItem).Checked = _value
         End Sub
 
-        Protected Overrides Sub OnItemClick()
+        Friend Overrides Sub OnItemClick()
             Value = Not Value
             MyBase.OnItemClick()
         End Sub
@@ -435,16 +435,16 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Protected Overrides Function CreateToolStripItem() As ToolStripItem
+        Friend Overrides Function CreateToolStripItem() As ToolStripItem
             Return New ToolStripButton With {.Padding = New Padding(6, 2, 6, 2)}
         End Function
 
-        Protected Overrides Sub SyncItem(item As ToolStripItem)
+        Friend Overrides Sub SyncItem(item As ToolStripItem)
             MyBase.SyncItem(item)
             item.Image = _image
         End Sub
 
-        Protected Overrides Sub OnItemClick()
+        Friend Overrides Sub OnItemClick()
             If Owner IsNot Nothing Then Owner.SelectedTabIndex = Owner.Tabs.IndexOf(Me)
             MyBase.OnItemClick()
         End Sub

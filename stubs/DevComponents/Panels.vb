@@ -7,6 +7,7 @@ Imports System.Windows.Forms
 
 Namespace DevComponents.DotNetBar
 
+    ''' <summary>A panel that draws its Text (aligned by Style.Alignment) unless a child fills it.</summary>
     Public Class PanelEx
         Inherits Panel
 
@@ -26,6 +27,9 @@ Namespace DevComponents.DotNetBar
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If String.IsNullOrEmpty(Text) Then Return
+            For Each child As Control In Controls
+                If child.Visible AndAlso child.Dock = DockStyle.Fill Then Return ' the text is covered
+            Next
             Using format As New StringFormat With {.Alignment = Style.Alignment, .LineAlignment = StringAlignment.Center}, brush As New SolidBrush(ForeColor)
                 e.Graphics.DrawString(Text, Font, brush, ClientRectangle, format)
             End Using
