@@ -169,6 +169,19 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
             Tabs = New SubItemsCollection(AddressOf TabsChanged)
             Controls.Add(_strip)
+            AddHandler _strip.Resize, Sub() FitTabs()
+        End Sub
+
+        ''' <summary>With SingleLineFit, the tabs share the strip's width so that all of them show.</summary>
+        Private Sub FitTabs()
+            If TabLayoutType <> eSuperTabLayoutType.SingleLineFit OrElse _strip.Items.Count = 0 Then Return
+            Dim needed = _strip.Items.Cast(Of ToolStripItem).Sum(Function(b) b.GetPreferredSize(Size.Empty).Width + b.Margin.Horizontal)
+            Dim fits = needed <= _strip.DisplayRectangle.Width
+            For Each button As ToolStripItem In _strip.Items
+                button.AutoSize = fits
+                If Not fits Then button.Width = Math.Max((_strip.DisplayRectangle.Width - _strip.Padding.Horizontal) \ _strip.Items.Count - button.Margin.Horizontal - 2, 10)
+            Next
+            _strip.PerformLayout()
         End Sub
 
         Public ReadOnly Property Tabs As SubItemsCollection
@@ -227,6 +240,7 @@ Namespace DevComponents.DotNetBar
 
         Private Sub TabsChanged()
             BaseItem.FillItems(_strip.Items, Tabs)
+            FitTabs()
             For Each tab As BaseItem In Tabs
                 If TypeOf tab Is SuperTabItem Then DirectCast(tab, SuperTabItem).Owner = Me
             Next
