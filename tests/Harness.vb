@@ -22,6 +22,10 @@ Public Module Harness
     Public Function MainWindow() As results
         Watch()
         If Not started Then
+            ' Load opens every file named on the command line; the test runner's own arguments
+            ' are no bet files (Mono's runtime keeps the parsed list in a private field).
+            GetType(ApplicationServices.ConsoleApplicationBase).GetField("arguments", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .SetValue(MyProject.Application, New List(Of String)().AsReadOnly())
             MySettings.Default.startnumber = 1
             MyProject.Forms.results.Show()
             Application.DoEvents()
