@@ -26,6 +26,8 @@ Public Module Harness
             MyProject.Forms.results.Show()
             Application.DoEvents()
             started = True
+            ' Mono's finalizers at unload lay out half-finalized tool strips and crash; dispose the open forms first.
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub(s, e) Application.OpenForms.Cast(Of Form)().ToList().ForEach(Sub(f) f.Dispose())
         End If
         Return MyProject.Forms.results
     End Function
