@@ -26,10 +26,10 @@ Module bankruptcy
         End If
 
         ' cumlevel points at the second-to-last element, not the last. With 12 cumulative values
-        ' it is 10, the eleventh value. This one index, taken from the back level array, is used
-        ' for every back plan's cumulative array. Each of those arrays must therefore hold at
-        ' least cumlevel + 1 elements.
-        Dim cumlevel As Integer = excellevelcumprofitarray.Length - 2
+        ' it is 10, the eleventh value. This one index, taken from excelcumarray, which every plan
+        ' of the run sizes as it sizes its own cumulative array, is used for every back plan's
+        ' cumulative array.
+        Dim cumlevel As Integer = excelcumarray.Length - 2
 
         ' A one-element array gives -1 here and an empty one gives -2. Both are clamped so that
         ' element 0 is read.
@@ -552,9 +552,9 @@ Module bankruptcy
 
         If results.SuperTabControl2.SelectedTabIndex = 1 Then
 
-            ' The lay tab takes its own cumlevel from the lay level array. It uses the same
-            ' second-to-last rule and is shared by every lay plan below.
-            cumlevel = excellaylevelcumprofitarray.Length - 2
+            ' The lay tab takes its own cumlevel from excelcumarray as sized by the lay plans. It
+            ' uses the same second-to-last rule and is shared by every lay plan below.
+            cumlevel = excelcumarray.Length - 2
 
             If cumlevel < 0 Then
                 cumlevel = 0
