@@ -137,7 +137,13 @@ Public Class napstats
             ' Searching variables for text search
             Dim file As String = "?"
 
-            firststring = WebBrowser1.Document.Body.OuterHtml()  'Get the Outer Html of the web browser in the form.
+            If WebBrowser1.Document Is Nothing Then
+                ' Mono's browser control loads no page and gives no Document, so the site's page
+                ' is read directly.
+                firststring = New WebClient().DownloadString("http://www.napstats.co.uk")
+            Else
+                firststring = WebBrowser1.Document.Body.OuterHtml()  'Get the Outer Html of the web browser in the form.
+            End If
 
             secondstring = "./csv/"
             position = InStr(firststring, secondstring) 'Find Position CSv starts
