@@ -159,7 +159,7 @@ Namespace DevComponents.DotNetBar
         Inherits Panel
         Implements ISupportInitialize
 
-        Private ReadOnly _strip As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = False}
+        Private ReadOnly _strip As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = True}
         Private _selected As Integer
         Private _tabFont As Font
         Private _selectedTabFont As Font
