@@ -503,7 +503,7 @@ Partial Public Class results
   ''' entries that share an index stay together. The second and third arrays must be at least as
   ''' long as the first.
   ''' </summary>
-  Private Sub shuffle(ByRef arrayToBeShuffled As System.Array, ByRef arrayToBeShuffled2 As System.Array, ByRef arrayToBeShuffled3 As System.Array, ByVal numberOfTimesToShuffle As Integer)
+  Friend Sub shuffle(ByRef arrayToBeShuffled As System.Array, ByRef arrayToBeShuffled2 As System.Array, ByRef arrayToBeShuffled3 As System.Array, ByVal numberOfTimesToShuffle As Integer)
 
         Dim whatSwapDoI As Integer
         Dim whatSwapDoI2 As Integer

@@ -13,10 +13,6 @@ Partial Module carlo
     ''' </summary>
     Function carlobackbankrupttest(ByVal plan As String, ByVal rupt As Boolean) As Boolean
         Dim i As Integer
-        Dim n As Integer = excellevelcumprofitarray.Length - 2
-        If n < 0 Then
-            n = 0
-        End If
         ' Each branch follows the same pattern with its own stake array, cumulative array and
         ' starting bank. A plan label that matches no branch leaves the function result at its
         ' default False, whatever rupt was passed in.
@@ -56,7 +52,7 @@ Partial Module carlo
                 If rupt = True Then Exit For
             Next i
             carlobackbankrupttest = rupt
-        ElseIf plan = "D'alembert" Then
+        ElseIf plan = "Dalembert" Then
             For i = 0! To UBound(dalembertstakearray)
                 If i = 0! Then
                     If dalembertstakearray(i) >= dalembertbank Then rupt = True
@@ -276,7 +272,7 @@ Partial Module carlo
         ElseIf plan = "Recovery Type 3" Then
             For i = 0! To UBound(rt3stakearray)
                 If i = 0! Then
-                    If rt3stakearray(i) >= ht1 Then rupt = True
+                    If rt3stakearray(i) >= recthreestart Then rupt = True
                 Else
                     If rt3stakearray(i) >= rt3cumprofitarray(i - 1) Then rupt = True
                 End If

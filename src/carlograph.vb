@@ -25,7 +25,7 @@ Public Class carlograph
         ElseIf plan = "1326" Then
             points = t1326
             returns = r1326
-        ElseIf plan = "D'alembert" Then
+        ElseIf plan = "Dalembert" Then
             points = tDalembert
             returns = rDalembert
         ElseIf plan = "Fibonacci" Then
@@ -214,7 +214,7 @@ Public Class carlograph
         Dim barf(bars) As Integer
         i = 0
 
-        For x = 0 To points.Count - 2
+        For x = 0 To points.Count - 1
 
             For i = 0 To bar.Count - 1
                 ' A point is counted in the first bar whose edge is at or above it.
