@@ -17,6 +17,16 @@ Partial Public Class results
 
     End Sub
 
+    ''' <summary>
+    ''' A click on a runner of the open market adds it to the selection list. The grid is rebuilt on
+    ''' every poll, so the runner's name is read at once.
+    ''' </summary>
+    Private Sub market_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles market.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim name As Object = market.Rows(e.RowIndex).Cells(0).Value
+        If TypeOf name Is String Then betfair.addselection(name)
+    End Sub
+
     Private Sub ButtonItem82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem82.Click
         Dim dlg As New SaveFileDialog()
 

@@ -26,38 +26,13 @@ Namespace BettingAssistantCom.Application
         Public totalMatched As Double
     End Class
 
-    ''' <summary>The betting application's COM server.</summary>
-    Public Class ComClass
-        Public tabIndex As Integer
-        Public ReadOnly Property baVersion As String
-            Get
-                Return ""
-            End Get
-        End Property
-        Public ReadOnly Property marketId As Integer
-            Get
-                Return 0
-            End Get
-        End Property
-        Public Function getSports() As Object()
-            Return New Object() {}
-        End Function
-        Public Function getEvents(ByVal id As Integer) As Object()
-            Return New BfEvent() {}
-        End Function
-        Public Sub openMarket(ByVal marketId As Integer, ByVal exchangeId As Integer)
-        End Sub
-        Public Function getPrices() As Object()
-            Return New Object() {}
-        End Function
-        Public Function getBet(ByVal betRef As String, ByVal exchangeId As Integer) As BetDetail
-            Return Nothing
-        End Function
-    End Class
-
+    ''' <summary>A bet as the application reports it: status U unmatched, M matched, S settled,
+    ''' V void, C cancelled; the profit or loss once settled (0 before); the average price
+    ''' matched.</summary>
     Public Class BetDetail
         Public betStatus As String
         Public profitAndLoss As Double
+        Public avgPrice As Double
     End Class
 
 End Namespace
