@@ -73,6 +73,25 @@ Public Class AutomatedBettingTests
     End Sub
 
     <Fact>
+    Public Sub OnTheLayTabTheBetIsALayAtTheLayPrice()
+        Dim w As results = Connected()
+        w.SuperTabControl2.SelectedTabIndex = 1
+        Try
+            OpenMarket(w, 1001)
+            betfair.finalselectlist = {"Red Rum"}
+            Tick(w)
+            Assert.Equal({"Red Rum|3.6|" & winlosestring.unfin}, Entries(w))
+            Dim stake As Single = CSng(w.BetStake.Text)
+            Assert.InRange(stake, 0.01!, 2.0!)
+            Tick(w) ' Red Rum loses: the lay wins its stake
+            Assert.Equal({"Red Rum|3.6|" & Module1.autowinx2}, Entries(w))
+            Assert.Equal(stake, betfair.sessionprofit)
+        Finally
+            w.SuperTabControl2.SelectedTabIndex = 0
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VoidBetRemovesOnlyItsEntryAndReturnsToIdle()
         Dim w As results = Connected()
         Dim t As New DataTable
