@@ -9,8 +9,9 @@ Imports System.Reflection
 Public Class AutomatedBettingTests
 
     ''' <summary>The main window connected to a fresh stand-in, idle, with empty master table and selection list.</summary>
-    Friend Shared Function Connected() As results
+    Friend Shared Function Connected(Optional tab As Integer = 0) As results
         Dim w As results = Harness.MainWindow()
+        w.SuperTabControl2.SelectedTabIndex = tab ' 0 back plans, 1 lay plans
         betfair.ba = New BettingAssistantCom.Application.ComClass
         If w.connection.Value Then w.connection.Value = False
         w.connection.Value = True
@@ -21,7 +22,6 @@ Public Class AutomatedBettingTests
         betfair.session1temp = 0 : betfair.session2temp = 0 : betfair.session3temp = 0 : betfair.sessionprofit = 0
         Module1.betsystem = 0
         Module1.autotimingx = 100000
-        w.SuperTabControl2.SelectedTabIndex = 0
         Return w
     End Function
 
@@ -74,8 +74,7 @@ Public Class AutomatedBettingTests
 
     <Fact>
     Public Sub OnTheLayTabTheBetIsALayAtTheLayPrice()
-        Dim w As results = Connected()
-        w.SuperTabControl2.SelectedTabIndex = 1
+        Dim w As results = Connected(1)
         Try
             OpenMarket(w, 1001)
             betfair.finalselectlist = {"Red Rum"}

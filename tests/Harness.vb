@@ -25,6 +25,12 @@ Public Module Harness
             MySettings.Default.startnumber = 1
             MyProject.Forms.results.Show()
             Application.DoEvents()
+            ' Mono's ToolStripTextBox lays its box out when it is finalized, which fails once the
+            ' display is gone (at the unload of the test domain) and hangs the run; the window lives
+            ' until then, so its text boxes need no finalizer.
+            For Each strip In AllControls(MyProject.Forms.results).OfType(Of ToolStrip)()
+                KeepHosts(strip.Items)
+            Next
             started = True
         End If
         Return MyProject.Forms.results
@@ -62,6 +68,13 @@ Public Module Harness
                 End If
                 Exit For
             End If
+        Next
+    End Sub
+
+    Private Sub KeepHosts(items As ToolStripItemCollection)
+        For Each item As ToolStripItem In items
+            If TypeOf item Is ToolStripControlHost Then GC.SuppressFinalize(item) : GC.SuppressFinalize(CType(item, ToolStripControlHost).Control)
+            If TypeOf item Is ToolStripDropDownItem Then KeepHosts(CType(item, ToolStripDropDownItem).DropDownItems)
         Next
     End Sub
 
