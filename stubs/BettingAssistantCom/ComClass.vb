@@ -33,7 +33,7 @@ Namespace BettingAssistantCom.Application
         ''' <summary>Reads markets.txt once; market start times count from the next whole minute.</summary>
         Private Sub Load()
             If sports IsNot Nothing Then Return
-            Dim file As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "markets.txt")
+            Dim file As String = Path.Combine(Path.GetDirectoryName(GetType(ComClass).Assembly.Location), "markets.txt")
             Dim t0 As Date = Date.Now.Date.AddMinutes(Math.Floor(Date.Now.TimeOfDay.TotalMinutes) + 1)
             Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
             sports = New List(Of BfSport)
