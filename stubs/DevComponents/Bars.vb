@@ -1,5 +1,5 @@
 ' Stand-in for the DevComponents DotNetBar control library, which can't be had here.
-' Bars: a panel holding a MenuStrip built from its Items (rebuilt whenever Items change), the
+' Bars: a panel holding a ToolStrip (with an overflow drop-down) built from its Items (rebuilt whenever Items change), the
 ' binding navigator built on it, and the dock site panels.
 Imports System.ComponentModel
 Imports System.Windows.Forms
@@ -10,10 +10,16 @@ Namespace DevComponents.DotNetBar
         Inherits Panel
         Implements ISupportInitialize
 
-        Private ReadOnly _strip As New MenuStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden}
+        Private ReadOnly _strip As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden}
 
         Public Sub New()
-            Items = New SubItemsCollection(Sub() BaseItem.FillItems(_strip.Items, Items))
+            ' Items that don't fit go to the overflow drop-down at the strip's end, as DotNetBar's do.
+            Items = New SubItemsCollection(Sub()
+                                               BaseItem.FillItems(_strip.Items, Items)
+                                               For Each item As ToolStripItem In _strip.Items
+                                                   If TypeOf item Is ToolStripMenuItem Then item.Overflow = ToolStripItemOverflow.AsNeeded
+                                               Next
+                                           End Sub)
             Controls.Add(_strip)
         End Sub
 

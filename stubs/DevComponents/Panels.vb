@@ -239,6 +239,7 @@ Namespace DevComponents.DotNetBar
                 If tab Is Nothing Then Continue For
                 Dim button = DirectCast(tab.GetToolStripItem(), ToolStripButton)
                 button.Checked = i = _selected
+                If TabLayoutType = eSuperTabLayoutType.SingleLineFit Then button.Padding = Padding.Empty ' tabs pressed together to fit one line
                 Dim font = If(i = _selected, _selectedTabFont, _tabFont)
                 If font IsNot Nothing Then button.Font = font
                 If tab.AttachedControl IsNot Nothing Then
