@@ -65,7 +65,6 @@ Partial Class laygraph
         '
         'TopToolStripPanel
         '
-        Me.TopToolStripPanel.BackColor = System.Drawing.Color.Transparent
         Me.TopToolStripPanel.BackgroundImage = CType(resources.GetObject("TopToolStripPanel.BackgroundImage"), System.Drawing.Image)
         Me.TopToolStripPanel.Location = New System.Drawing.Point(0, 0)
         Me.TopToolStripPanel.Name = "TopToolStripPanel"

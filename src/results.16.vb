@@ -25,7 +25,7 @@ Partial Public Class results
 
         If Ninput.Rows.Count > 1 Then
             Dim i As Integer = 0
-            For Each r As DataGridViewRow In Ninput.Rows
+            For Each r As DataGridViewRow In Ninput.Rows.Cast(Of DataGridViewRow).ToList() ' a copy: a blank row is removed inside the loop
                 Dim list1 As String = Nothing
                 Dim list2 As String = Nothing
                 Dim list3 As String = Nothing
