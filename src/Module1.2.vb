@@ -280,6 +280,7 @@ Module Module1
         Else
             results.Ninput.RowHeadersVisible = False
         End If
+        results.DataGrid2.Invalidate() ' Mono's grid does not repaint itself for a changed style or background
     End Sub
     Public Sub setresultstablejustify()
         ' Needs at least four columns in DataGrid2, or Columns(3) throws.
