@@ -75,7 +75,7 @@ Partial Public Class results
                 If list1 = "" And list2 = "" And list3 = "" Then
                     If Ninput.Rows(r.Index).IsNewRow = True Then
                     Else
-                        Ninput.Rows.RemoveAt(r.Index)
+                        CType(r.DataBoundItem, DataRowView).Delete() ' from the bound table: Mono's Rows.RemoveAt drops the grid row only
                     End If
                 End If
 
