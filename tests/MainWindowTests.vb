@@ -10,9 +10,15 @@ Friend Module Steps
         Return MyProject.Forms.results
     End Function
 
-    ''' <summary>Clicks the bar item reached through the captions (a menu, then its items).</summary>
+    ''' <summary>Clicks the main window's bar item reached through the captions (a menu, then its
+    ''' items).</summary>
     Sub Click(ParamArray captions() As String)
-        Dim items As IEnumerable(Of ToolStripItem) = Harness.AllControls(Main).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)())
+        ClickIn(Main, captions)
+    End Sub
+
+    ''' <summary>Clicks the bar item of a window reached through the captions.</summary>
+    Sub ClickIn(window As Control, ParamArray captions() As String)
+        Dim items As IEnumerable(Of ToolStripItem) = Harness.AllControls(window).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)())
         Dim item As ToolStripItem = Nothing
         For Each caption In captions
             item = items.First(Function(i) i.Text.Replace("&", "").Trim() = caption)
@@ -316,6 +322,74 @@ Public Class MainWindowTests
         Assert.Contains(Harness.Seen, Function(t) t.Contains("Dutch Mode is currently only available to Registered Users"))
         Assert.False(r.dutch.Value)
         Assert.Equal(5, Shown.Rows.Count)
+    End Sub
+
+    ''' <summary>Row colours, grid lines, background and row headers; the results grid repaints.</summary>
+    <Fact>
+    Public Sub DisplaySettings()
+        Dim r = Main()
+        LoadBets("Alpha,2,1", "Bravo,3,L")
+        Dim repainted As Boolean = False
+        AddHandler r.DataGrid2.Invalidated, Sub(s, e) repainted = True
+        Click("Display Settings", "Results Table Row Colours", "Light Yellow")
+        Assert.True(repainted)
+        Assert.Equal(ColorTranslator.FromHtml("#FFEFD5"), r.DataGrid2.BackgroundColor)
+        Assert.Equal(ColorTranslator.FromHtml("#FFF8EA"), r.DataGrid2.AlternatingRowsDefaultCellStyle.BackColor)
+        Assert.Equal(2, MySettings.Default.alternaterows)
+        r.SwitchButtonItem1.Value = False
+        Assert.Equal(DataGridViewCellBorderStyle.None, r.DataGrid2.CellBorderStyle)
+        r.ColorPickerDropDown1.SelectedColor = Color.Khaki
+        Assert.Equal(Color.Khaki.ToArgb(), r.DoubleBufferedTableLayoutPanel2.BackColor.ToArgb())
+        Dim headers As Boolean = r.Ninput.RowHeadersVisible
+        Click("Display Settings", "Display Master Table Row Headers")
+        Assert.Equal(Not headers, r.Ninput.RowHeadersVisible)
+        Assert.Equal(Not headers, MySettings.Default.rowheaders)
+        Click("Display Settings", "Results Table Row Colours", "Plain White (Default)")
+        r.SwitchButtonItem1.Value = True
+        Assert.Equal(Color.White, r.DataGrid2.AlternatingRowsDefaultCellStyle.BackColor)
+        Assert.Equal(DataGridViewCellBorderStyle.Single, r.DataGrid2.CellBorderStyle)
+    End Sub
+
+    ''' <summary>Import/export settings change how the next file is read; the tutorial types and
+    ''' computes its sample bet; About shows the licence mode; closing asks first.</summary>
+    <Fact>
+    Public Sub ImportExportSettingsTutorialAboutAndClosing()
+        Dim r = Main()
+        LoadBets("Alpha,2,1")
+        Harness.OnDialog = Sub(f)
+                               Dim io = DirectCast(f, importexport)
+                               io.RadioButton2.Checked = True
+                               io.CheckBox1.Checked = False
+                               io.RadioButton444.Checked = True
+                               io.CheckBox2.Checked = True
+                               io.ButtonX1.PerformClick()
+                           End Sub
+        Click("Export Data", "Import/Export Settings")
+        Assert.Equal({";", "False", "|", "True"}, {Module1.sepglobal, CStr(Module1.csvhead), Module1.exportsepglobal, CStr(Module1.exportcsvheader)})
+        Assert.Equal(1, MySettings.Default.listsepno)
+        AnswerFileDialog(TempFile(".CSV", "Shergar;4;L"))
+        Click("Load RENTELIO/CSV File", "Load Previous CSV File")
+        Assert.Equal({"Shergar,4,L"}, MasterRows())
+        ' The tutorial (its 500 ms steps shortened) types Red Rum 5.5 won and updates. It warns
+        ' first when there are results to wipe; here there are none yet.
+        Module1.excelwinarray = Nothing
+        Harness.OnDialog = Sub(f)
+                               Dim guide = DirectCast(f, instructions1)
+                               guide.guide1.Interval = 10
+                               guide.go.PerformClick()
+                               Do While guide.guide1.Enabled : Application.DoEvents() : Loop
+                               guide.ButtonX2.PerformClick()
+                           End Sub
+        Click("Help Manual", "Quick Start Tutorial")
+        Assert.Equal({"Red Rum"}, Column("Horse"))
+        Assert.Equal({"18"}, Column("Profit"))
+        Click("About")
+        Assert.StartsWith("About RENTELIO|", Harness.Seen.Last())
+        Assert.Contains("Unregistered Mode", Harness.Seen.Last())
+        Harness.Answers.Enqueue("No")
+        r.Close()
+        Assert.StartsWith("Quit The Staking Machine ?|", Harness.Seen.Last())
+        Assert.True(r.Visible)
     End Sub
 
 End Class
