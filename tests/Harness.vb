@@ -42,7 +42,7 @@ Public Module Harness
     End Sub
 
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList() ' the last opened: a dialog's own dialog first
             If f.Modal AndAlso f.Visible Then
                 ' Mono's message box draws its text itself and keeps it in a private field.
                 Dim message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
