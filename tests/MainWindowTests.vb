@@ -37,6 +37,16 @@ Friend Module Steps
                            End Sub
     End Sub
 
+    ''' <summary>Acts on the next dialog of the type once it is shown (Mono shows a dialog to the
+    ''' answering timer before its Load has run) and the timer's tick is over, so that the
+    ''' dialog's own dialogs (confirmations, messages) are answered too.</summary>
+    Sub OnWindow(Of T As Form)(act As Action(Of T))
+        Harness.OnDialog = Sub(f)
+                               If Not CBool(GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)) Then OnWindow(act) : Return
+                               f.BeginInvoke(Sub() act(DirectCast(f, T)))
+                           End Sub
+    End Sub
+
     Function TempFile(ext As String, ParamArray lines() As String) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ext)
         If lines.Length > 0 Then File.WriteAllLines(path, lines)
