@@ -1,6 +1,7 @@
 ' Stand-in for the DevComponents DotNetBar control library, which can't be had here.
-' Bars: a panel holding a ToolStrip (with an overflow drop-down) built from its Items (rebuilt whenever Items change), the
-' binding navigator built on it, and the dock site panels.
+' Bars: a panel holding a ToolStrip (items that don't fit in its overflow drop-down) built from
+' its Items (rebuilt whenever Items change), the binding navigator built on it, and the dock site
+' panels.
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
