@@ -52,8 +52,8 @@ Public Class ParsingToolTests
     ''' <summary>Clicks the main window's menu item of that caption.</summary>
     Private Shared Sub ClickMenu(r As results, caption As String)
         Dim items As New List(Of ToolStripItem)
-        For Each strip As MenuStrip In Harness.AllControls(r).OfType(Of MenuStrip)()
-            For Each top As ToolStripMenuItem In strip.Items.OfType(Of ToolStripMenuItem)()
+        For Each strip As ToolStrip In Harness.AllControls(r).OfType(Of ToolStrip)()
+            For Each top As ToolStripDropDownItem In strip.Items.OfType(Of ToolStripDropDownItem)()
                 items.Add(top)
                 items.AddRange(top.DropDownItems.Cast(Of ToolStripItem))
             Next
