@@ -82,8 +82,8 @@ Public Class SettingsTests
         Assert.StartsWith("Edit/Set Your Filters |", Harness.Seen.Last())
     End Sub
 
-    ''' <summary>A new profile joins the list; choosing it switches the settings key and the
-    ''' title, and "Default" switches back.</summary>
+    ''' <summary>A new profile joins the list; choosing it switches the settings key, the title
+    ''' and the settings in use, and "Default" switches back.</summary>
     <Fact>
     Public Sub AddAndSwitchProfiles()
         Dim r = Harness.MainWindow()
@@ -96,13 +96,23 @@ Public Class SettingsTests
                                   End Sub)
         r.ButtonX6.PerformClick()
         Assert.Contains("Flat", r.profilecombo1.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
+        ' Closing saves the settings; the next start lists the new profile.
+        MySettings.Default.Save()
         Assert.Contains("Flat", Saved.profilearray.Cast(Of Object)().Select(Function(i) CStr(i)))
         r.profilecombo1.SelectedItem = "Flat"
         Assert.Equal("Flat", MySettings.Default.SettingsKey)
         Assert.Equal("RENTELIO - Flat", r.Text)
+        ' Each profile keeps its own settings: an E/W stake saved under "Flat" stays there.
+        Dim stake As Single = Module1.ewlevelstake
+        MySettings.Default.ewstake = stake + 5.5!
+        MySettings.Default.Save()
         r.profilecombo1.SelectedItem = "Default"
         Assert.True(String.IsNullOrEmpty(MySettings.Default.SettingsKey))
         Assert.EndsWith(" - Unregistered", r.Text)
+        Assert.Equal(stake, Module1.ewlevelstake)
+        r.profilecombo1.SelectedItem = "Flat"
+        Assert.Equal(stake + 5.5!, Module1.ewlevelstake)
+        r.profilecombo1.SelectedItem = "Default"
     End Sub
 
 End Class

@@ -8,6 +8,8 @@ Public Class SmallDialogTests
 
     ''' <summary>Bets loaded as "Load Previous RENTELIO File" loads them: read, bound, made the autosave target.</summary>
     Friend Shared Function LoadBets(w As results, ParamArray rows() As String) As String
+        ' On the Back tab first: a change of tab rebuilds the master table from the last update.
+        w.SuperTabControl2.SelectedTabIndex = 0
         Dim path As String = IO.Path.GetTempFileName() & ".RENTELIO"
         File.WriteAllLines(path, {"Horse,odds,WinLose"}.Concat(rows).ToArray())
         Module1.csvhead = True
