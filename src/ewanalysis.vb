@@ -506,7 +506,7 @@ Public Class ewanalysis
     End Function
 
 
-    Private Sub PrintPreviewToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintPreviewToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem2.Click
 
         ' Letting pending paint messages run first makes the screen copy show the current tables.
         Application.DoEvents()
@@ -538,7 +538,7 @@ Public Class ewanalysis
     End Sub
 
 
-    Private Sub PrintToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem3.Click
 
         Application.DoEvents()
         Me.Refresh()
