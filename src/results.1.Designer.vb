@@ -576,6 +576,10 @@ Partial Class results
         '
         Me.betclock.Interval = 5000
         '
+        'HelpProvider1
+        '
+        Me.HelpProvider1.HelpNamespace = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RENTELIO.html")
+        '
         'ContextMenuStrip1
         '
         Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InsertRowIntoMasterTableToolStripMenuItem, Me.DeleteSelectedRowToolStripMenuItem})
