@@ -434,9 +434,9 @@ Partial Module Module1
         applytsmimport = My.Settings.applytsmimp
         applytsmexport = My.Settings.applytsmexp
 
-        ' exportsepno picks the export separator: 0 to 5 map to listsep1 to listsep6. There is no
-        ' Else branch, so any other number leaves exportsepglobal holding whatever it held before
-        ' this call.
+        ' exportsepno picks the export separator: 0 to 5 map to listsep1 to listsep5 and exportother.
+        ' There is no Else branch, so any other number leaves exportsepglobal holding whatever it
+        ' held before this call.
         If exportsepno = 0 Then
             exportsepglobal = My.Settings.listsep1
         ElseIf exportsepno = 1 Then
@@ -450,7 +450,7 @@ Partial Module Module1
             ' like the other five choices.
             exportsepglobal = CStr(My.Settings.listsep5)
         ElseIf exportsepno = 5 Then
-            exportsepglobal = My.Settings.listsep6
+            exportsepglobal = My.Settings.exportother
         End If
 
         ' Same mapping as above, but driven by sepno and written to sepglobal. The list separator
@@ -606,7 +606,7 @@ Partial Module Module1
         session2 = My.Settings.session2
         session3 = My.Settings.session3
         session4 = My.Settings.session4
-        session5 = My.Settings.session4
+        session5 = My.Settings.session5
 
         timecon = My.Settings.timecontrol
         timecon2 = My.Settings.timecontrol2

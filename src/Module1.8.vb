@@ -468,8 +468,8 @@ Partial Module Module1
 
         applytsmimport = My.Settings.applytsmimp
         applytsmexport = My.Settings.applytsmexp
-        ' exportsepno picks listsep1 to listsep6 for values 0 to 5. For example, 3 selects
-        ' listsep4. Any other value leaves exportsepglobal as it was before prime ran.
+        ' exportsepno picks listsep1 to listsep5 or exportother for values 0 to 5. For example, 3
+        ' selects listsep4. Any other value leaves exportsepglobal as it was before prime ran.
         If exportsepno = 0 Then
             exportsepglobal = My.Settings.listsep1
         ElseIf exportsepno = 1 Then
@@ -481,7 +481,7 @@ Partial Module Module1
         ElseIf exportsepno = 4 Then
             exportsepglobal = My.Settings.listsep5
         ElseIf exportsepno = 5 Then
-            exportsepglobal = My.Settings.listsep6
+            exportsepglobal = My.Settings.exportother
         End If
 
 

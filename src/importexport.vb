@@ -351,9 +351,6 @@ Public Class importexport
             End If
             'apply to import
             If applytsmimportcheck.Checked = True Then
-                ' The apply-to-import and apply-to-export flags are held only in memory. No
-                ' My.Settings value is written for them here, so the saved settings do not carry
-                ' these two choices.
                 applytsmimport = True
             Else
                 applytsmimport = False
@@ -364,6 +361,8 @@ Public Class importexport
             Else
                 applytsmexport = False
             End If
+            My.Settings.applytsmimp = applytsmimport
+            My.Settings.applytsmexp = applytsmexport
 
             If CheckBox2.Checked = True Then
                 exportcsvheader = True
@@ -372,8 +371,8 @@ Public Class importexport
                 exportcsvheader = False
                 My.Settings.exportcsvheader = exportcsvheader
             End If
-            ' csvheader and exportcsvheader have no Save of their own above, so this call is what
-            ' persists them.
+            ' csvheader, exportcsvheader and the apply flags have no Save of their own above, so
+            ' this call is what persists them.
             My.Settings.Save()
 
             ' The globals and settings are all assigned before this point, so reload runs after
