@@ -336,11 +336,11 @@ Module exportcsv
             ' Kelly is listed for both back and lay plans. Both call with "Kelly", so both export
             ' the table named "Kelly". The selected tab only decides which variable is tested.
             If selectedlay = "Kelly" Then exportcsvplanb("Kelly")
-            If selectedlay = "Lay Vantor21 SP4" Then exportcsvplanb("Lay Vantor21 SP4")
+            If selectedlay = "Lay HiPro86 SP4" Then exportcsvplanb("Lay HiPro86 SP4")
             If selectedlay = "Lay % Recovery" Then exportcsvplanb("Lay % Recovery")
             If selectedlay = "Lay Labouchere" Then exportcsvplanb("Lay Labouchere")
             If selectedlay = "Lay XYZ" Then exportcsvplanb("Lay XYZ")
-            If selectedlay = "Lay % Up Down" Then exportcsvplanb("Lay % Up Down")
+            If selectedlay = "Lay % Up Down" Then exportcsvplanb("Lay UpDown")
             If selectedlay = "Maria Liab" Then exportcsvplanb("Maria Liab")
             If selectedlay = "Lay Goff" Then exportcsvplanb("Lay Goff")
         End If
@@ -644,11 +644,11 @@ Module exportcsv
             ' Both Kelly entries export the table named "Kelly". The selected tab only decides
             ' which variable is tested.
             If selectedlay = "Kelly" Then exporttxtplanb("Kelly")
-            If selectedlay = "Lay Vantor21 SP4" Then exporttxtplanb("Lay Vantor21 SP4")
+            If selectedlay = "Lay HiPro86 SP4" Then exporttxtplanb("Lay HiPro86 SP4")
             If selectedlay = "Lay % Recovery" Then exporttxtplanb("Lay % Recovery")
             If selectedlay = "Lay Labouchere" Then exporttxtplanb("Lay Labouchere")
             If selectedlay = "Lay XYZ" Then exporttxtplanb("Lay XYZ")
-            If selectedlay = "Lay % Up Down" Then exporttxtplanb("Lay % Up Down")
+            If selectedlay = "Lay % Up Down" Then exporttxtplanb("Lay UpDown")
             If selectedlay = "Maria Liab" Then exporttxtplanb("Maria Liab")
             If selectedlay = "Lay Goff" Then exporttxtplanb("Lay Goff")
         End If
