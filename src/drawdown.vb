@@ -94,7 +94,7 @@ Public Class drawdown
                     points = kellycumprofitarray
                 ElseIf ComboBox2.SelectedItem = "Square Root" Then
                     points = rootcumprofitarray
-                ElseIf ComboBox2.SelectedItem = "labouchere" Then
+                ElseIf ComboBox2.SelectedItem = "Labouchere" Then
                     points = labocumprofitarray
                 ElseIf ComboBox2.SelectedItem = "Retirement" Then
                     points = retirecumprofitarray
