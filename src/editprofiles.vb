@@ -4,8 +4,6 @@ Public Class editprofiles
     Private Sub editprofiles_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Remembers the chosen profile so Ok can restore it after the dialog changes SettingsKey.
         holdkey = results.profilecombo1.SelectedIndex
-        ' Clears any profile key left from the selected profile.
-        My.Settings.SettingsKey = Nothing
 
         ListBox1.Items.Clear()
         Dim X As Integer = 0

@@ -53,4 +53,21 @@ Public Class SettingsTests
         MySettings.Default.Save()
     End Sub
 
+    <Fact>
+    Public Sub ProfileSettingsLeavesTheShownProfileInUse()
+        Dim w = Harness.MainWindow()
+        Harness.Watch()
+        ChooseProfile(w, "Slot2")
+        ' Closed with its Ok button, then with the window's close box.
+        For Each ok As Boolean In {True, False}
+            Harness.OnDialog = Sub(f)
+                                   If ok Then CType(f, editprofiles).ButtonX1.PerformClick() Else f.Close()
+                               End Sub
+            w.ButtonX6.PerformClick()
+            Assert.Equal("Slot2", CStr(w.profilecombo1.SelectedItem))
+            Assert.Equal("Slot2", MySettings.Default.SettingsKey)
+        Next
+        ChooseProfile(w, "Default")
+    End Sub
+
 End Class
