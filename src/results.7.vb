@@ -206,8 +206,8 @@ Partial Public Class results
 
 
                 ' As in saving, sepno 4 means sepChar holds a character code rather than the
-                ' separator itself.
-                If sepno = 4 Then
+                ' separator itself, unless the caller passed the comma for a RENTELIO file.
+                If sepno = 4 And sepChar <> "," Then
                     arrList = sLine.Split(Chr(sepChar))
                 Else
                     arrList = sLine.Split(sepChar)
@@ -422,7 +422,7 @@ Partial Public Class results
             While objReader.Peek() >= 0
                 sLine = objReader.ReadLine
                 sLine = sLine.Replace(Chr(34), String.Empty)
-                arrList = sLine.Split(sepChar)
+                arrList = sLine.Split(If(sepno = 4, Chr(sepChar), sepChar))
 
                 ' A line with fewer than two fields, such as a blank line, ends the read and
                 ' returns the rows gathered so far.
@@ -506,7 +506,7 @@ Partial Public Class results
             While objReader.Peek() >= 0
                 sLine = objReader.ReadLine
                 sLine = sLine.Replace(Chr(34), String.Empty)
-                arrList = sLine.Split(sepChar)
+                arrList = sLine.Split(If(sepno = 4, Chr(sepChar), sepChar))
 
                 If UBound(arrList) < 1 Then
                     Return tb

@@ -20,4 +20,34 @@ Public Class LoaderTests
         Assert.Equal({"Arkle", "3.25", "L"}, tb.Rows(1).ItemArray.Select(Function(v) CStr(v)).ToArray())
     End Sub
 
+
+    <Fact>
+    Public Sub TabImportDelimiterLoadsFilesAndSelectionLists()
+        Dim w = Harness.MainWindow()
+        Harness.Watch()
+        Module1.sepno = 4 : Module1.sepglobal = CStr(MySettings.Default.listsep5) : Module1.csvhead = True
+        Try
+            ' A RENTELIO file with "apply to RENTELIO files" off is read on commas.
+            Module1.applytsmimport = False
+            Dim bets As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".RENTELIO")
+            File.WriteAllLines(bets, {"Horse,odds,WinLose", "Red Rum,5.5,1", "Arkle,3.25,L"})
+            UserSteps.AnswerFileDialog(bets, "Open")
+            MenuItem(w, "Load Previous RENTELIO File").PerformClick()
+            Assert.Empty(Harness.Seen.Where(Function(s) s.Contains("Unable")))
+            Assert.Equal("Arkle", w.Ninput.Rows(1).Cells(0).Value)
+
+            ' Selection lists are read on the Tab.
+            Dim list As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".CSV")
+            File.WriteAllLines(list, {"TOP" & vbTab & "Course" & vbTab & "Time" & vbTab & "Horse", "TOP" & vbTab & "Ascot" & vbTab & "2:30" & vbTab & "red rum", "SAVE" & vbTab & "Ascot" & vbTab & "3:00" & vbTab & "arkle"})
+            betfair.finalselectlist = Nothing
+            UserSteps.AnswerFileDialog(list, "Open")
+            MenuItem(w, "Import Selections in Column B").PerformClick()
+            UserSteps.AnswerFileDialog(list, "Open")
+            MenuItem(w, """Top"" Only").PerformClick()
+            Assert.Equal({"Ascot", "Ascot", "Red Rum"}, betfair.finalselectlist)
+        Finally
+            Module1.sepno = 0 : Module1.sepglobal = "," : Module1.applytsmimport = True
+        End Try
+    End Sub
+
 End Class
