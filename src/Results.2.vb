@@ -66,7 +66,7 @@ Partial Public Class results
         betfair.autosavefilename = selectedfile
 
         Try
-            Dim dt As DataTable = CSV2DataTableRENTELIO(selectedfile, ",")
+            Dim dt As DataTable = CSV2DataTable(selectedfile, If(applytsmimport, sepglobal, ","))
             Dim bs As New BindingSource
             bs.DataSource = dt.DefaultView
             Me.BindingNavigator1.BindingSource = bs

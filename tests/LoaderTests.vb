@@ -50,4 +50,22 @@ Public Class LoaderTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FileNamedOnTheCommandLineOpensAsALoadedFile()
+        Dim w = Harness.MainWindow()
+        Harness.Watch()
+        Module1.sepno = 1 : Module1.sepglobal = ";" : Module1.csvhead = True : Module1.applytsmimport = True
+        Try
+            Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".RENTELIO")
+            File.WriteAllLines(path, {"<TSMnotes>Flat races</TSMnotes>", "Horse;odds;WinLose", "Red Rum;5.5;1", "Arkle;3.25;L"})
+            Harness.Answers.Enqueue("Yes")
+            w.OpenFromPath(path)
+            Assert.Empty(Harness.Seen.Skip(1))
+            Assert.Equal("Flat races", Module1.tsmnotes)
+            Assert.Equal({"Red Rum", "Arkle"}, Module1.excelhorsearray)
+        Finally
+            Module1.sepno = 0 : Module1.sepglobal = ","
+        End Try
+    End Sub
+
 End Class
