@@ -25,14 +25,13 @@ Module bankruptcy
             End If
         End If
 
-        ' cumlevel points at the second-to-last element, not the last. With 12 cumulative values
-        ' it is 10, the eleventh value. This one index, taken from the back level array, is used
-        ' for every back plan's cumulative array. Each of those arrays must therefore hold at
-        ' least cumlevel + 1 elements.
-        Dim cumlevel As Integer = excellevelcumprofitarray.Length - 2
+        ' cumlevel points at the last bet, the second-to-last element of each cumulative array
+        ' (one slot longer than the bets). With 11 bets and 12 cumulative values it is 10, the
+        ' eleventh value. This one index is used for every back plan's cumulative array. Each of
+        ' those arrays must therefore hold at least cumlevel + 1 elements.
+        Dim cumlevel As Integer = excelwinarray.Length - 1
 
-        ' A one-element array gives -1 here and an empty one gives -2. Both are clamped so that
-        ' element 0 is read.
+        ' Clamped so that element 0 is read.
         If cumlevel < 0 Then
             cumlevel = 0
         End If
@@ -552,9 +551,9 @@ Module bankruptcy
 
         If results.SuperTabControl2.SelectedTabIndex = 1 Then
 
-            ' The lay tab takes its own cumlevel from the lay level array. It uses the same
-            ' second-to-last rule and is shared by every lay plan below.
-            cumlevel = excellaylevelcumprofitarray.Length - 2
+            ' The lay tab takes its own cumlevel by the same last-bet rule. It is shared by every
+            ' lay plan below.
+            cumlevel = excelwinarray.Length - 1
 
             If cumlevel < 0 Then
                 cumlevel = 0
