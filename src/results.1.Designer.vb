@@ -578,7 +578,7 @@ Partial Class results
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RENTELIO.html")
+        Me.HelpProvider1.HelpNamespace = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(results).Assembly.Location), "RENTELIO.html")
         '
         'ContextMenuStrip1
         '

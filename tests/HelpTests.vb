@@ -22,7 +22,7 @@ Public Class HelpTests
             End While
             Assert.Empty(Harness.Seen)
             Dim help As String = File.ReadAllText(opened).Trim()
-            Assert.Equal(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RENTELIO.html"), help)
+            Assert.Equal(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(results).Assembly.Location), "RENTELIO.html"), help)
             Assert.Contains("Update Results", File.ReadAllText(help))
         Finally
             Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Nothing)
