@@ -137,59 +137,59 @@ Public Class laygraph
         ' share one bet. With Length 12, 11 / 4 = 2.75 becomes 3, and (11 / 4) * 3 = 8.25 becomes
         ' 8.
         If ComboBox1.SelectedIndex = 0 Then
-            ' Every plan is sliced by the length of excellaylevelcumprofitarray. The other plan
-            ' arrays are read up to index sitem in the scans below, so each needs at least that
-            ' many entries.
-            sitem = excellaylevelcumprofitarray.Length - 1
+            ' Every plan is sliced by the length of excelcumarray, which each lay plan of the run
+            ' sizes as it sizes its own cumulative array. The plan arrays are read up to index
+            ' sitem in the scans below, so each needs at least that many entries.
+            sitem = excelcumarray.Length - 1
             fins = 1
         ElseIf ComboBox1.SelectedIndex = 1 Then
             ' With 10 or fewer entries, every slice falls back to the whole range, 1 to Length -
             ' 1.
-            If excellaylevelcumprofitarray.Length > 10 Then
-                sitem = (excellaylevelcumprofitarray.Length - 1) / 4
+            If excelcumarray.Length > 10 Then
+                sitem = (excelcumarray.Length - 1) / 4
                 fins = 1
             Else
-                sitem = excellaylevelcumprofitarray.Length - 1
+                sitem = excelcumarray.Length - 1
                 fins = 1
             End If
         ElseIf ComboBox1.SelectedIndex = 2 Then
-            If excellaylevelcumprofitarray.Length > 10 Then
-                sitem = (excellaylevelcumprofitarray.Length - 1) / 2
-                fins = (excellaylevelcumprofitarray.Length - 1) / 4
+            If excelcumarray.Length > 10 Then
+                sitem = (excelcumarray.Length - 1) / 2
+                fins = (excelcumarray.Length - 1) / 4
             Else
-                sitem = excellaylevelcumprofitarray.Length - 1
+                sitem = excelcumarray.Length - 1
                 fins = 1
             End If
         ElseIf ComboBox1.SelectedIndex = 3 Then
-            If excellaylevelcumprofitarray.Length > 10 Then
-                sitem = ((excellaylevelcumprofitarray.Length - 1) / 4) * 3
-                fins = (excellaylevelcumprofitarray.Length - 1) / 2
+            If excelcumarray.Length > 10 Then
+                sitem = ((excelcumarray.Length - 1) / 4) * 3
+                fins = (excelcumarray.Length - 1) / 2
             Else
-                sitem = excellaylevelcumprofitarray.Length - 1
+                sitem = excelcumarray.Length - 1
                 fins = 1
             End If
         ElseIf ComboBox1.SelectedIndex = 4 Then
-            If excellaylevelcumprofitarray.Length > 10 Then
-                sitem = excellaylevelcumprofitarray.Length - 1
-                fins = ((excellaylevelcumprofitarray.Length - 1) / 4) * 3
+            If excelcumarray.Length > 10 Then
+                sitem = excelcumarray.Length - 1
+                fins = ((excelcumarray.Length - 1) / 4) * 3
             Else
-                sitem = excellaylevelcumprofitarray.Length - 1
+                sitem = excelcumarray.Length - 1
                 fins = 1
             End If
         ElseIf ComboBox1.SelectedIndex = 5 Then
-            If excellaylevelcumprofitarray.Length > 10 Then
-                sitem = (excellaylevelcumprofitarray.Length - 1) / 2
+            If excelcumarray.Length > 10 Then
+                sitem = (excelcumarray.Length - 1) / 2
                 fins = 1
             Else
-                sitem = excellaylevelcumprofitarray.Length - 1
+                sitem = excelcumarray.Length - 1
                 fins = 1
             End If
         ElseIf ComboBox1.SelectedIndex = 6 Then
-            If excellaylevelcumprofitarray.Length > 10 Then
-                sitem = excellaylevelcumprofitarray.Length - 1
-                fins = (excellaylevelcumprofitarray.Length - 1) / 2
+            If excelcumarray.Length > 10 Then
+                sitem = excelcumarray.Length - 1
+                fins = (excelcumarray.Length - 1) / 2
             Else
-                sitem = excellaylevelcumprofitarray.Length - 1
+                sitem = excelcumarray.Length - 1
                 fins = 1
             End If
 
@@ -484,7 +484,8 @@ Public Class laygraph
         Dim max As Single = 0
         Dim min As Single = 0
         ' Lowering fins by one makes the scans below start at the array index of the first plotted
-        ' point, because point x = i takes its value from index i - 1.
+        ' point, because point x = i takes its value from index i - 1. For the same reason they end
+        ' at sitem - 1.
         If fins > 0 Then
             fins = fins - 1
         End If
@@ -512,7 +513,7 @@ Public Class laygraph
 
         End If
         If laygrapharray.IndexOf("Lay Liability") <> -1 Then
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If layliabcumprofitarray(i) > max Then
                     max = layliabcumprofitarray(i)
                 End If
@@ -526,7 +527,7 @@ Public Class laygraph
         End If
         If laygrapharray.IndexOf("Lay Mixed") <> -1 Then
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If laymixedcumprofitarray(i) > max Then
                     max = laymixedcumprofitarray(i)
                 End If
@@ -541,7 +542,7 @@ Public Class laygraph
         If laygrapharray.IndexOf("Percentage Liability") <> -1 Then
 
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If layperliabcumprofitarray(i) > max Then
                     max = layperliabcumprofitarray(i)
                 End If
@@ -556,7 +557,7 @@ Public Class laygraph
         If laygrapharray.IndexOf("Lay Percentage") <> -1 Then
 
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If laypercentagecumprofitarray(i) > max Then
                     max = laypercentagecumprofitarray(i)
                 End If
@@ -571,7 +572,7 @@ Public Class laygraph
         If laygrapharray.IndexOf("Maria") <> -1 Then
 
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If laymariacumprofitarray(i) > max Then
                     max = laymariacumprofitarray(i)
                 End If
@@ -584,7 +585,7 @@ Public Class laygraph
 
         End If
         If laygrapharray.IndexOf("Basic Lay Ladder") <> -1 Then
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If layladdercumprofitarray(i) > max Then
                     max = layladdercumprofitarray(i)
                 End If
@@ -597,7 +598,7 @@ Public Class laygraph
 
         End If
         If laygrapharray.IndexOf("Lay Kelly") <> -1 Then
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If laykellycumprofitarray(i) > max Then
                     max = laykellycumprofitarray(i)
                 End If
@@ -612,7 +613,7 @@ Public Class laygraph
         If laygrapharray.IndexOf("Lay 1-4") <> -1 Then
 
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If lay14cumprofitarray(i) > max Then
                     max = lay14cumprofitarray(i)
                 End If
@@ -627,7 +628,7 @@ Public Class laygraph
         If laygrapharray.IndexOf("Lay HiPro86 SP4") <> -1 Then
 
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If layhiprocumprofitarray(i) > max Then
                     max = layhiprocumprofitarray(i)
                 End If
@@ -641,7 +642,7 @@ Public Class laygraph
         End If
         If laygrapharray.IndexOf("Lay % Recovery") <> -1 Then
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If layperreccumprofitarray(i) > max Then
                     max = layperreccumprofitarray(i)
                 End If
@@ -655,7 +656,7 @@ Public Class laygraph
         End If
         If laygrapharray.IndexOf("Lay Labouchere") <> -1 Then
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If laylabocumprofitarray(i) > max Then
                     max = laylabocumprofitarray(i)
                 End If
@@ -669,7 +670,7 @@ Public Class laygraph
         End If
         If laygrapharray.IndexOf("Lay XYZ") <> -1 Then
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If layxyzcumprofitarray(i) > max Then
                     max = layxyzcumprofitarray(i)
                 End If
@@ -683,7 +684,7 @@ Public Class laygraph
         End If
         If laygrapharray.IndexOf("Lay % Up Down") <> -1 Then
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If layupdowncumprofitarray(i) > max Then
                     max = layupdowncumprofitarray(i)
                 End If
@@ -697,7 +698,7 @@ Public Class laygraph
         End If
         If laygrapharray.IndexOf("Maria Liab") <> -1 Then
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If laymarialiabcumprofitarray(i) > max Then
                     max = laymarialiabcumprofitarray(i)
                 End If
@@ -711,7 +712,7 @@ Public Class laygraph
         End If
         If laygrapharray.IndexOf("Lay Goff") <> -1 Then
 
-            For i = fins To sitem
+            For i = fins To sitem - 1
                 If laygoffcumprofitarray(i) > max Then
                     max = laygoffcumprofitarray(i)
                 End If

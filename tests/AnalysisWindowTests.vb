@@ -7,13 +7,20 @@ Public Class AnalysisWindowTests
 
     ''' <summary>
     ''' Opens a window from the main menu and runs the action on it once it has loaded (its loading
-    ''' screen closed); returns what the action threw.
+    ''' screen closed, or two seconds passed); returns what the opening or the action threw.
     ''' </summary>
     Private Shared Function OnWindow(w As results, menu As String, act As Action(Of Form)) As Exception
         Dim err As Exception = Nothing
-        Dim handler As Action(Of Form) = Nothing
+        Dim handler As Action(Of Form) = Nothing, waits As Integer = 0
         handler = Sub(f)
-                      If MyProject.Forms.loadingscreen2.Visible Then Harness.OnDialog = handler : Exit Sub
+                      ' A message shown over the window while it loads (the program's error message) is closed first.
+                      Dim top As Form = Application.OpenForms.Cast(Of Form)().Last(Function(x) x.Modal AndAlso x.Visible)
+                      If top IsNot f Then
+                          If err Is Nothing Then err = New Exception("message while loading: " & top.Text)
+                          top.Close() : Harness.OnDialog = handler : Exit Sub
+                      End If
+                      waits += 1
+                      If MyProject.Forms.loadingscreen2.Visible And waits < 40 Then Harness.OnDialog = handler : Exit Sub
                       Try
                           act(f)
                       Catch ex As Exception
@@ -22,7 +29,11 @@ Public Class AnalysisWindowTests
                       f.Close()
                   End Sub
         Harness.OnDialog = handler
-        MenuItem(w, menu).PerformClick()
+        Try
+            MenuItem(w, menu).PerformClick()
+        Catch ex As Exception
+            err = ex
+        End Try
         Harness.OnDialog = Nothing
         Return err
     End Function
@@ -57,6 +68,48 @@ Public Class AnalysisWindowTests
             Assert.Null(err)
             Assert.Equal(If(tab = 0, Module1.custombackplans, Module1.customlayplans).Cast(Of String)(), drawn)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub LayGraphWorksWithoutTheLayLevelPlan()
+        Harness.MainWindow()
+        Dim lays = Module1.customlayplans
+        Module1.customlayplans = New ArrayList(lays.Cast(Of String)().Where(Function(p) p <> "Lay Level").ToArray())
+        Module1.excellaylevelcumprofitarray = Nothing
+        Module1.setcustomplans()
+        Module1.selectedlay = "Lay Liability"
+        Module1.laygraphfirst = False
+        Try
+            Dim w = UserSteps.Update(1, "Red Rum,5.5,1", "Arkle,3.25,L", "Desert Orchid,4,L")
+            Dim points As Integer
+            Dim err = OnWindow(w, "Cumulative Total ", Sub(f) points = CType(f, laygraph).zg1.GraphPane.CurveList("Lay Liability").Points.Count)
+            Assert.Null(err)
+            Assert.Equal(3, points)
+        Finally
+            Module1.customlayplans = lays
+            Module1.setcustomplans()
+            Module1.laygraphfirst = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LayGraphYRangeStartsAtTheLowestPlottedPoint()
+        Module1.laygraphfirst = False
+        Dim w = UserSteps.Update(1, "Red Rum,5.5,1", "Arkle,3.25,L", "Desert Orchid,4,L", "Mill House,6,L")
+        Dim lowest, highest As Double, scale As ZedGraph.Scale = Nothing
+        Dim err = OnWindow(w, "Cumulative Total ", Sub(f)
+                                                       Dim g = CType(f, laygraph)
+                                                       For i As Integer = 0 To g.CheckedListBox1.Items.Count - 1
+                                                           g.CheckedListBox1.SetItemChecked(i, {"Lay Level", "Lay Liability"}.Contains(CStr(g.CheckedListBox1.Items(i))))
+                                                       Next
+                                                       g.Button2.PerformClick()
+                                                       Dim ys = g.zg1.GraphPane.CurveList.Cast(Of ZedGraph.CurveItem)().SelectMany(Function(c) Enumerable.Range(0, c.Points.Count).Select(Function(k) c.Points(k).Y)).ToList()
+                                                       lowest = ys.Min() : highest = ys.Max()
+                                                       scale = g.zg1.GraphPane.YAxis.Scale
+                                                   End Sub)
+        Assert.Null(err)
+        Assert.Equal(lowest, scale.Min, 2)
+        Assert.True(scale.Max >= highest)
     End Sub
 
 End Class
