@@ -82,7 +82,7 @@ Partial Public Class results
                 Dim b As Integer
                 For b = 0 To tablenrows
                     ' In VB, comparing a string with Nothing treats Nothing as empty, so a blank
-                    ' name also fails this test.
+                    ' name also fails this test: its row is skipped, as the new-entry row is.
                     If horses(b) <> Nothing Then
                         objWriter.Write(horses(b))
                         objWriter.Write(F)
@@ -90,8 +90,6 @@ Partial Public Class results
                         objWriter.Write(F)
                         objWriter.Write(winlose(b))
                         objWriter.Write(objWriter.NewLine)
-                    Else
-                        objWriter.Close()
                     End If
                 Next
             End If
