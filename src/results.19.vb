@@ -187,8 +187,8 @@ Partial Public Class results
             exceloddsarray(i) = addtick(exceloddsarray(i))
             exceloddsarray(i) = Math.Round(CDbl(exceloddsarray(i)), 2)
         Next
-        ' globalodds must be at least as long as exceloddsarray, or CopyTo throws.
-        exceloddsarray.CopyTo(globalodds, 0)
+        ' The master table's odds take the same step, each in its own row, filtered out or not.
+        For i = 0 To UBound(globalodds) : globalodds(i) = Math.Round(addtick(globalodds(i)), 2) : Next
         reload()
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class results
             exceloddsarray(i) = minustick(exceloddsarray(i))
             exceloddsarray(i) = Math.Round(CDbl(exceloddsarray(i)), 2)
         Next
-        exceloddsarray.CopyTo(globalodds, 0)
+        For i = 0 To UBound(globalodds) : globalodds(i) = Math.Round(minustick(globalodds(i)), 2) : Next
         reload()
     End Sub
 
@@ -320,7 +320,7 @@ Partial Public Class results
             exceloddsarray(i) = converttobf(exceloddsarray(i))
             exceloddsarray(i) = Math.Round(CDbl(exceloddsarray(i)), 2)
         Next
-        exceloddsarray.CopyTo(globalodds, 0)
+        For i = 0 To UBound(globalodds) : globalodds(i) = Math.Round(converttobf(globalodds(i)), 2) : Next
         reload()
     End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class results
             exceloddsarray(i) = converttosp(exceloddsarray(i))
             exceloddsarray(i) = Math.Round(CDbl(exceloddsarray(i)), 2)
         Next
-        exceloddsarray.CopyTo(globalodds, 0)
+        For i = 0 To UBound(globalodds) : globalodds(i) = Math.Round(converttosp(globalodds(i)), 2) : Next
         reload()
     End Sub
 

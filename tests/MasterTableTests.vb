@@ -19,4 +19,31 @@ Public Class MasterTableTests
         Assert.Equal({"Horse,odds,WinLose", "Red Rum,5.5,1", "Desert Orchid,4,L"}, File.ReadAllLines(path))
     End Sub
 
+    <Fact>
+    Public Sub OddsToolsUnderAFilterChangeEachRunnersOwnOdds()
+        Dim w = Harness.MainWindow()
+        Harness.Watch()
+        Dim tools As New Dictionary(Of String, Func(Of Double, Double)) From {
+            {"Increase All Odds by 1 Tick", AddressOf Module1.addtick}, {"Decrease All Odds by 1 Tick", AddressOf Module1.minustick},
+            {"Convert to Horse Racing Betfair SP", AddressOf w.converttobf}, {"Convert to Horse Racing Bookmaker SP", AddressOf w.converttosp}}
+        Module1.filterno6 = 2.5
+        Try
+            For Each tool In tools
+                w.SuperTabControl2.SelectedTabIndex = 0
+                UserSteps.Enter(w, UserSteps.Bets("Red Rum,2,1", "Arkle,5,L", "Desert Orchid,3,L"))
+                w.combofilter1.SelectedIndex = 4 ' odds above 2.5
+                w.Button6.PerformClick()
+                Assert.Equal({"Arkle", "Desert Orchid"}, Module1.excelhorsearray)
+                MenuItem(w, tool.Key).PerformClick()
+                Dim master = w.Ninput.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToDictionary(Function(r) CStr(r.Cells(0).Value), Function(r) CDbl(r.Cells(1).Value))
+                For Each bet In {"Red Rum|2", "Arkle|5", "Desert Orchid|3"}
+                    Dim name As String = bet.Split("|"c)(0)
+                    Assert.Equal(Math.Round(tool.Value(CDbl(bet.Split("|"c)(1))), 2), master(name), 2)
+                Next
+            Next
+        Finally
+            w.combofilter1.SelectedIndex = 0
+        End Try
+    End Sub
+
 End Class
