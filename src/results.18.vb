@@ -6,7 +6,7 @@ Partial Public Class results
     ''' <summary>
     ''' Merges the secondary grid (Input2) under the rows already in the master grid (Ninput) and
     ''' rebinds Ninput to a new table. If Ninput holds one row or fewer, Input2 replaces it instead.
-    ''' Any failure leaves Ninput bound to an empty three-column table and shows the error dialog.
+    ''' A failure of the merge leaves Ninput as it was and shows the error dialog.
     ''' </summary>
     Private Sub ButtonItem72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem72.Click
         Try
@@ -104,14 +104,13 @@ Partial Public Class results
 
                     t2.Columns.Add(hlabel, GetType(System.String))
                     ' odds is Single, so assigning a non-numeric string below throws. Control then
-                    ' drops to the outer Catch, which leaves the master grid empty.
+                    ' drops to the outer Catch before Ninput is rebound, so the master grid is kept.
                     t2.Columns.Add("odds", GetType(System.Single))
                     t2.Columns.Add("WinLose", GetType(System.String))
 
                     Dim dr2 As DataRow
                     '''''''''''''''''''''Fill Dr
 
-                    Me.Ninput.DataSource = t2.DefaultView
                     ' Each row is added to t2 before its fields are set. The values still land in
                     ' the table because dr2 refers to the row that was added.
                     For i3 = 0 To UBound(finalperm1)
@@ -217,16 +216,6 @@ Partial Public Class results
             End If
 
         Catch
-
-            Dim t2 As DataTable = New DataTable()
-            t2.Columns.Add(hlabel, GetType(System.String))
-            t2.Columns.Add("odds", GetType(System.Single))
-            t2.Columns.Add("WinLose", GetType(System.String))
-
-            Dim BSbs2 As New BindingSource
-            BSbs2.DataSource = t2.DefaultView
-            Me.BindingNavigator1.BindingSource = BSbs2
-            Me.Ninput.DataSource = BSbs2
 
             customdia.desc.Text = "Unable to copy over secondary data grid into primary data grid.Is the data in the staking machine format ? Note - There must be at least 2 rows to copy over."
             customdia.ShowDialog()

@@ -46,4 +46,18 @@ Public Class MasterTableTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FailedAppendLeavesTheMasterTable()
+        Dim w = Harness.MainWindow()
+        Harness.Watch()
+        UserSteps.Enter(w, UserSteps.Bets("Red Rum,5.5,1", "Arkle,3.25,L"))
+        ' Secondary Table rows whose odds are no number.
+        Clipboard.SetText("Mill House" & vbTab & "evens" & vbTab & "L" & vbCrLf & "Nijinsky" & vbTab & "two" & vbTab & "1" & vbCrLf)
+        MenuItem(w, "Paste in OpenOffice Calc").PerformClick()
+        Assert.Equal(2, w.Input2.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        MenuItem(w, "Append to Master Table").PerformClick()
+        Assert.Contains(Harness.Seen, Function(s) s.Contains("Unable to copy over secondary data grid"))
+        Assert.Equal({"Red Rum", "Arkle"}, w.Ninput.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+    End Sub
+
 End Class
