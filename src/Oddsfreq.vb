@@ -41,7 +41,7 @@ Public Class oddsfreq
 
         'labels for bar
         Dim labels As String() = _
-            New String(15) {"<1.5", "1.5> <=2.0", "2.0> <=2.5", "2.5> <=3.0", _
+            New String(15) {"<=1.5", "1.5> <=2.0", "2.0> <=2.5", "2.5> <=3.0", _
                              "3.0> <=3.5", "3.5> <=4.0", "4.0> <=4.5", "4.5> <=5.0", _
                              "5.0> <=5.5", "5.5> <=6.0", "6.0> <=6.5", "6.5> <=7.0", _
                              "7.0> <=8.0", "8.0> <=9.0", "9.0> <=10", ">10"}
@@ -192,7 +192,7 @@ Public Class oddsfreq
         ' every loop and leaves all 16 counts at zero.
         For i = 0 To UBound(exceloddsarray)
 
-            If exceloddsarray(i) < 1.5 Then
+            If exceloddsarray(i) <= 1.5 Then
                 a += 1
             Else
             End If
@@ -398,7 +398,7 @@ Public Class oddsfreq
             ' be parallel and excelwinarray must have at least as many entries.
             For i = 0 To UBound(exceloddsarray)
 
-                If exceloddsarray(i) < 1.5 Then
+                If exceloddsarray(i) <= 1.5 Then
                     ' In back mode an entry counts as a win only when iswin returns exactly "1".
                     b = iswin(excelwinarray(i))
                     If b = "1" Then
@@ -650,7 +650,7 @@ Public Class oddsfreq
 
             For i = 0 To UBound(exceloddsarray)
 
-                If exceloddsarray(i) < 1.5 Then
+                If exceloddsarray(i) <= 1.5 Then
                     ' In lay mode an entry is counted when layiswin returns anything other than
                     ' "1", including an empty string.
                     d = layiswin(excelwinarray(i))
@@ -901,7 +901,7 @@ Public Class oddsfreq
 
             For i = 0 To UBound(exceloddsarray)
 
-                If exceloddsarray(i) < 1.5 Then
+                If exceloddsarray(i) <= 1.5 Then
                     ' In each-way mode an entry is counted when ewiswin returns "W" or "P", so a
                     ' placed selection counts the same as a winning one.
                     f = ewiswin(excelwinarray(i))

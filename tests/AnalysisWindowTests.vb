@@ -112,4 +112,23 @@ Public Class AnalysisWindowTests
         Assert.True(scale.Max >= highest)
     End Sub
 
+    <Fact>
+    Public Sub OddsFrequencyCountsOddsOfOnePointFiveInTheFirstBand()
+        Dim wins As Func(Of String, Boolean)() = {Function(r) winlosestring.iswin(r) = "1", Function(r) winlosestring.layiswin(r) <> "1", Function(r) {"W", "P"}.Contains(winlosestring.ewiswin(r))}
+        For tab As Integer = 0 To 2
+            Dim w = UserSteps.Update(tab, "Red Rum,1.5,1", "Arkle,1.5,L", "Mill House,3,L")
+            Dim all, won As ZedGraph.IPointList
+            Dim err = OnWindow(w, "Odds Frequency ", Sub(f)
+                                                         Dim o = CType(f, oddsfreq)
+                                                         o.ComboBox1.SelectedIndex = 2 ' all odds and winning odds
+                                                         all = o.zed1.GraphPane.CurveList(0).Points
+                                                         won = o.zed1.GraphPane.CurveList(1).Points
+                                                     End Sub)
+            Assert.Null(err)
+            Assert.Equal(2.0, all(0).Y)
+            Assert.Equal(3.0, Enumerable.Range(0, all.Count).Sum(Function(k) all(k).Y))
+            Assert.Equal(CDbl({"1", "L"}.Count(wins(tab))), won(0).Y)
+        Next
+    End Sub
+
 End Class
