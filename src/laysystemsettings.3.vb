@@ -177,6 +177,9 @@ Partial Public Class laysystemsettings
             laymariap4 = 0.2
             laymariap5 = 0.1
             laymariap6 = 0.05
+            mariab.Checked = laymariabands
+            marial1.Value = laymarial1 : marial2.Value = laymarial2 : marial3.Value = laymarial3 : marial4.Value = laymarial4 : marial5.Value = laymarial5 : marial6.Value = laymarial6
+            mariap1.Value = laymariap1 : mariap2.Value = laymariap2 : mariap3.Value = laymariap3 : mariap4.Value = laymariap4 : mariap5.Value = laymariap5 : mariap6.Value = laymariap6
             My.Settings.maria1 = laymariabank
             My.Settings.maria2 = laymariadaysbets
             My.Settings.maria3 = laymariaman
@@ -247,14 +250,17 @@ Partial Public Class laysystemsettings
             laymarialiabp4 = 0.2
             laymarialiabp5 = 0.1
             laymarialiabp6 = 0.05
+            mliabb.Checked = laymarialiabbands
+            mliab1.Value = laymarialiabl1 : mliab2.Value = laymarialiabl2 : mliab3.Value = laymarialiabl3 : mliab4.Value = laymarialiabl4 : mliab5.Value = laymarialiabl5 : mliab6.Value = laymarialiabl6
+            mliabp1.Value = laymarialiabp1 : mliabp2.Value = laymarialiabp2 : mliabp3.Value = laymarialiabp3 : mliabp4.Value = laymarialiabp4 : mliabp5.Value = laymarialiabp5 : mliabp6.Value = laymarialiabp6
 
             My.Settings.mliab1 = laymarialiabbank
             My.Settings.mliab2 = laymarialiabdaysbets
             My.Settings.mliab3 = laymarialiabman
             My.Settings.mliabbands = laymarialiabbands
-            My.Settings.mliab1 = 3.5
-            My.Settings.mliab2 = 7.5
-            My.Settings.mliab3 = True
+            My.Settings.mliabl1 = 3.5
+            My.Settings.mliabl2 = 7.5
+            My.Settings.mliabl3 = 11
             My.Settings.mliab4 = 980
             My.Settings.mliab5 = 990
             My.Settings.mliab6 = 1000

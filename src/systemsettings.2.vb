@@ -232,7 +232,7 @@ Partial Public Class systemsettings
             ' The stop-loss default of 1000 must lie inside the control's range, or this Catch
             ' throws out of Load.
             prostoploss = 1000
-            lprodivisor.Text = 3
+            prodivisor = 3
             proint = False
             proratchet.Checked = proratchetmode
             prostartbank.Text = proadvancedbank
@@ -460,10 +460,11 @@ Partial Public Class systemsettings
             labostop = 21
             labreverse = False
             labstart = 100
-            labolow.Text = labostakevalue
-            labohigh.Text = labohighstakevalue
+            labolow.Value = labostakevalue
+            labohigh.Value = labohighstakevalue
             labstoploss.Text = labostop
             reverselabouchere.Checked = labreverse
+            labstartbankl.Text = labstart
             My.Settings.labo1 = labostakevalue
             My.Settings.labo2 = labohighstakevalue
             My.Settings.labo3 = labostop
@@ -854,10 +855,10 @@ Partial Public Class systemsettings
             rt22 = 1
             rt23 = 2
             rt24 = False
-            rollb.Text = rollbank
-            rollp.Text = rollper
-            rolll.Checked = rolllink
-            rollanal.Checked = rolla
+            rt2start.Text = rt21
+            rt2per.Text = rt22
+            rt2bets.Value = rt23
+            rt2link.Checked = rt24
             My.Settings.rt21 = rt21
             My.Settings.rt22 = rt22
             My.Settings.rt23 = rt23

@@ -48,7 +48,8 @@ Public Module Harness
     End Sub
 
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        ' The topmost first: a message shown over a dialog is answered before that dialog.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             If f.Modal AndAlso f.Visible Then
                 ' Mono's message box draws its text itself and keeps it in a private field.
                 Dim message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)

@@ -1,0 +1,73 @@
+Imports RENTELIO.My
+
+''' <summary>
+''' "Edit Staking Plan Settings" when a stored value will not go into its control (the plan falls
+''' back to its defaults), the plan resets, and the remembered tab.
+''' </summary>
+Public Class PlanSettingsTests
+
+    ''' <summary>
+    ''' Opens the tab's plan settings dialog, notes what the controls show once it has loaded, then
+    ''' presses "Save Changes" (after the answering tick, so that its messages are answered too).
+    ''' </summary>
+    Private Shared Function ShownThenSaved(w As results, tab As Integer, shown As Func(Of Form, String())) As String()
+        w.SuperTabControl2.SelectedTabIndex = tab
+        Application.DoEvents()
+        Harness.Watch()
+        Dim seen As String() = Nothing
+        Dim handler As Action(Of Form) = Nothing
+        handler = Sub(f)
+                      If TypeOf f Is systemsettings AndAlso CType(f, systemsettings).firstload Then Harness.OnDialog = handler : Exit Sub
+                      seen = shown(f)
+                      f.BeginInvoke(New Action(Sub() CType(f.Controls.Find("ButtonX1", True)(0), Button).PerformClick()))
+                  End Sub
+        Harness.OnDialog = handler
+        MenuItem(w, "Edit Staking Plan Settings").PerformClick()
+        Return seen
+    End Function
+
+    <Fact>
+    Public Sub BackPlanFallbacksShowAndSaveTheDefaults()
+        Dim w = UserSteps.Update(0, "Red Rum,5.5,1", "Arkle,3.25,L")
+        ' Pro: a stop loss below the control's range; Labouchere: a low stake above it; Recovery
+        ' Type 2: a bet count above it. The other values of those plans are not their defaults.
+        Module1.prodivisor = 7 : Module1.prostoploss = 0
+        Module1.labostakevalue = 20000 : Module1.labstart = 555
+        Module1.rt21 = 500 : Module1.rt22 = 3 : Module1.rt23 = 9 : Module1.rt24 = True
+        Dim shown = ShownThenSaved(w, 0, Function(f)
+                                             Dim s = CType(f, systemsettings)
+                                             Return {s.lprodivisor.Text, s.labolow.Value.ToString(), s.labohigh.Value.ToString(), s.labstartbankl.Text, s.rt2start.Text, s.rt2per.Text, s.rt2bets.Value.ToString(), s.rt2link.Checked.ToString()}
+                                         End Function)
+        Dim defaults = {"3", "1", "6", "100", "100", "1", "2", "False"}
+        Assert.Equal(defaults, shown)
+        Dim st = MySettings.Default
+        Assert.Equal(defaults, {st.pro2, st.labo1, st.labo2, st.labstartbank, st.rt21, st.rt22, st.rt23, st.rt24}.Select(Function(v) CStr(v)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub LayPlanFallbacksShowAndSaveTheDefaults()
+        Dim w = UserSteps.Update(1, "Red Rum,5.5,1", "Arkle,3.25,L")
+        ' Maria and Maria Liab: the last band fraction above its control's range, the other bands
+        ' not their defaults and the bands on.
+        Module1.laymariabands = True : Module1.laymarialiabbands = True
+        Module1.laymarial1 = 4.5 : Module1.laymarial2 = 8.5 : Module1.laymarial3 = 12 : Module1.laymarial4 = 900 : Module1.laymarial5 = 950 : Module1.laymarial6 = 999
+        Module1.laymariap1 = 0.9 : Module1.laymariap2 = 0.5 : Module1.laymariap3 = 0.3 : Module1.laymariap4 = 0.15 : Module1.laymariap5 = 0.12 : Module1.laymariap6 = 200
+        Module1.laymarialiabl1 = 4.5 : Module1.laymarialiabl2 = 8.5 : Module1.laymarialiabl3 = 12 : Module1.laymarialiabl4 = 900 : Module1.laymarialiabl5 = 950 : Module1.laymarialiabl6 = 999
+        Module1.laymarialiabp1 = 0.9 : Module1.laymarialiabp2 = 0.5 : Module1.laymarialiabp3 = 0.3 : Module1.laymarialiabp4 = 0.15 : Module1.laymarialiabp5 = 0.12 : Module1.laymarialiabp6 = 200
+        Dim stored As String() = Nothing
+        Dim shown = ShownThenSaved(w, 1, Function(f)
+                                             Dim s = CType(f, laysystemsettings)
+                                             ' Maria Liab's bank, bets and manual switch as stored by the fall-back.
+                                             stored = {CStr(MySettings.Default.mliab1), CStr(MySettings.Default.mliab2), CStr(MySettings.Default.mliab3)}
+                                             Return New Object() {s.mariab.Checked, s.marial1.Value, s.marial2.Value, s.marial3.Value, s.marial4.Value, s.marial5.Value, s.marial6.Value, s.mariap1.Value, s.mariap2.Value, s.mariap3.Value, s.mariap4.Value, s.mariap5.Value, s.mariap6.Value,
+                                                                     s.mliabb.Checked, s.mliab1.Value, s.mliab2.Value, s.mliab3.Value, s.mliab4.Value, s.mliab5.Value, s.mliab6.Value, s.mliabp1.Value, s.mliabp2.Value, s.mliabp3.Value, s.mliabp4.Value, s.mliabp5.Value, s.mliabp6.Value}.Select(Function(v) CDbl(v).ToString()).ToArray()
+                                         End Function)
+        Assert.Equal({"100", "5", "False"}, stored)
+        Dim defaults = {"0", "3.5", "7.5", "11", "980", "990", "1000", "1", "0.6", "0.4", "0.2", "0.1", "0.05"}
+        Assert.Equal(defaults.Concat(defaults), shown)
+        Dim st = MySettings.Default
+        Assert.Equal(defaults.Concat(defaults), New Object() {st.mariabands, st.marial1, st.marial2, st.marial3, st.marial4, st.marial5, st.marial6, st.mariap1, st.mariap2, st.mariap3, st.mariap4, st.mariap5, st.mariap6,
+                                                              st.mliabbands, st.mliabl1, st.mliabl2, st.mliabl3, st.mliab4, st.mliab5, st.mliab6, st.mliabp1, st.mliabp2, st.mliabp3, st.mliabp4, st.mliabp5, st.mliabp6}.Select(Function(v) Math.Round(CDbl(v), 2).ToString()))
+    End Sub
+
+End Class
