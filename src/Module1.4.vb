@@ -294,6 +294,8 @@ Partial Module Module1
         My.Settings.pro2 = prodivisor
         My.Settings.pro3 = prostoploss
         My.Settings.proratchetbox = proratchetmode
+        My.Settings.proadvancedstart = proadvancedbank
+        My.Settings.proadvancedpercent = proadvancedper
 
         My.Settings.advfixed2 = advfixed2
         My.Settings.advfixed3 = advfixed3
@@ -681,6 +683,13 @@ Partial Module Module1
         My.Settings.mliabp1 = laymarialiabp1
         My.Settings.mliabp2 = laymarialiabp2
         My.Settings.mliabp3 = laymarialiabp3
+        My.Settings.mliab4 = laymarialiabl4
+        My.Settings.mliab5 = laymarialiabl5
+        My.Settings.mliab6 = laymarialiabl6
+        My.Settings.mliabp4 = laymarialiabp4
+        My.Settings.mliabp5 = laymarialiabp5
+        My.Settings.mliabp6 = laymarialiabp6
+        My.Settings.mliabbands = laymarialiabbands
 
         'Ladder
         My.Settings.layladderstart = layladderstart

@@ -70,4 +70,21 @@ Public Class PlanSettingsTests
                                                               st.mliabbands, st.mliabl1, st.mliabl2, st.mliabl3, st.mliab4, st.mliab5, st.mliab6, st.mliabp1, st.mliabp2, st.mliabp3, st.mliabp4, st.mliabp5, st.mliabp6}.Select(Function(v) Math.Round(CDbl(v), 2).ToString()))
     End Sub
 
+    <Fact>
+    Public Sub PlanResetsLastAfterARestart()
+        Dim w = Harness.MainWindow()
+        Harness.Watch()
+        Dim st = MySettings.Default
+        st.proadvancedstart = 555 : st.proadvancedpercent = 7
+        st.mliab4 = 900 : st.mliab5 = 950 : st.mliab6 = 999 : st.mliabp4 = 0.3 : st.mliabp5 = 0.25 : st.mliabp6 = 0.15 : st.mliabbands = True
+        st.Save()
+        st.Reload() : Module1.prime()
+        MenuItem(w, "Reset All Back Staking Plan Settings").PerformClick()
+        MenuItem(w, "Reset All Lay Staking Plan Settings").PerformClick()
+        ' A restart reads what was stored.
+        st.Reload() : Module1.prime()
+        Assert.Equal({100.0, 2.0}, {CDbl(Module1.proadvancedbank), CDbl(Module1.proadvancedper)})
+        Assert.Equal({980.0, 990.0, 1000.0, 0.2, 0.1, 0.05, 0.0}, {Module1.laymarialiabl4, Module1.laymarialiabl5, Module1.laymarialiabl6, Module1.laymarialiabp4, Module1.laymarialiabp5, Module1.laymarialiabp6, CDbl(Module1.laymarialiabbands)}.Select(Function(v) Math.Round(CDbl(v), 2)))
+    End Sub
+
 End Class
