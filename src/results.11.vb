@@ -244,7 +244,7 @@ Partial Public Class results
             Catch
                 Thread.Sleep(1000)
                 Try
-                    My.Settings.backstart = 0
+                    My.Settings.backstart = back
                     My.Settings.Save()
                 Catch
                 End Try
@@ -259,7 +259,7 @@ Partial Public Class results
             Catch
                 Thread.Sleep(1000)
                 Try
-                    My.Settings.backstart = 0
+                    My.Settings.backstart = back
                     My.Settings.Save()
                 Catch
                 End Try

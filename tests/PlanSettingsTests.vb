@@ -87,4 +87,23 @@ Public Class PlanSettingsTests
         Assert.Equal({980.0, 990.0, 1000.0, 0.2, 0.1, 0.05, 0.0}, {Module1.laymarialiabl4, Module1.laymarialiabl5, Module1.laymarialiabl6, Module1.laymarialiabp4, Module1.laymarialiabp5, Module1.laymarialiabp6, CDbl(Module1.laymarialiabbands)}.Select(Function(v) Math.Round(CDbl(v), 2)))
     End Sub
 
+    <Fact>
+    Public Sub ChosenTabIsRememberedWhenTheFirstSaveFails()
+        Dim w = UserSteps.Update(0, "Red Rum,5.5,1", "Arkle,3.25,L")
+        MySettings.Default.Save()
+        Dim cfg As String = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).First()
+        For Each tab As Integer In {1, 2}
+            ' The settings file is out of reach for a moment (a folder in its place for 300 ms).
+            File.Delete(cfg)
+            Directory.CreateDirectory(cfg)
+            Dim freed As New Threading.Timer(Sub(s) Directory.Delete(cfg), Nothing, 300, Threading.Timeout.Infinite)
+            w.SuperTabControl2.SelectedTabIndex = tab
+            Application.DoEvents()
+            freed.Dispose()
+            MySettings.Default.Reload()
+            Assert.Equal(tab, MySettings.Default.backstart)
+        Next
+        w.SuperTabControl2.SelectedTabIndex = 0
+    End Sub
+
 End Class
