@@ -4,13 +4,20 @@ Imports RENTELIO.My
 ''' The analysis and graph windows opened from the main window's "Analysis" and "Graphs" menus.
 ''' </summary>
 Public Class AnalysisWindowTests
+    Implements IDisposable
+
+    ''' <summary>Back to the Back tab, where the other tests start.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MyProject.Forms.results.SuperTabControl2.SelectedTabIndex = 0
+        Application.DoEvents()
+    End Sub
 
     ''' <summary>
     ''' Opens a window from the main menu and runs the action on it once it has loaded (its loading
     ''' screen closed, or two seconds passed); returns what the opening or the action threw.
     ''' </summary>
     Private Shared Function OnWindow(w As results, menu As String, act As Action(Of Form)) As Exception
-        Dim err As Exception = Nothing
+        Dim err As Exception = Nothing, window As Form = Nothing
         Dim handler As Action(Of Form) = Nothing, waits As Integer = 0
         handler = Sub(f)
                       ' A message shown over the window while it loads (the program's error message) is closed first.
@@ -21,6 +28,7 @@ Public Class AnalysisWindowTests
                       End If
                       waits += 1
                       If MyProject.Forms.loadingscreen2.Visible And waits < 40 Then Harness.OnDialog = handler : Exit Sub
+                      window = f
                       Try
                           act(f)
                       Catch ex As Exception
@@ -35,6 +43,8 @@ Public Class AnalysisWindowTests
             err = ex
         End Try
         Harness.OnDialog = Nothing
+        ' A closed dialog is only hidden; disposed, the next opening loads it afresh.
+        If window IsNot Nothing Then window.Dispose()
         Return err
     End Function
 

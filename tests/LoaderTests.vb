@@ -31,7 +31,7 @@ Public Class LoaderTests
             Module1.applytsmimport = False
             Dim bets As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".RENTELIO")
             File.WriteAllLines(bets, {"Horse,odds,WinLose", "Red Rum,5.5,1", "Arkle,3.25,L"})
-            UserSteps.AnswerFileDialog(bets, "Open")
+            AnswerFileDialog(bets)
             MenuItem(w, "Load Previous RENTELIO File").PerformClick()
             Assert.Empty(Harness.Seen.Where(Function(s) s.Contains("Unable")))
             Assert.Equal("Arkle", w.Ninput.Rows(1).Cells(0).Value)
@@ -40,13 +40,13 @@ Public Class LoaderTests
             Dim list As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".CSV")
             File.WriteAllLines(list, {"TOP" & vbTab & "Course" & vbTab & "Time" & vbTab & "Horse", "TOP" & vbTab & "Ascot" & vbTab & "2:30" & vbTab & "red rum", "SAVE" & vbTab & "Ascot" & vbTab & "3:00" & vbTab & "arkle"})
             betfair.finalselectlist = Nothing
-            UserSteps.AnswerFileDialog(list, "Open")
+            AnswerFileDialog(list)
             MenuItem(w, "Import Selections in Column B").PerformClick()
-            UserSteps.AnswerFileDialog(list, "Open")
+            AnswerFileDialog(list)
             MenuItem(w, """Top"" Only").PerformClick()
             Assert.Equal({"Ascot", "Ascot", "Red Rum"}, betfair.finalselectlist)
         Finally
-            Module1.sepno = 0 : Module1.sepglobal = "," : Module1.applytsmimport = True
+            Module1.sepno = 0 : Module1.sepglobal = "," : Module1.applytsmimport = True : betfair.finalselectlist = Nothing
         End Try
     End Sub
 

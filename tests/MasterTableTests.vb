@@ -26,7 +26,8 @@ Public Class MasterTableTests
         Dim tools As New Dictionary(Of String, Func(Of Double, Double)) From {
             {"Increase All Odds by 1 Tick", AddressOf Module1.addtick}, {"Decrease All Odds by 1 Tick", AddressOf Module1.minustick},
             {"Convert to Horse Racing Betfair SP", AddressOf w.converttobf}, {"Convert to Horse Racing Bookmaker SP", AddressOf w.converttosp}}
-        Module1.filterno6 = 2.5
+        Dim filter As Single = Module1.filterno6
+        Module1.filterno6 = 2.5 : Module1.dutchmode = False
         Try
             For Each tool In tools
                 w.SuperTabControl2.SelectedTabIndex = 0
@@ -42,7 +43,7 @@ Public Class MasterTableTests
                 Next
             Next
         Finally
-            w.combofilter1.SelectedIndex = 0
+            w.combofilter1.SelectedIndex = 0 : Module1.filterno6 = filter
         End Try
     End Sub
 

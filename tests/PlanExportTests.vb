@@ -4,11 +4,18 @@ Imports RENTELIO.My
 ''' "Export Selected Staking Plan Results to CSV": the chosen plan's whole results table.
 ''' </summary>
 Public Class PlanExportTests
+    Implements IDisposable
+
+    ''' <summary>Back to the Back tab, where the other tests start.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MyProject.Forms.results.SuperTabControl2.SelectedTabIndex = 0
+        Application.DoEvents()
+    End Sub
 
     <Fact>
     Public Sub EveryLayPlanExports()
         Dim w = UserSteps.Update(1, "Red Rum,5.5,1", "Arkle,3.25,L", "Desert Orchid,4,L")
-        Module1.csvo = False
+        Module1.csvo = False : Module1.exportsepno = 0 : Module1.exportsepglobal = ","
         For Each plan As String In Module1.customlayplans
             w.ListBox2.SelectedItem = plan
             Application.DoEvents()

@@ -5,24 +5,43 @@ Imports RENTELIO.My
 ''' back to its defaults), the plan resets, and the remembered tab.
 ''' </summary>
 Public Class PlanSettingsTests
+    Implements IDisposable
+
+    ''' <summary>Back to the Back tab, where the other tests start.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MyProject.Forms.results.SuperTabControl2.SelectedTabIndex = 0
+        Application.DoEvents()
+    End Sub
 
     ''' <summary>
     ''' Opens the tab's plan settings dialog, notes what the controls show once it has loaded, then
-    ''' presses "Save Changes" (after the answering tick, so that its messages are answered too).
+    ''' presses "Save Changes" (after the answering tick); messages shown over the dialog are
+    ''' closed, and the dialog too if the save left it open.
     ''' </summary>
     Private Shared Function ShownThenSaved(w As results, tab As Integer, shown As Func(Of Form, String())) As String()
         w.SuperTabControl2.SelectedTabIndex = tab
         Application.DoEvents()
         Harness.Watch()
-        Dim seen As String() = Nothing
+        Dim seen As String() = Nothing, saved As Boolean
         Dim handler As Action(Of Form) = Nothing
         handler = Sub(f)
-                      If TypeOf f Is systemsettings AndAlso CType(f, systemsettings).firstload Then Harness.OnDialog = handler : Exit Sub
-                      seen = shown(f)
-                      f.BeginInvoke(New Action(Sub() CType(f.Controls.Find("ButtonX1", True)(0), Button).PerformClick()))
+                      Harness.OnDialog = handler
+                      If TypeOf f Is systemsettings AndAlso CType(f, systemsettings).firstload Then Exit Sub
+                      If seen Is Nothing Then
+                          seen = shown(f)
+                          f.BeginInvoke(New Action(Sub()
+                                                       CType(f.Controls.Find("ButtonX1", True)(0), Button).PerformClick()
+                                                       saved = True
+                                                   End Sub))
+                      End If
+                      For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot f AndAlso x.Modal AndAlso x.Visible).ToList()
+                          m.Close()
+                      Next
+                      If saved Then Harness.OnDialog = Nothing : f.Close()
                   End Sub
         Harness.OnDialog = handler
         MenuItem(w, "Edit Staking Plan Settings").PerformClick()
+        Harness.OnDialog = Nothing
         Return seen
     End Function
 

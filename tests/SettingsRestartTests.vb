@@ -17,10 +17,16 @@ Public Class SettingsRestartTests
         MySettings.Default.session4 = 4
         MySettings.Default.session5 = 5
         MySettings.Default.Save()
-        ChooseProfile(w, "Slot2")
-        ChooseProfile(w, "Default")
-        Assert.Equal(4, Module1.session4)
-        Assert.Equal(5, Module1.session5)
+        Try
+            ChooseProfile(w, "Slot2")
+            ChooseProfile(w, "Default")
+            Assert.Equal(4, Module1.session4)
+            Assert.Equal(5, Module1.session5)
+        Finally
+            ' No session limits (the defaults) for the tests after this one.
+            MySettings.Default.session4 = 0 : MySettings.Default.session5 = 0 : MySettings.Default.Save()
+            Module1.session4 = 0 : Module1.session5 = 0
+        End Try
     End Sub
 
     <Fact>

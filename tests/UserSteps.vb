@@ -2,7 +2,7 @@ Imports RENTELIO.My
 
 ''' <summary>
 ''' What a user does on the main window, done through the program's own code: a bet file read into
-''' the Master Table, a menu item clicked, a file dialog answered.
+''' the Master Table, a menu item clicked.
 ''' </summary>
 Public Module UserSteps
 
@@ -22,12 +22,13 @@ Public Module UserSteps
         w.Ninput.DataSource = bs
     End Sub
 
-    ''' <summary>Chooses the Back (0), Lay (1) or E/W (2) tab, enters the bets and runs "Update Results".</summary>
+    ''' <summary>Chooses the Back (0), Lay (1) or E/W (2) tab, enters the bets and runs "Update Results" (no filter, no Dutch mode).</summary>
     Public Function Update(tab As Integer, ParamArray rows As String()) As results
         Dim w As results = Harness.MainWindow()
         w.SuperTabControl2.SelectedTabIndex = tab
         Application.DoEvents()
         Enter(w, Bets(rows))
+        Module1.dutchmode = False : w.combofilter1.SelectedIndex = 0 : w.combofilter2.SelectedIndex = 0
         w.Button6.PerformClick()
         Application.DoEvents()
         Harness.Watch()
@@ -53,13 +54,5 @@ Public Module UserSteps
         Next
         Return found
     End Function
-
-    ''' <summary>Answers the next file dialog with this path and its Open or Save button.</summary>
-    Public Sub AnswerFileDialog(path As String, button As String)
-        Harness.OnDialog = Sub(f)
-                               Harness.AllControls(f).OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox)).Last().Text = path
-                               Harness.AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
-                           End Sub
-    End Sub
 
 End Module
