@@ -82,7 +82,7 @@ Partial Public Class results
                 Dim b As Integer
                 For b = 0 To tablenrows
                     ' In VB, comparing a string with Nothing treats Nothing as empty, so a blank
-                    ' name also fails this test.
+                    ' name also fails this test: its row is skipped, as the new-entry row is.
                     If horses(b) <> Nothing Then
                         objWriter.Write(horses(b))
                         objWriter.Write(F)
@@ -90,8 +90,6 @@ Partial Public Class results
                         objWriter.Write(F)
                         objWriter.Write(winlose(b))
                         objWriter.Write(objWriter.NewLine)
-                    Else
-                        objWriter.Close()
                     End If
                 Next
             End If
@@ -206,8 +204,8 @@ Partial Public Class results
 
 
                 ' As in saving, sepno 4 means sepChar holds a character code rather than the
-                ' separator itself.
-                If sepno = 4 Then
+                ' separator itself, unless the caller passed the comma for a RENTELIO file.
+                If sepno = 4 And sepChar <> "," Then
                     arrList = sLine.Split(Chr(sepChar))
                 Else
                     arrList = sLine.Split(sepChar)
@@ -422,7 +420,7 @@ Partial Public Class results
             While objReader.Peek() >= 0
                 sLine = objReader.ReadLine
                 sLine = sLine.Replace(Chr(34), String.Empty)
-                arrList = sLine.Split(sepChar)
+                arrList = sLine.Split(If(sepno = 4, Chr(sepChar), sepChar))
 
                 ' A line with fewer than two fields, such as a blank line, ends the read and
                 ' returns the rows gathered so far.
@@ -506,7 +504,7 @@ Partial Public Class results
             While objReader.Peek() >= 0
                 sLine = objReader.ReadLine
                 sLine = sLine.Replace(Chr(34), String.Empty)
-                arrList = sLine.Split(sepChar)
+                arrList = sLine.Split(If(sepno = 4, Chr(sepChar), sepChar))
 
                 If UBound(arrList) < 1 Then
                     Return tb
