@@ -12,6 +12,8 @@ Public Class GraphTests
     Public Shared Function Loaded(rows As String(), tab As Integer) As results
         Dim w As results = Harness.MainWindow()
         w.SuperTabControl2.SelectedTabIndex = tab
+        w.combofilter1.SelectedIndex = 0
+        w.combofilter2.SelectedIndex = 0
         Dim path As String = IO.Path.GetTempFileName()
         File.WriteAllLines(path, rows)
         Harness.Answers.Enqueue("Yes")

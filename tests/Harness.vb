@@ -13,6 +13,7 @@ Public Module Harness
     ''' <summary>Run on the next dialog instead of pressing a button, when set.</summary>
     Public OnDialog As Action(Of Form)
     Private WithEvents closer As Timer
+    Private ReadOnly opened As New Dictionary(Of Form, Date)
     Private started As Boolean
 
     ''' <summary>
@@ -42,6 +43,13 @@ Public Module Harness
         Return MyProject.Forms.results
     End Function
 
+    ''' <summary>A restart: the stored settings read again by a program whose plan lists start out empty.</summary>
+    Public Sub Restart()
+        Module1.custombackplans = New ArrayList : Module1.customlayplans = New ArrayList
+        MySettings.Default.Reload()
+        Module1.prime()
+    End Sub
+
     ''' <summary>Starts answering dialogs; forgets what was seen before.</summary>
     Public Sub Watch()
         Seen.Clear()
@@ -56,6 +64,14 @@ Public Module Harness
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList() ' the last opened: a dialog's own dialog first
             If f.Modal AndAlso f.Visible Then
+                ' Mono's file dialog (a common dialog's form) lists its folder on a worker thread,
+                ' which brings the process down if the dialog has gone when it reports back: give
+                ' it time to finish.
+                If f.GetType().Name = "DialogForm" Then
+                    If Not opened.ContainsKey(f) Then opened(f) = Date.Now
+                    If Date.Now - opened(f) < TimeSpan.FromMilliseconds(500) Then Exit For
+                    opened.Remove(f)
+                End If
                 ' Mono's message box draws its text itself and keeps it in a private field.
                 Dim message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Dim texts = AllControls(f).OfType(Of Label)().Select(Function(l) l.Text).ToList()

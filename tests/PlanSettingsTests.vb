@@ -97,11 +97,11 @@ Public Class PlanSettingsTests
         st.proadvancedstart = 555 : st.proadvancedpercent = 7
         st.mliab4 = 900 : st.mliab5 = 950 : st.mliab6 = 999 : st.mliabp4 = 0.3 : st.mliabp5 = 0.25 : st.mliabp6 = 0.15 : st.mliabbands = True
         st.Save()
-        st.Reload() : Module1.prime()
+        Harness.Restart()
         MenuItem(w, "Reset All Back Staking Plan Settings").PerformClick()
         MenuItem(w, "Reset All Lay Staking Plan Settings").PerformClick()
         ' A restart reads what was stored.
-        st.Reload() : Module1.prime()
+        Harness.Restart()
         Assert.Equal({100.0, 2.0}, {CDbl(Module1.proadvancedbank), CDbl(Module1.proadvancedper)})
         Assert.Equal({980.0, 990.0, 1000.0, 0.2, 0.1, 0.05, 0.0}, {Module1.laymarialiabl4, Module1.laymarialiabl5, Module1.laymarialiabl6, Module1.laymarialiabp4, Module1.laymarialiabp5, Module1.laymarialiabp6, CDbl(Module1.laymarialiabbands)}.Select(Function(v) Math.Round(CDbl(v), 2)))
     End Sub
@@ -110,7 +110,7 @@ Public Class PlanSettingsTests
     Public Sub ChosenTabIsRememberedWhenTheFirstSaveFails()
         Dim w = UserSteps.Update(0, "Red Rum,5.5,1", "Arkle,3.25,L")
         MySettings.Default.Save()
-        Dim cfg As String = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).First()
+        Dim cfg As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RENTELIO", "settings.xml")
         For Each tab As Integer In {1, 2}
             ' The settings file is out of reach for a moment (a folder in its place for 300 ms).
             File.Delete(cfg)

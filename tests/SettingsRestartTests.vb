@@ -46,8 +46,7 @@ Public Class SettingsRestartTests
         Application.DoEvents()
         Assert.Equal("#", Module1.exportsepglobal)
 
-        MySettings.Default.Reload()
-        Module1.prime()
+        Harness.Restart()
         Assert.Equal({"#", "False", "False"}, {Module1.exportsepglobal, CStr(Module1.applytsmimport), CStr(Module1.applytsmexport)})
         ChooseProfile(w, "Slot2")
         ChooseProfile(w, "Default")

@@ -80,6 +80,7 @@ Public Class SettingsTests
         ' The "Filter 1" label opens the same dialog.
         ClickControl(r.LabelX2)
         Assert.StartsWith("Edit/Set Your Filters |", Harness.Seen.Last())
+        r.combofilter1.SelectedIndex = 0
     End Sub
 
     ''' <summary>A new profile joins the list; choosing it switches the settings key, the title

@@ -1,5 +1,3 @@
-Imports RENTELIO.My
-
 ''' <summary>
 ''' The main window as the program starts it, and its core job: "Update Results Table".
 ''' </summary>
@@ -8,20 +6,11 @@ Public Class StartupTests
     <Fact>
     Public Sub UpdateResultsTableRunsLevelPlanOnLoadedFile()
         Dim w As results = Harness.MainWindow()
-        Dim path As String = IO.Path.GetTempFileName()
-        File.WriteAllLines(path, {"Horse,odds,WinLose", "Red Rum,5.5,1", "Arkle,3.25,L", "Desert Orchid,4,1", "Best Mate,2.5,L"})
-        w.SuperTabControl2.SelectedTabIndex = 0
-        ' The reader and binding of "Load Previous File" (loadpreviouscsvfile).
-        Dim source As New BindingSource With {.DataSource = w.CSV2DataTable(path, Module1.sepglobal).DefaultView}
-        w.BindingNavigator1.BindingSource = source
-        w.Ninput.DataSource = source
-        w.ListBox3.SelectedItem = "Level"
-
-        w.Button6.PerformClick()
+        ' "Load Previous CSV File" (loadpreviouscsvfile) reads the file; then "Update Results Table".
+        LoadBets("Red Rum,5.5,1", "Arkle,3.25,L", "Desert Orchid,4,1", "Best Mate,2.5,L")
 
         ' Level start bank 200 at 2% gives a stake of 4: a win pays 4 x (odds - 1), a loss costs 4.
         Dim level As DataTable = CType(w.DataGrid2.DataSource, DataSet).Tables("Level")
-        Assert.Equal(4, level.Rows.Count)
         Assert.Equal({4.0!, 4.0!, 4.0!, 4.0!}, level.Rows.Cast(Of DataRow).Select(Function(r) CSng(r("Stake"))).ToArray())
         Assert.Equal({18.0!, -4.0!, 12.0!, -4.0!}, level.Rows.Cast(Of DataRow).Select(Function(r) CSng(r("Profit"))).ToArray())
         Assert.Equal({218.0!, 214.0!, 226.0!, 222.0!}, level.Rows.Cast(Of DataRow).Select(Function(r) CSng(r("Cum.Profit"))).ToArray())
