@@ -37,23 +37,29 @@ Public Class conf
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' Runs the chosen number of simulations, each on a fresh shuffle of the bets, then puts the
-    ''' bets back in their order and reloads the main window's results.
-    ''' </summary>
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+        simulate(Label2, simulations.Value, backplans, AddressOf planlists, AddressOf onerun)
+        showfigures(DataGridView1, custombackplans, AddressOf planlists)
+    End Sub
+
+    ''' <summary>
+    ''' Empties every plan's lists, runs count simulations, each on a fresh shuffle of the bets,
+    ''' then puts the bets back in their order and reloads the main window's results. The lay
+    ''' test (layconf) runs through it too.
+    ''' </summary>
+    Friend Shared Sub simulate(ByVal status As Label, ByVal count As Integer, ByVal plans() As String, ByVal planlists As Func(Of String, Object()), ByVal onerun As Action)
         Dim horse() As String = excelhorsearray.Clone()
         Dim odds() As Single = exceloddsarray.Clone()
         Dim win() As String = excelwinarray.Clone()
-        For Each plan As String In backplans
+        For Each plan As String In plans
             For i As Integer = 0 To 2
                 planlists(plan)(i).Clear()
             Next
         Next
         Try
-            For s As Integer = 1 To simulations.Value
-                Label2.Text = "Simulation " & s & " of " & simulations.Value
-                Label2.Refresh()
+            For s As Integer = 1 To count
+                status.Text = "Simulation " & s & " of " & count
+                status.Refresh()
                 results.shuffle(excelhorsearray, exceloddsarray, excelwinarray, 1)
                 onerun()
             Next
@@ -63,7 +69,6 @@ Public Class conf
             excelwinarray = win
             reload()
         End Try
-        showfigures()
     End Sub
 
     ''' <summary>
@@ -89,9 +94,10 @@ Public Class conf
     End Sub
 
     ''' <summary>
-    ''' One row per chosen plan with the figures its lists give.
+    ''' One row per chosen plan with the figures its lists give, on grid; layconf shows its plans
+    ''' through it too.
     ''' </summary>
-    Sub showfigures()
+    Friend Shared Sub showfigures(ByVal grid As DataGridView, ByVal plans As ArrayList, ByVal planlists As Func(Of String, Object()))
         Dim table As New DataTable
         table.Columns.Add("Staking Plan", GetType(String))
         table.Columns.Add("Runs", GetType(Integer))
@@ -101,7 +107,7 @@ Public Class conf
         table.Columns.Add("Average Return %", GetType(Single))
         table.Columns.Add("Runs in Profit %", GetType(Single))
         table.Columns.Add("Bankrupt %", GetType(Single))
-        For Each plan As String In custombackplans
+        For Each plan As String In plans
             Dim lists() As Object = planlists(plan)
             Dim totals As ArrayList = lists(0)
             Dim returns As ArrayList = lists(1)
@@ -119,7 +125,7 @@ Public Class conf
             table.Rows.Add(plan, totals.Count, decplace(sum / totals.Count), low, high, decplace(rsum / totals.Count), _
                 decplace(100 * inprofit / totals.Count), decplace(100 * bankrupt / totals.Count))
         Next
-        DataGridView1.DataSource = table
+        grid.DataSource = table
     End Sub
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click

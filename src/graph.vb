@@ -87,18 +87,25 @@ Public Class graph
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' Draws one curve per checked plan over the chosen slice of bets: point x is the bank after
-    ''' bet x. The Y axis is fixed to the values shown.
-    ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' A plan no longer chosen has no fresh run to show.
+        drawcurves(zg1, ComboBox1.SelectedIndex, CheckedListBox1.CheckedItems.Cast(Of String)().Where(Function(p) custombackplans.IndexOf(p) <> -1), _
+            AddressOf cumarray, Function(p) colours(Array.IndexOf(backplans, p)), widthline)
+    End Sub
+
+    ''' <summary>
+    ''' Draws on zg1 one curve per plan, from its cum array, in its colour and width wide, over the slice of
+    ''' bets that slice (the slice combo's index) picks: point x is the bank after bet x. The Y axis
+    ''' is fixed to the values shown. ewgraph draws through it too.
+    ''' </summary>
+    Friend Shared Sub drawcurves(ByVal zg1 As ZedGraphControl, ByVal slice As Integer, ByVal plans As IEnumerable(Of String), ByVal cumarray As Func(Of String, Single()), ByVal colour As Func(Of String, Color), ByVal width As Integer)
         Dim n As Integer = UBound(excelwinarray) + 1
         Dim fins As Integer = 1
         Dim sitem As Integer = n
         ' From 10 bets up the quarters and halves apply. Each quotient goes into an Integer, so it
         ' is rounded half to even, and neighbouring slices share one bet.
         If n >= 10 Then
-            Select Case ComboBox1.SelectedIndex
+            Select Case slice
                 Case 1 : sitem = n / 4
                 Case 2 : fins = n / 4 : sitem = n / 2
                 Case 3 : fins = n / 2 : sitem = (n / 4) * 3
@@ -116,9 +123,7 @@ Public Class graph
         Dim max As Single = 0
         Dim min As Single = 0
         Dim first As Boolean = True
-        For Each plan As String In CheckedListBox1.CheckedItems
-            ' A plan no longer chosen has no fresh run to show.
-            If custombackplans.IndexOf(plan) = -1 Then Continue For
+        For Each plan As String In plans
             Dim cum() As Single = cumarray(plan)
             Dim list As New PointPairList()
             For i As Integer = fins To sitem
@@ -127,8 +132,8 @@ Public Class graph
                 If first Or cum(i - 1) < min Then min = cum(i - 1)
                 first = False
             Next
-            Dim myCurve As LineItem = myPane.AddCurve(plan, list, colours(Array.IndexOf(backplans, plan)), SymbolType.None)
-            myCurve.Line.Width = widthline
+            Dim myCurve As LineItem = myPane.AddCurve(plan, list, colour(plan), SymbolType.None)
+            myCurve.Line.Width = width
         Next
         If max = min Then max = min + 10
         myPane.XAxis.MajorGrid.IsVisible = True

@@ -30,33 +30,9 @@ Public Class layconf
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' Runs the chosen number of simulations, each on a fresh shuffle of the bets, then puts the
-    ''' bets back in their order and reloads the main window's results.
-    ''' </summary>
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
-        Dim horse() As String = excelhorsearray.Clone()
-        Dim odds() As Single = exceloddsarray.Clone()
-        Dim win() As String = excelwinarray.Clone()
-        For Each plan As String In layplans
-            For i As Integer = 0 To 2
-                planlists(plan)(i).Clear()
-            Next
-        Next
-        Try
-            For s As Integer = 1 To simulations.Value
-                Label2.Text = "Simulation " & s & " of " & simulations.Value
-                Label2.Refresh()
-                results.shuffle(excelhorsearray, exceloddsarray, excelwinarray, 1)
-                onerun()
-            Next
-        Finally
-            excelhorsearray = horse
-            exceloddsarray = odds
-            excelwinarray = win
-            reload()
-        End Try
-        showfigures()
+        conf.simulate(Label2, simulations.Value, layplans, AddressOf planlists, AddressOf onerun)
+        conf.showfigures(DataGridView1, customlayplans, AddressOf planlists)
     End Sub
 
     ''' <summary>
@@ -79,40 +55,6 @@ Public Class layconf
             lists(1).Add(If(liability = 0, 0, decplace(total / liability * 100)))
             lists(2).Add(carlolaybankrupttest(plan, False))
         Next
-    End Sub
-
-    ''' <summary>
-    ''' One row per chosen plan with the figures its lists give.
-    ''' </summary>
-    Sub showfigures()
-        Dim table As New DataTable
-        table.Columns.Add("Staking Plan", GetType(String))
-        table.Columns.Add("Runs", GetType(Integer))
-        table.Columns.Add("Average Total Profit", GetType(Single))
-        table.Columns.Add("Lowest Total Profit", GetType(Single))
-        table.Columns.Add("Highest Total Profit", GetType(Single))
-        table.Columns.Add("Average Return %", GetType(Single))
-        table.Columns.Add("Runs in Profit %", GetType(Single))
-        table.Columns.Add("Bankrupt %", GetType(Single))
-        For Each plan As String In customlayplans
-            Dim lists() As Object = planlists(plan)
-            Dim totals As ArrayList = lists(0)
-            Dim returns As ArrayList = lists(1)
-            Dim bust As ArrayList = lists(2)
-            Dim sum As Single = 0, low As Single = 0, high As Single = 0, rsum As Single = 0
-            Dim inprofit As Integer = 0, bankrupt As Integer = 0
-            For i As Integer = 0 To totals.Count - 1
-                sum = sum + totals(i)
-                rsum = rsum + returns(i)
-                If i = 0 Or totals(i) < low Then low = totals(i)
-                If i = 0 Or totals(i) > high Then high = totals(i)
-                If totals(i) > 0 Then inprofit = inprofit + 1
-                If bust(i) Then bankrupt = bankrupt + 1
-            Next
-            table.Rows.Add(plan, totals.Count, decplace(sum / totals.Count), low, high, decplace(rsum / totals.Count), _
-                decplace(100 * inprofit / totals.Count), decplace(100 * bankrupt / totals.Count))
-        Next
-        DataGridView1.DataSource = table
     End Sub
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
