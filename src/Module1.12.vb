@@ -148,8 +148,9 @@ Partial Module Module1
         Next
 
         ' Back to the default key so later reads, including the profile array below, come from the
-        ' shared settings.
+        ' shared settings; the list is stored there too, where start-up reads it.
         My.Settings.SettingsKey = Nothing
+        My.Settings.profilearray = profilearray
         My.Settings.Save()
 
         ' Needs at least one saved profile, because an empty list throws here.

@@ -922,7 +922,7 @@ Public Class analysis
     ' PREVIEW BUTTON ON TOOLBAR FOR THE PRINTER - MAKES A DUPLICATE OF THE CURRENTLY DISPLAYED PAGE OF THE FORM THEN SENDS IT TO A PRINT PAGE AND PREVIEWS IT
     Private Sub ButtonItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem2.Click
         ' Pending messages are processed and the form repainted first, so the clicked menu has
-        ' closed and the grids are drawn. BitBlt copies the pixels as they appear on screen.
+        ' closed and the grids are drawn. CopyFromScreen copies the pixels as they appear on screen.
         Application.DoEvents()
         Refresh()
         Application.DoEvents()
@@ -932,14 +932,9 @@ Public Class analysis
         ' beyond it stays blank.
         Dim myBitmap As Bitmap = New Bitmap(Width, Height, g)
         Dim BitmapGr As Graphics = Graphics.FromImage(myBitmap)
-        hSourceDC = g.GetHdc
-        Dim hBitmapDc As IntPtr = BitmapGr.GetHdc()
-        BitBlt(hBitmapDc, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, hSourceDC, 0, 0, &HCC0020) 'set attribute to SRCCOPY
+        BitmapGr.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
         ' A copy is kept because myBitmap is disposed below.
         Print_Image = myBitmap.Clone
-        ' Device contexts are released before their Graphics objects are disposed.
-        g.ReleaseHdc(hSourceDC)
-        BitmapGr.ReleaseHdc(hBitmapDc)
         g.Dispose()
         BitmapGr.Dispose()
         myBitmap.Dispose()
@@ -960,12 +955,8 @@ Public Class analysis
         Dim hSourceDC As IntPtr
         Dim myBitmap As Bitmap = New Bitmap(Width, Height, g)
         Dim BitmapGr As Graphics = Graphics.FromImage(myBitmap)
-        hSourceDC = g.GetHdc
-        Dim hBitmapDc As IntPtr = BitmapGr.GetHdc()
-        BitBlt(hBitmapDc, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, hSourceDC, 0, 0, &HCC0020) 'set attribute to SRCCOPY
+        BitmapGr.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
         Print_Image = myBitmap.Clone
-        g.ReleaseHdc(hSourceDC)
-        BitmapGr.ReleaseHdc(hBitmapDc)
         g.Dispose()
         BitmapGr.Dispose()
         myBitmap.Dispose()

@@ -165,7 +165,7 @@ Public Class carlograph
 
         ' Wider profit spreads get more bars. For example, a range of 37 gives 10 bars.
         If range < 1 Then
-            bars = 0
+            bars = 1
         ElseIf range < 10 Then
             bars = 3
         ElseIf range < 20 Then
@@ -178,11 +178,9 @@ Public Class carlograph
             bars = 50
         End If
 
-        Dim m As Integer = 0
+        Dim m As Single = 0
 
-        ' m is an Integer, so the quotient is rounded. For example, 37 / 10 = 3.7 gives a bar
-        ' width of 4. When range is between 0 and 1 with bars = 0, the Single division gives
-        ' Infinity, and its conversion to Integer throws into the Catch, which sets m = 1.
+        ' The bar width is the range shared out evenly. For example, 37 / 10 = 3.7.
         Try
             If range = 0 And bars = 0 Then
                 m = 1
@@ -193,18 +191,17 @@ Public Class carlograph
             m = 1
         End Try
 
-        Dim prev As Integer = 0
+        Dim prev As Single = 0
         Dim bar As New ArrayList
 
-        ' This makes bars + 1 upper edges starting at lowest. Because prev is an Integer, lowest
-        ' is rounded first.
+        ' This makes bars + 1 upper edges from lowest to highest, so every point lands in a bar.
         For x = 0 To bars
 
             If x = 0 Then
                 bar.Add(lowest)
                 prev = lowest
             Else
-                prev = prev + m
+                prev = If(x = bars, highest, prev + m)
                 bar.Add(prev)
             End If
 

@@ -517,15 +517,9 @@ Public Class ewanalysis
         ' The bitmap takes the full window size, but only the client rectangle is copied into it.
         bmp = New Bitmap(Me.Width, Me.Height, surface)
         Dim gr As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
-        Dim dc1 As IntPtr = surface.GetHdc
-        Dim dc2 As IntPtr = gr.GetHdc
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        gr.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
         ' A clone is kept because bmp is disposed a few lines below.
         Print_Image = CType(bmp.Clone, Drawing.Image)
-        ' Each device context from GetHdc must be released before its Graphics is disposed or used
-        ' again.
-        surface.ReleaseHdc(dc1)
-        gr.ReleaseHdc(dc2)
         surface.Dispose()
         gr.Dispose()
         bmp.Dispose()
@@ -547,12 +541,8 @@ Public Class ewanalysis
         Dim bmp As Bitmap
         bmp = New Bitmap(Me.Width, Me.Height, surface)
         Dim gr As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
-        Dim dc1 As IntPtr = surface.GetHdc
-        Dim dc2 As IntPtr = gr.GetHdc
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        gr.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
         Print_Image = CType(bmp.Clone, Drawing.Image)
-        surface.ReleaseHdc(dc1)
-        gr.ReleaseHdc(dc2)
         surface.Dispose()
         gr.Dispose()
         bmp.Dispose()

@@ -432,18 +432,18 @@ Public Class layanalysis
             End If
             ' A losing sequence runs from the last win to the latest loss. When the first result
             ' is a loss, it runs from the start bank instead. A win resets both ends to that row's
-            ' cumulative value; a loss moves only the trough. A row counts as a win when iswin
-            ' returns "1".
-            If i = 0 And winlosestring.iswin(win(i)) = "1" Then
+            ' cumulative value; a loss moves only the trough. As in the lay plans, a row is a lost
+            ' lay when layiswin returns "1".
+            If i = 0 And winlosestring.layiswin(win(i)) <> "1" Then
                 lospeak = cum(i)
                 lostrough = cum(i)
-            ElseIf i = 0 And winlosestring.iswin(win(i)) <> "1" Then
+            ElseIf i = 0 And winlosestring.layiswin(win(i)) = "1" Then
                 lospeak = startbank
                 lostrough = cum(i)
-            ElseIf winlosestring.iswin(win(i)) = "1" Then
+            ElseIf winlosestring.layiswin(win(i)) <> "1" Then
                 lospeak = cum(i)
                 lostrough = cum(i)
-            ElseIf winlosestring.iswin(win(i)) <> "1" Then
+            ElseIf winlosestring.layiswin(win(i)) = "1" Then
                 lostrough = cum(i)
             End If
             ' When the trough lies below the peak, every branch gives peak minus trough. For
@@ -689,16 +689,10 @@ Public Class layanalysis
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim memoryImage As New Bitmap(Me.Width, Me.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
-        Dim dc1 As IntPtr = myGraphics.GetHdc
-        Dim dc2 As IntPtr = memoryGraphics.GetHdc
-        ' 13369376 is the GDI SRCCOPY raster operation, a plain pixel copy.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        memoryGraphics.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
 
-        ' The clone keeps the image usable after memoryImage is disposed below. Each HDC is
-        ' released before its Graphics is disposed.
+        ' The clone keeps the image usable after memoryImage is disposed below.
         Print_Image = memoryImage.Clone
-        myGraphics.ReleaseHdc(dc1)
-        memoryGraphics.ReleaseHdc(dc2)
         myGraphics.Dispose()
         memoryGraphics.Dispose()
         memoryImage.Dispose()
@@ -719,13 +713,9 @@ Public Class layanalysis
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim memoryImage As New Bitmap(Me.Width, Me.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
-        Dim dc1 As IntPtr = myGraphics.GetHdc
-        Dim dc2 As IntPtr = memoryGraphics.GetHdc
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        memoryGraphics.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
 
         Print_Image = memoryImage.Clone
-        myGraphics.ReleaseHdc(dc1)
-        memoryGraphics.ReleaseHdc(dc2)
         myGraphics.Dispose()
         memoryGraphics.Dispose()
         memoryImage.Dispose()

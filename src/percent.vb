@@ -1,6 +1,6 @@
 ''' <summary>
 ''' "Adjust All Odds By": changes every odds value of the results by a percentage, the way the other
-''' odds tools do (exceloddsarray, then globalodds, then reload). Decimal odds stay above 1.
+''' odds tools do (exceloddsarray and each master row's globalodds, then reload). Decimal odds stay above 1.
 ''' </summary>
 Public Class percent
 
@@ -20,7 +20,11 @@ Public Class percent
             ' 1.01 is the lowest price there is.
             If exceloddsarray(i) <= 1 Then exceloddsarray(i) = 1.01
         Next
-        exceloddsarray.CopyTo(globalodds, 0)
+        ' The master table's odds take the same change, each in its own row, filtered out or not.
+        For i = 0 To UBound(globalodds)
+            globalodds(i) = Math.Round(globalodds(i) * (1 + change / 100), 2)
+            If globalodds(i) <= 1 Then globalodds(i) = 1.01
+        Next
         Me.Close()
         reload()
     End Sub

@@ -172,7 +172,6 @@ Partial Public Class results
                         Dim dr2 As DataRow
                         '''''''''''''''''''''Fill Dr
 
-                        Me.Ninput.DataSource = t2.DefaultView
                         ' Stops one short of UBound, so 5 grid rows give arrays 0 to 4 but only
                         ' entries 0 to 3 reach the table.
                         For i3 = 0 To UBound(arr4) - 1
@@ -272,7 +271,6 @@ Partial Public Class results
                 Dim dr2 As DataRow
                 '''''''''''''''''''''Fill Dr
 
-                Me.Ninput.DataSource = t2.DefaultView
                 For i3 = 0 To UBound(arr4) - 1
                     dr2 = t2.NewRow()
                     t2.Rows.Add(dr2)

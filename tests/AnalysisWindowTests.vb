@@ -48,19 +48,47 @@ Public Class AnalysisWindowTests
         Return err
     End Function
 
+    ''' <summary>
+    ''' "Print Preview" on the Back, Lay and E/W analysis windows copies the window as shown and goes
+    ''' on to Mono's preview, which ends here in its printer message; the program keeps running.
+    ''' </summary>
     <Fact>
-    Public Sub EWAnalysisPrintItemsReachTheirHandlers()
-        ' Running the handlers is left out: their screen copy calls GDI32 BitBlt, which Mono lacks,
-        ' and the device contexts it leaves held stop the process when they are finalized.
-        Dim f As New ewanalysis
-        Dim click = GetType(DevComponents.DotNetBar.BaseItem).GetField("ClickEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each item In {Tuple.Create(f.ButtonItem2, "Print Preview ", "PrintPreviewToolStripMenuItem1_Click"), Tuple.Create(f.ButtonItem3, "Print", "PrintToolStripMenuItem2_Click")}
-            Assert.Equal(item.Item2, item.Item1.Text)
-            Dim handlers = CType(click.GetValue(item.Item1), EventHandler)
-            Assert.NotNull(handlers)
-            Assert.Contains(item.Item3, handlers.GetInvocationList().Select(Function(d) d.Method.Name))
+    Public Sub PrintPreviewCopiesEachAnalysisWindow()
+        Dim w = Harness.MainWindow()
+        Steps.LoadBets("Red Rum,5.5,1", "Arkle,3.25,L", "Desert Orchid,4,L")
+        For tab As Integer = 0 To 2
+            w.SuperTabControl2.SelectedTabIndex = tab
+            Dim copy As Bitmap = Nothing, waits As Integer = 0
+            ' The preview stays open until it has drawn its pages, which asks for the printer.
+            Dim preview As Action(Of Form) = Nothing
+            preview = Sub(p)
+                          waits += 1
+                          ' The analysis window (under the menu's own message loop) and the preview wait; the message is answered.
+                          If p.GetType().Name <> "MessageBoxForm" AndAlso waits < 100 Then Harness.OnDialog = preview Else p.Close()
+                      End Sub
+            Harness.Seen.Clear()
+            ' After the answering timer's tick, so that the preview and its message are answered.
+            Harness.OnDialog = Sub(f) f.BeginInvoke(Sub()
+                                                        Harness.OnDialog = preview
+                                                        Steps.ClickIn(f, "Print Options", "Print Preview")
+                                                        copy = CType(f.GetType().GetField("Print_Image", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Bitmap)
+                                                        f.Close()
+                                                    End Sub)
+            Steps.Click("Analysis")
+            Assert.NotNull(copy)
+            Dim colours As New HashSet(Of Integer)
+            For x As Integer = 0 To copy.Width - 1 Step 7
+                For y As Integer = 0 To copy.Height - 1 Step 7
+                    colours.Add(copy.GetPixel(x, y).ToArgb())
+                Next
+            Next
+            Assert.True(colours.Count > 2, "blank copy on tab " & tab)
+            Assert.Contains(Harness.Seen, Function(s) s.Contains("No printers are installed."))
         Next
-        f.Dispose()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Application.DoEvents()
+        Assert.False(w.IsDisposed)
     End Sub
 
     <Fact>

@@ -156,6 +156,21 @@ Public Class ConfidenceTests
     End Sub
 
     ''' <summary>
+    ''' Fibonacci's totals over a winner at 4.25 and two losers lie 13 apart (the winner first or
+    ''' last), so each of its 6 bars is 13/6 wide: the histogram still counts every run, the highest
+    ''' total included.
+    ''' </summary>
+    <Fact>
+    Public Sub HistogramCountsEveryRun()
+        Dim w = GraphTests.Loaded({Header, "Alpha,4.25,1", "Bravo,4,L", "Charlie,3.2,L"}, 0)
+        Dim bars As New List(Of Double)
+
+        Run(w, 200, "Fibonacci", bars)
+
+        Assert.Equal(200.0, bars.Sum())
+    End Sub
+
+    ''' <summary>
     ''' A run with "Level" not chosen, in a session where Level never ran, still records the
     ''' bankrupt test of the plans that are chosen.
     ''' </summary>

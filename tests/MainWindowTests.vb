@@ -226,7 +226,7 @@ Public Class MainWindowTests
         Click("Paste in OpenOffice Calc")
         Assert.Equal("2", r.secondarybetcount2.Text)
         Click("Append to Master Table")
-        Assert.Equal({"Alpha,2,1", "Bravo,3,L", "Golf,3,1", "Hotel,6,L"}, MasterRows().Where(Function(m) m <> ",,").ToArray())
+        Assert.Equal({"Alpha,2,1", "Bravo,3,L", "Golf,3,1", "Hotel,6,L"}, MasterRows())
         Assert.Equal(0, r.SuperTabControl1.SelectedTabIndex)
         ' Excel copies a CSV stream.
         Dim excel As New DataObject
@@ -235,7 +235,7 @@ Public Class MainWindowTests
         Click("Paste in Microsoft Excel Data")
         Assert.Equal("2", r.secondarybetcount2.Text)
         Click("Replace Master Table")
-        Assert.Equal({"Juliet,4,1", "Kilo,2,L"}, MasterRows().Where(Function(m) m <> ",,").ToArray())
+        Assert.Equal({"Juliet,4,1", "Kilo,2,L"}, MasterRows())
         Click("Clear Secondary Table Data")
         Assert.Equal("Zero", r.secondarybetcount2.Text)
         Assert.Equal(1, r.Input2.Rows.Count)

@@ -25,7 +25,8 @@ Public Class MasterTableTests
         Harness.Watch()
         Dim tools As New Dictionary(Of String, Func(Of Double, Double)) From {
             {"Increase All Odds by 1 Tick", AddressOf Module1.addtick}, {"Decrease All Odds by 1 Tick", AddressOf Module1.minustick},
-            {"Convert to Horse Racing Betfair SP", AddressOf w.converttobf}, {"Convert to Horse Racing Bookmaker SP", AddressOf w.converttosp}}
+            {"Convert to Horse Racing Betfair SP", AddressOf w.converttobf}, {"Convert to Horse Racing Bookmaker SP", AddressOf w.converttosp},
+            {"Adjust All Odds By......", Function(odds) odds * 0.9}}
         Dim filter As Single = Module1.filterno6
         Module1.filterno6 = 2.5 : Module1.dutchmode = False
         Try
@@ -35,6 +36,10 @@ Public Class MasterTableTests
                 w.combofilter1.SelectedIndex = 4 ' odds above 2.5
                 w.Button6.PerformClick()
                 Assert.Equal({"Arkle", "Desert Orchid"}, Module1.excelhorsearray)
+                Harness.OnDialog = Sub(f)
+                                       CType(f, percent).percentbox.Text = "-10"
+                                       CType(f, percent).ButtonX1.PerformClick()
+                                   End Sub
                 MenuItem(w, tool.Key).PerformClick()
                 Dim master = w.Ninput.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToDictionary(Function(r) CStr(r.Cells(0).Value), Function(r) CDbl(r.Cells(1).Value))
                 For Each bet In {"Red Rum|2", "Arkle|5", "Desert Orchid|3"}

@@ -97,16 +97,16 @@ Public Class SettingsTests
                                   End Sub)
         r.ButtonX6.PerformClick()
         Assert.Contains("Flat", r.profilecombo1.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
-        ' Closing saves the settings; the next start lists the new profile.
-        MySettings.Default.Save()
-        Assert.Contains("Flat", Saved.profilearray.Cast(Of Object)().Select(Function(i) CStr(i)))
         r.profilecombo1.SelectedItem = "Flat"
         Assert.Equal("Flat", MySettings.Default.SettingsKey)
         Assert.Equal("RENTELIO - Flat", r.Text)
         ' Each profile keeps its own settings: an E/W stake saved under "Flat" stays there.
         Dim stake As Single = Module1.ewlevelstake
         MySettings.Default.ewstake = stake + 5.5!
+        ' Closing saves the settings of the profile in use; the next start reads the list from the
+        ' default ones.
         MySettings.Default.Save()
+        Assert.Contains("Flat", Saved.profilearray.Cast(Of Object)().Select(Function(i) CStr(i)))
         r.profilecombo1.SelectedItem = "Default"
         Assert.True(String.IsNullOrEmpty(MySettings.Default.SettingsKey))
         Assert.EndsWith(" - Unregistered", r.Text)
