@@ -927,7 +927,6 @@ Public Class analysis
         Refresh()
         Application.DoEvents()
         Dim g As Graphics = CreateGraphics()
-        Dim hSourceDC As IntPtr
         ' The bitmap is the full form size, but only the client area is copied, so the strip
         ' beyond it stays blank.
         Dim myBitmap As Bitmap = New Bitmap(Width, Height, g)
@@ -952,7 +951,6 @@ Public Class analysis
         Refresh()
         Application.DoEvents()
         Dim g As Graphics = CreateGraphics()
-        Dim hSourceDC As IntPtr
         Dim myBitmap As Bitmap = New Bitmap(Width, Height, g)
         Dim BitmapGr As Graphics = Graphics.FromImage(myBitmap)
         BitmapGr.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
