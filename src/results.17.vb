@@ -430,6 +430,18 @@ Partial Public Class results
         masterl.Visible = False
     End Sub
 
+    Private Sub Ninput_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ninput.DataSourceChanged
+        ' Once the current cell has been on the empty last line, Mono's grid keeps a flag that no
+        ' new binding clears, and while it is set the last row of every table bound after it is
+        ' taken for the empty last line (shown blank, skipped by Update Results). Clear the flag
+        ' (it exists only in Mono's library) and have the grid make its empty last line again.
+        Dim newrowediting As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If newrowediting Is Nothing Then Exit Sub
+        newrowediting.SetValue(Ninput, False)
+        Ninput.AllowUserToAddRows = False
+        Ninput.AllowUserToAddRows = True
+    End Sub
+
     Private Sub Ninput_CellFormatting1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles Ninput.CellFormatting
         If (Ninput.CurrentCell IsNot Nothing) Then
             ' Only the current cell gets LightSteelBlue. Every other cell is set back to the

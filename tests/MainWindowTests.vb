@@ -117,6 +117,8 @@ Public Class MainWindowTests
     Public Sub OpenBetFiles()
         Dim r = Main()
         LoadBets("Alpha,2,1")
+        ' The current cell on the empty last line, as a click there (to type a bet) puts it.
+        r.Ninput.CurrentCell = r.Ninput.Rows(r.Ninput.NewRowIndex).Cells(0)
         ' A RENTELIO file with a notes line and a header, from the Bar1 menu.
         AnswerFileDialog(TempFile(".RENTELIO", "<TSMnotes>flat only</TSMnotes>", "Horse,odds,WinLose", "Red Rum,5.5,1", "Arkle,3.25,L"))
         Click("Load RENTELIO/CSV File", "Load Previous RENTELIO File")
@@ -133,6 +135,7 @@ Public Class MainWindowTests
         ' Level: 2% of 200 = 4 a bet; Shergar loses 4, Nijinsky wins 4 x 1.5 = 6.
         Assert.Equal({"-4", "6"}, Column("Profit"))
         Assert.Equal({"196", "202"}, Column("Cum.Profit"))
+        Assert.Equal({"Shergar,4,L", "Nijinsky,2.5,1"}, MasterRows())
     End Sub
 
     <Fact>
