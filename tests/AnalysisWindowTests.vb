@@ -50,7 +50,8 @@ Public Class AnalysisWindowTests
 
     ''' <summary>
     ''' "Print Preview" on the Back, Lay and E/W analysis windows copies the window as shown and goes
-    ''' on to Mono's preview, which ends here in its printer message; the program keeps running.
+    ''' on to Mono's preview, which shows the page, or without a printer ends in Mono's printer
+    ''' message; the program keeps running.
     ''' </summary>
     <Fact>
     Public Sub PrintPreviewCopiesEachAnalysisWindow()
@@ -58,13 +59,15 @@ Public Class AnalysisWindowTests
         Steps.LoadBets("Red Rum,5.5,1", "Arkle,3.25,L", "Desert Orchid,4,L")
         For tab As Integer = 0 To 2
             w.SuperTabControl2.SelectedTabIndex = tab
-            Dim copy As Bitmap = Nothing, waits As Integer = 0
+            Dim copy As Bitmap = Nothing, waits As Integer = 0, pages As Integer = 0
             ' The preview stays open until it has drawn its pages, which asks for the printer.
             Dim preview As Action(Of Form) = Nothing
             preview = Sub(p)
                           waits += 1
-                          ' The analysis window (under the menu's own message loop) and the preview wait; the message is answered.
-                          If p.GetType().Name <> "MessageBoxForm" AndAlso waits < 100 Then Harness.OnDialog = preview Else p.Close()
+                          ' Mono's preview keeps the pages it has drawn in a private field.
+                          If TypeOf p Is PrintPreviewDialog Then pages = If(CType(GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(CType(p, PrintPreviewDialog).PrintPreviewControl), Array)?.Length, 0)
+                          ' The analysis window (under the menu's own message loop) and the preview wait until the page is drawn; a message is answered.
+                          If p.GetType().Name <> "MessageBoxForm" AndAlso pages = 0 AndAlso waits < 100 Then Harness.OnDialog = preview Else p.Close()
                       End Sub
             Harness.Seen.Clear()
             ' After the answering timer's tick, so that the preview and its message are answered.
@@ -83,7 +86,7 @@ Public Class AnalysisWindowTests
                 Next
             Next
             Assert.True(colours.Count > 2, "blank copy on tab " & tab)
-            Assert.Contains(Harness.Seen, Function(s) s.Contains("No printers are installed."))
+            Assert.True(pages > 0 OrElse Harness.Seen.Any(Function(s) s.Contains("No printers are installed.")), "no page and no printer message on tab " & tab)
         Next
         GC.Collect()
         GC.WaitForPendingFinalizers()
