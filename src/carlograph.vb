@@ -178,18 +178,8 @@ Public Class carlograph
             bars = 50
         End If
 
-        Dim m As Single = 0
-
         ' The bar width is the range shared out evenly. For example, 37 / 10 = 3.7.
-        Try
-            If range = 0 And bars = 0 Then
-                m = 1
-            Else
-                m = range / bars
-            End If
-        Catch
-            m = 1
-        End Try
+        Dim m As Single = range / bars
 
         Dim prev As Single = 0
         Dim bar As New ArrayList

@@ -15,15 +15,13 @@ Public Class percent
         Dim i As Integer
         ReDim tempodds(UBound(exceloddsarray))
         exceloddsarray.CopyTo(tempodds, 0)
-        For i = 0 To UBound(exceloddsarray)
-            exceloddsarray(i) = Math.Round(exceloddsarray(i) * (1 + change / 100), 2)
-            ' 1.01 is the lowest price there is.
-            If exceloddsarray(i) <= 1 Then exceloddsarray(i) = 1.01
-        Next
         ' The master table's odds take the same change, each in its own row, filtered out or not.
-        For i = 0 To UBound(globalodds)
-            globalodds(i) = Math.Round(globalodds(i) * (1 + change / 100), 2)
-            If globalodds(i) <= 1 Then globalodds(i) = 1.01
+        For Each odds() As Single In {exceloddsarray, globalodds}
+            For i = 0 To UBound(odds)
+                odds(i) = Math.Round(odds(i) * (1 + change / 100), 2)
+                ' 1.01 is the lowest price there is.
+                If odds(i) <= 1 Then odds(i) = 1.01
+            Next
         Next
         Me.Close()
         reload()
