@@ -940,7 +940,10 @@ Public Class analysis
         ' Landscape is set on every click, before the dialog is shown.
         PrintDocument1.DefaultPageSettings.Landscape = True
         PrintPreviewDialog1.Document = PrintDocument1
+        ' Mono's preview leaves its own controller on the document; it is set back so Print prints.
+        Dim controller As Printing.PrintController = PrintDocument1.PrintController
         PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.PrintController = controller
 
     End Sub
 

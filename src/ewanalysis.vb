@@ -526,7 +526,10 @@ Public Class ewanalysis
         ' Landscape suits the 800-pixel-wide window image.
         PrintDocument1.DefaultPageSettings.Landscape = True
         PrintPreviewDialog1.Document = PrintDocument1
+        ' Mono's preview leaves its own controller on the document; it is set back so Print prints.
+        Dim controller As Printing.PrintController = PrintDocument1.PrintController
         PrintPreviewDialog1.ShowDialog()
+        PrintDocument1.PrintController = controller
 
 
     End Sub
