@@ -88,10 +88,13 @@ Public Class ConfidenceTests
         w = GraphTests.Loaded({Header}.Concat(Three).ToArray(), tab)
         Dim before As DataSet = CType(w.DataGrid2.DataSource, DataSet).Copy()
 
-        Dim shown = Run(w, 60)
+        ' The shuffle seeds from the clock's millisecond, so runs within one millisecond repeat a
+        ' swap; 300 runs see every ordering where 60 at times missed one.
+        Const runs As Integer = 300
+        Dim shown = Run(w, runs)
 
         Dim seen As New HashSet(Of Integer)
-        For i = 0 To 59
+        For i = 0 To runs - 1
             Dim run As String = String.Join("|", plans.Cast(Of String).Select(Function(p) CDbl(lists(p)(0)(i)).ToString("F2") & " " & lists(p)(2)(i)))
             Assert.Contains(run, expected)
             seen.Add(expected.IndexOf(run))
@@ -103,12 +106,12 @@ Public Class ConfidenceTests
         For Each r As DataRow In shown.Rows
             Dim t = CType(lists(r(0))(0), ArrayList).Cast(Of Single)().ToList()
             Dim b = CType(lists(r(0))(2), ArrayList).Cast(Of Boolean)().ToList()
-            Assert.Equal(60, r("Runs"))
+            Assert.Equal(runs, r("Runs"))
             Assert.Equal(t.Average(), CDbl(r("Average Total Profit")), 0.01)
             Assert.Equal(t.Min(), r("Lowest Total Profit"))
             Assert.Equal(t.Max(), r("Highest Total Profit"))
-            Assert.Equal(100.0 * t.Where(Function(x) x > 0).Count() / 60, CDbl(r("Runs in Profit %")), 0.01)
-            Assert.Equal(100.0 * b.Where(Function(x) x).Count() / 60, CDbl(r("Bankrupt %")), 0.01)
+            Assert.Equal(100.0 * t.Where(Function(x) x > 0).Count() / runs, CDbl(r("Runs in Profit %")), 0.01)
+            Assert.Equal(100.0 * b.Where(Function(x) x).Count() / runs, CDbl(r("Bankrupt %")), 0.01)
         Next
         Assert.Equal({"Alpha", "Bravo", "Charlie"}, Module1.excelhorsearray)
         Dim after As DataSet = w.DataGrid2.DataSource
