@@ -410,7 +410,7 @@ Partial Public Class results
                                 'next stake
                                 If Not excelwinarray(j) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(j + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(j + 1))
                                         laymixedstakearray(j + 1) = laymixednextstake
                                     Catch
@@ -449,7 +449,7 @@ Partial Public Class results
 
                                 If Not excelwinarray(j) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(j + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(j + 1))
                                         laymixedstakearray(j + 1) = laymixednextstake
                                     Catch
@@ -1214,10 +1214,10 @@ Partial Public Class results
                             todaybanktemp = laymariabank
                             yesterbanktemp = todaybanktemp
                         Else
-                            Dim shit3 As Single = j Mod betnum
+                            Dim shit3 As Single = (j + 1) Mod betnum
 
                             If shit3 = 0 Then
-                                yesterbanktemp = laymariacumprofitarray(j - 1)
+                                yesterbanktemp = laymariacumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -1236,7 +1236,7 @@ Partial Public Class results
                                     laymarianextstake = todaybanktemp / 100 * laymariap2
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
-                                ElseIf exceloddsarray(j) <= laymarial3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarial3 Then
                                     laymarianextstake = todaybanktemp / 100 * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
@@ -1246,7 +1246,7 @@ Partial Public Class results
                                             laymarianextstake = todaybanktemp / 100 * laymariap4
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
-                                        ElseIf exceloddsarray(j) <= laymarial5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarial5 Then
                                             laymarianextstake = todaybanktemp / 100 * laymariap5
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
@@ -1280,7 +1280,7 @@ Partial Public Class results
                             secondstring = "<LB>"
                             position = InStr(firststring, secondstring)
                             If position > 0 Then
-                                yesterbanktemp = laymariacumprofitarray(j - 1)
+                                yesterbanktemp = laymariacumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -1299,7 +1299,7 @@ Partial Public Class results
                                     laymarianextstake = todaybanktemp / 100 * laymariap2
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
-                                ElseIf exceloddsarray(j) <= laymarial3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarial3 Then
                                     laymarianextstake = todaybanktemp / 100 * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
@@ -1309,7 +1309,7 @@ Partial Public Class results
                                             laymarianextstake = todaybanktemp / 100 * laymariap4
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
-                                        ElseIf exceloddsarray(j) <= laymarial5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarial5 Then
                                             laymarianextstake = todaybanktemp / 100 * laymariap5
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
@@ -1491,7 +1491,11 @@ Partial Public Class results
                             layladderstake1 = layladderstart / 100 * layladderper + (-1 * layladdererror)
                         End If
 
-                        layladderstake1 = layminmax(layladderstake1, exceloddsarray(j))
+                        Try
+                            layladderstake1 = layminmax(layladderstake1, exceloddsarray(j + 1))
+                        Catch
+                            layladderstake1 = layminmax(layladderstake1, exceloddsarray(j))
+                        End Try
                         layladderstakearray(j + 1) = layladderstake1
                         layladdernextstake = layladderstakearray(j + 1)
 
@@ -1596,7 +1600,7 @@ Partial Public Class results
                                 laykellystakearray(j) = 0
                             End If
                             Dim profitnum1 As Single
-                            profitnum1 = -(exceloddsarray(j) * kostake - kostake)
+                            profitnum1 = -(exceloddsarray(j) * laykellystakearray(j) - laykellystakearray(j))
                             excelprofitarray(j) = decplace(profitnum1)
 
                         ElseIf wtemp <> "1" Then
@@ -1614,7 +1618,7 @@ Partial Public Class results
                                 laykellystakearray(j) = 0
                             End If
                             Dim profitnum1 As Single
-                            profitnum1 = -(exceloddsarray(j) * kostake - kostake)
+                            profitnum1 = -(exceloddsarray(j) * laykellystakearray(j) - laykellystakearray(j))
                             excelprofitarray(j) = decplace(profitnum1)
 
                         End If
@@ -1650,22 +1654,25 @@ Partial Public Class results
 
                             laykellyfraction4 = laykellyexpected / 100
 
-                            laykellyfraction3 = 1 - laykellyfraction4 - laykellyfraction4 * (exceloddsarray(j) + 1) / (exceloddsarray(j) + 1)
+                            laykellyfraction3 = 1 - laykellyfraction4 - laykellyfraction4 * (exceloddsarray(j + 1) - 1)
+                            laykellyfraction3 = laykellyfraction3 / (exceloddsarray(j + 1) - 1)
+                            laykellyfraction3 = laykellyfraction3 / laykellydivisor
 
                             Dim nextstake As Single
                             If laykellyfixed = True Then
                                 nextstake = laykellyfraction3 * laykellybank
                                 If laykellyliab = True Then
-                                    nextstake = nextstake / (exceloddsarray(j) - 1)
+                                    nextstake = nextstake / (exceloddsarray(j + 1) - 1)
                                 End If
                             Else
                                 nextstake = laykellyfraction3 * laykellystake
                                 If laykellyliab = True Then
-                                    nextstake = nextstake / (exceloddsarray(j) - 1)
+                                    nextstake = nextstake / (exceloddsarray(j + 1) - 1)
                                 End If
                             End If
 
                             nextstake = layminmax(nextstake, exceloddsarray(j + 1))
+                            laykellystakearray(j + 1) = nextstake
 
                             If laykellystakearray(j + 1) <= 0 Then
                                 laykellystakearray(j + 1) = 0
@@ -2388,7 +2395,7 @@ Partial Public Class results
                             layperrecacc = layperrecacc + 1
 
                             layperrecloses = 0
-                            If layperrecacc - 1 = layperreccycle Then
+                            If layperrecacc = layperreccycle Then
                                 layperrecacc = 0
                                 layperrecloses = 0
                                 layperrecseriesamount = 0
@@ -2441,7 +2448,7 @@ Partial Public Class results
                         layperrecnextstake = layperrecseriesamount * -1 / 100 * layperrecamount1 / layperrecrel
 
                         If layperrecstake = True Then
-                            layperseries = layperseries + layperrecfirststake
+                            layperrecnextstake = layperrecnextstake + layperrecfirststake
                         End If
                         If layperrecreverse = True Then
                             If comswitch = True Then
@@ -2454,7 +2461,11 @@ Partial Public Class results
                         End If
                     End If
 
-                    layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(j))
+                    Try
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(j + 1))
+                    Catch
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(j))
+                    End Try
 
                     layperrecstakearray(j + 1) = layperrecnextstake
 
@@ -2592,7 +2603,7 @@ Partial Public Class results
                     ' lay appends the stake; reverse mode swaps these. Example: from 1 to 5, a win
                     ' leaves 2, 3, 4 (next stake 6), while a loss gives 1 to 5 plus 6 (next stake
                     ' 7).
-                    If laylabreverse = False Then
+                    If laylabreverse = False And exceloddsarray(j) > 0 Then
                         If wtemp <> "1" Then
                             'decrease: strike out the first and last numbers
                             ash = UBound(laybostakearray) - LBound(laybostakearray)
@@ -2643,7 +2654,7 @@ Partial Public Class results
 
                     End If
 
-                    If laylabreverse = True Then
+                    If laylabreverse = True And exceloddsarray(j) > 0 Then
                         If wtemp = "1" Then
                             ash = UBound(laybostakearray) - LBound(laybostakearray)
                             If ash = 0 Or ash = 1 Then
@@ -3068,7 +3079,11 @@ Partial Public Class results
                             End If
 
                             If restartbank = True Then
-                                start = layupdowncumprofitarray(j - 1)
+                                If j = 0 Then
+                                    start = layupdownstart
+                                Else
+                                    start = layupdowncumprofitarray(j - 1)
+                                End If
                                 LowestStake = start / 100 * layupdownper
                             End If
                         End If
@@ -3524,10 +3539,10 @@ Partial Public Class results
                             todaybanktemp = laymarialiabbank
                             yesterbanktemp = todaybanktemp
                         Else
-                            Dim shit3 As Single = j Mod betnum
+                            Dim shit3 As Single = (j + 1) Mod betnum
 
                             If shit3 = 0 Then
-                                yesterbanktemp = laymarialiabcumprofitarray(j - 1)
+                                yesterbanktemp = laymarialiabcumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -3548,24 +3563,24 @@ Partial Public Class results
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                ElseIf exceloddsarray(j) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarialiabl3 Then
                                     laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
                                 Else
                                     If laymarialiabbands = True Then
-                                        If exceloddsarray(j) <= laymarialiabl4 Then
+                                        If exceloddsarray(j + 1) <= laymarialiabl4 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp4
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl5 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp5
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl6 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl6 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp6
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
@@ -3596,7 +3611,7 @@ Partial Public Class results
                             secondstring = "<LB>"
                             position = InStr(firststring, secondstring)
                             If position > 0 Then
-                                yesterbanktemp = laymarialiabcumprofitarray(j - 1)
+                                yesterbanktemp = laymarialiabcumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -3617,24 +3632,24 @@ Partial Public Class results
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                ElseIf exceloddsarray(j) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarialiabl3 Then
                                     laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
                                 Else
                                     If laymarialiabbands = True Then
-                                        If exceloddsarray(j) <= laymarialiabl4 Then
+                                        If exceloddsarray(j + 1) <= laymarialiabl4 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp4
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl5 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp5
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl6 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl6 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp6
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
@@ -3857,7 +3872,7 @@ Partial Public Class results
 
                         End If
 
-                        dr("Stake") = profit(laygoffstakearray(j))
+                        dr("Stake") = laygoffstakearray(j)
                         dr("Profit") = excelprofitarray(j)
                         laygoffprofitarray(j) = excelprofitarray(j)
                         'cumulativebank
