@@ -17,6 +17,7 @@ Partial Public Class results
         testfont = Me.nextstake2.Font
         ' Resets the label to size 10 regular on every selection, keeping the current font family.
         nextstake2.Font = New Font(testfont.Name, 10, FontStyle.Regular)
+        If nextstake2.Parent IsNot Nothing AndAlso testfont IsNot nextstake2.Parent.Font Then testfont.Dispose()
 
         If ListBox3.SelectedItem = "Level" Then
             DataGrid2.DataMember() = "Level"
@@ -304,8 +305,6 @@ Partial Public Class results
                 test = openFileDialog1.CheckFileExists And openFileDialog1.CheckPathExists
                 If test = True Then
                     selectedfile = openFileDialog1.FileName
-                    ' Later autosaves write to the file just opened.
-                    betfair.autosavefilename = selectedfile
 
                     Dim data_table As DataTable
 
@@ -323,6 +322,8 @@ Partial Public Class results
                     data_source.DataSource = data_table.DefaultView
                     Me.BindingNavigator1.BindingSource = data_source
                     Me.Ninput.DataSource = data_source
+                    ' Later autosaves write to the file just opened.
+                    betfair.autosavefilename = openFileDialog1.FileName
                     secondstring = "\"
                     ' Strips the folder part so only the file name is shown. Each pass removes
                     ' everything up to and including the first backslash. For example,
@@ -343,6 +344,8 @@ Partial Public Class results
             ' Any failure in the dialog, the read or the binding ends here with one message.
             ' Nothing is rethrown.
             MessageBox.Show("Unable to Load File")
+        Finally
+            openFileDialog1.Dispose()
         End Try
     End Sub
 
