@@ -10,6 +10,7 @@ Partial Public Class results
    ' EW list.
    Dim x As Font = nextstake2.Font
     nextstake2.Font = New Font(x.Name, 10, FontStyle.Regular)
+    If nextstake2.Parent IsNot Nothing AndAlso x IsNot nextstake2.Parent.Font Then x.Dispose()
 
 
     ' Each branch points the grid at the plan's table and sets the labels before the display,
@@ -326,6 +327,7 @@ Partial Public Class results
 
    Dim x As Font = nextstake2.Font
     nextstake2.Font = New Font(x.Name, 9, FontStyle.Regular)
+    If nextstake2.Parent IsNot Nothing AndAlso x IsNot nextstake2.Parent.Font Then x.Dispose()
 
         ' Index 0 is EW Level and index 1 is EW Combined. ewlocknumber records which one is shown.
         If ListBox1.SelectedIndex = 0 Then
@@ -347,7 +349,9 @@ Partial Public Class results
         ElseIf ListBox1.SelectedIndex = 1 Then
 
             DataGrid2.DataMember = "EW Combined"
-            nextstake2.Font = New Font(x.Name, 9, FontStyle.Regular)
+            Dim y As Font = nextstake2.Font
+            nextstake2.Font = New Font(y.Name, 9, FontStyle.Regular)
+            y.Dispose()
 
             ewlocknumber = 1
 
@@ -456,7 +460,6 @@ Partial Public Class results
                 If openTXT.CheckFileExists = True And openTXT.CheckPathExists = True Then
 
                     selectedfile = openTXT.FileName
-                    betfair.autosavefilename = selectedfile
 
                     'Pass to CSV2Datatable funtion to turn into Datatable 
 
@@ -469,6 +472,7 @@ Partial Public Class results
 
                     'Bind data to DGV
                     Ninput.DataSource = bs
+                    betfair.autosavefilename = openTXT.FileName
 
                     'Show file opened in label
                     'Shortern filename to display
@@ -493,6 +497,8 @@ Partial Public Class results
 
         Catch
             MessageBox.Show("Unable to Load File")
+        Finally
+            openTXT.Dispose()
         End Try
 
     End Sub
