@@ -181,7 +181,7 @@ Partial Class basset
         '
         Me.maxrunners.Dock = System.Windows.Forms.DockStyle.Fill
         Me.maxrunners.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.maxrunners.Increment = New Decimal(New Integer() {2, 0, 0, 65536})
+        Me.maxrunners.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.maxrunners.Location = New System.Drawing.Point(306, 358)
         Me.maxrunners.Margin = New System.Windows.Forms.Padding(4)
         Me.maxrunners.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
@@ -222,7 +222,7 @@ Partial Class basset
         '
         Me.minrunners.Dock = System.Windows.Forms.DockStyle.Fill
         Me.minrunners.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.minrunners.Increment = New Decimal(New Integer() {2, 0, 0, 65536})
+        Me.minrunners.Increment = New Decimal(New Integer() {1, 0, 0, 0})
         Me.minrunners.Location = New System.Drawing.Point(306, 325)
         Me.minrunners.Margin = New System.Windows.Forms.Padding(4)
         Me.minrunners.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
