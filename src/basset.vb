@@ -115,6 +115,8 @@ Partial Public Class basset
         Catch
             bettimer = False
             betlimit = 600
+            timerswitch.Value = bettimer
+            betlimitno.Value = betlimit
             bettimerstringbox.Text = "Timed Out - ASSUME LOSS"
             My.Settings.bettimer = bettimer
             My.Settings.betlimit = betlimit
