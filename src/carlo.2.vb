@@ -310,7 +310,7 @@ Partial Module carlo
                                 laymixedstakearray(reccount) = liabtemp
                                 If Not excelwinarray(reccount) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(reccount + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(reccount + 1))
                                         laymixedstakearray(reccount + 1) = laymixednextstake
                                     Catch
@@ -347,7 +347,7 @@ Partial Module carlo
                                 End If
                                 If Not excelwinarray(reccount) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(reccount + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(reccount + 1))
                                         laymixedstakearray(reccount + 1) = laymixednextstake
                                     Catch
@@ -1011,9 +1011,9 @@ Partial Module carlo
                             laymariabank3 = laymariabank
                             laymariabank2 = laymariabank3
                         Else
-                            Dim laymariatemp As Single = reccount Mod laymariadaysbets2
+                            Dim laymariatemp As Single = (reccount + 1) Mod laymariadaysbets2
                             If laymariatemp = 0 Then
-                                laymariabank2 = laymariacumprofitarray(reccount - 1)
+                                laymariabank2 = laymariacumprofitarray(reccount)
 
                                 If laymariabank2 > laymariabank3 Then
                                     laymariabank3 = laymariabank2
@@ -1046,7 +1046,7 @@ Partial Module carlo
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
 
                                     laymariastakearray(reccount + 1) = laymarianextstake
-                                ElseIf exceloddsarray(reccount) <= laymarial3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarial3 Then
 
                                     laymarianextstake = (laymariabank3 / 100) * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1063,7 +1063,7 @@ Partial Module carlo
                                             laymariastakearray(reccount + 1) = laymarianextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarial5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarial5 Then
 
                                                 laymarianextstake = (laymariabank3 / 100) * laymariap5
                                                 laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1118,7 +1118,7 @@ Partial Module carlo
                             position = InStr(firststring, secondstring)
 
                             If position > 0 Then
-                                laymariabank2 = laymariacumprofitarray(reccount - 1)
+                                laymariabank2 = laymariacumprofitarray(reccount)
 
                                 If laymariabank2 > laymariabank3 Then
                                     laymariabank3 = laymariabank2
@@ -1148,7 +1148,7 @@ Partial Module carlo
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
 
                                     laymariastakearray(reccount + 1) = laymarianextstake
-                                ElseIf exceloddsarray(reccount) <= laymarial3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarial3 Then
 
                                     laymarianextstake = (laymariabank3 / 100) * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1165,7 +1165,7 @@ Partial Module carlo
                                             laymariastakearray(reccount + 1) = laymarianextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarial5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarial5 Then
 
                                                 laymarianextstake = (laymariabank3 / 100) * laymariap5
                                                 laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1318,7 +1318,11 @@ Partial Module carlo
                                 layladder4 = (((layladderstart / 100) * layladderper) + (-1 * layladderrectemp1))
                             End If
                         End If
-                        layladder4 = layminmax(layladder4, exceloddsarray(reccount))
+                        Try
+                            layladder4 = layminmax(layladder4, exceloddsarray(reccount + 1))
+                        Catch
+                            layladder4 = layminmax(layladder4, exceloddsarray(reccount))
+                        End Try
                         layladderstakearray(reccount + 1) = layladder4
                         layladdernextstake = layladderstakearray(reccount + 1)
                     End If
@@ -1400,7 +1404,7 @@ Partial Module carlo
                             If laykellystakearray(reccount) <= 0 Then
                                 laykellystakearray(reccount) = 0
                             End If
-                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellybettemp) - laykellybettemp)
+                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellystakearray(reccount)) - laykellystakearray(reccount))
                             excelprofitarray(reccount) = decplace(laykellytemp)
 
                         ElseIf Not wtemp = "1" Then
@@ -1421,7 +1425,7 @@ Partial Module carlo
 
                             End If
 
-                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellybettemp) - laykellybettemp)
+                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellystakearray(reccount)) - laykellystakearray(reccount))
                             excelprofitarray(reccount) = decplace(laykellytemp)
 
                         End If
@@ -1451,22 +1455,25 @@ Partial Module carlo
 
                             Dim laykellyexpectedtemp As Single = 0
                             laykellyexpectedtemp = laykellyexpected / 100
-                            laykellybet = 1 - laykellyexpectedtemp - (laykellyexpectedtemp * (exceloddsarray(reccount) + 1)) / (exceloddsarray(reccount) + 1)
+                            laykellybet = 1 - laykellyexpectedtemp - (laykellyexpectedtemp * (exceloddsarray(reccount + 1) - 1))
+                            laykellybet = laykellybet / (exceloddsarray(reccount + 1) - 1)
+                            laykellybet = laykellybet / laykellydivisor
                             Dim laykellybettemp As Single
                             If laykellyfixed Then
                                 laykellybettemp = laykellybet * laykellybank
                                 If laykellyliab Then
-                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount) - 1)
+                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount + 1) - 1)
                                 End If
                             Else
                                 laykellybettemp = laykellybet * laykellybank1
                                 If laykellyliab Then
-                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount) - 1)
+                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount + 1) - 1)
                                 End If
                             End If
 
 
                             laykellybettemp = layminmax(laykellybettemp, exceloddsarray(reccount + 1))
+                            laykellystakearray(reccount + 1) = laykellybettemp
 
                             If laykellystakearray(reccount + 1) <= 0 Then
                                 laykellystakearray(reccount + 1) = 0
@@ -2093,7 +2100,7 @@ Partial Module carlo
                             layperrectemprec1 = layperrectemprec1 + layperrectemp2
                             layperreclosscount1 = layperreclosscount1 + 1
                             layperrectempbetcounter1 = 0
-                            If layperreclosscount1 - 1 = layperreccycle Then
+                            If layperreclosscount1 = layperreccycle Then
                                 layperreclosscount1 = 0
                                 layperrectempbetcounter1 = 0
                                 layperrectemprec1 = 0
@@ -2139,7 +2146,7 @@ Partial Module carlo
                         Else
                             layperrecnextstake = (((layperrectemprec1 * -1) / 100) * layperrecamount1) / layperrecbets1
                             If layperrecinitialstake1 Then
-                                layperrectemp1 = layperrectemp1 + layperrecinitialstakeamount
+                                layperrecnextstake = layperrecnextstake + layperrecinitialstakeamount
                             End If
                             If layperreccom1 Then
                                 If comswitch Then
@@ -2154,7 +2161,11 @@ Partial Module carlo
                         End If
                     End If
 
-                    layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(reccount))
+                    Try
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(reccount + 1))
+                    Catch
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(reccount))
+                    End Try
 
                     layperrecstakearray(reccount + 1) = layperrecnextstake
 
@@ -2254,7 +2265,7 @@ Partial Module carlo
                     Dim laylabtempcount As Integer = 0
                     ' In normal mode a win removes both ends of the list and a loss appends the
                     ' stake just used.
-                    If Not laylabreverse Then
+                    If Not laylabreverse And exceloddsarray(reccount) > 0 Then
                         If Not wtemp = "1" Then
                             laylabtempcount = UBound(laylabtemplist) - LBound(laylabtemplist)
                             ' A span of 0 or 1 means only one or two entries remain, and removing
@@ -2298,7 +2309,7 @@ Partial Module carlo
 
                     ' Reverse mode swaps the two rules: a loss removes both ends and a win appends
                     ' the stake.
-                    If laylabreverse Then
+                    If laylabreverse And exceloddsarray(reccount) > 0 Then
 
                         If wtemp = "1" Then
                             laylabtempcount = UBound(laylabtemplist) - LBound(laylabtemplist)
@@ -3035,9 +3046,9 @@ Partial Module carlo
                             laymarialiabbank3 = laymarialiabbank
                             laymarialiabbank2 = laymarialiabbank3
                         Else
-                            Dim laymarialiabtemp As Single = reccount Mod laymarialiabdaysbets2
+                            Dim laymarialiabtemp As Single = (reccount + 1) Mod laymarialiabdaysbets2
                             If laymarialiabtemp = 0 Then
-                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount - 1)
+                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount)
 
                                 If laymarialiabbank2 > laymarialiabbank3 Then
                                     laymarialiabbank3 = laymarialiabbank2
@@ -3071,7 +3082,7 @@ Partial Module carlo
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(reccount + 1))
 
                                     laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
-                                ElseIf exceloddsarray(reccount) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarialiabl3 Then
 
                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3080,7 +3091,7 @@ Partial Module carlo
                                 Else
                                     If laymarialiabbands Then
 
-                                        If exceloddsarray(reccount) <= laymarialiabl4 Then
+                                        If exceloddsarray(reccount + 1) <= laymarialiabl4 Then
 
 
                                             laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp4
@@ -3089,7 +3100,7 @@ Partial Module carlo
                                             laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarialiabl5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarialiabl5 Then
 
 
                                                 laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp5
@@ -3099,7 +3110,7 @@ Partial Module carlo
                                             Else
 
 
-                                                If exceloddsarray(reccount) <= laymarialiabl6 Then
+                                                If exceloddsarray(reccount + 1) <= laymarialiabl6 Then
 
 
                                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp6
@@ -3136,7 +3147,7 @@ Partial Module carlo
                             position = InStr(firststring, secondstring)
 
                             If position > 0 Then
-                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount - 1)
+                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount)
 
                                 If laymarialiabbank2 > laymarialiabbank3 Then
                                     laymarialiabbank3 = laymarialiabbank2
@@ -3170,7 +3181,7 @@ Partial Module carlo
 
                                     laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
 
-                                ElseIf exceloddsarray(reccount) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarialiabl3 Then
 
                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3179,7 +3190,7 @@ Partial Module carlo
                                 Else
                                     If laymarialiabbands Then
 
-                                        If exceloddsarray(reccount) <= laymarialiabl4 Then
+                                        If exceloddsarray(reccount + 1) <= laymarialiabl4 Then
 
                                             laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp4
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3187,7 +3198,7 @@ Partial Module carlo
                                             laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarialiabl5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarialiabl5 Then
 
                                                 laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp5
                                                 laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3196,7 +3207,7 @@ Partial Module carlo
                                             Else
 
 
-                                                If exceloddsarray(reccount) <= laymarialiabl6 Then
+                                                If exceloddsarray(reccount + 1) <= laymarialiabl6 Then
 
                                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp6
                                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
