@@ -846,8 +846,9 @@ Partial Module carlo
                                     cx = ((proadvancedbank) / 100) * proadvancedper
                                 End If
                                 wl = True
+                            Else
+                                cx = cx + (((proadvancedbank) / 100) * proadvancedper)
                             End If
-                            If cx >= 0 Then cx = cx + (((proadvancedbank) / 100) * proadvancedper)
                         ElseIf z = 0 And wtemp <> "1" Then
                             winlose = -prostakearray(z)
                             excelprofitarray(z) = winlose
@@ -958,7 +959,7 @@ Partial Module carlo
                     If exceloddsarray(z) > 0 Then
                         wtemp = excelwinarray(z)
                         wtemp = iswin(wtemp)
-                        ' The odds fall into bands marked by so1 to so13, and each band picks a
+                        ' The odds fall into bands marked by so1 to so12, and each band picks a
                         ' percentage, one to thirteen. The stake is that percentage of
                         ' secmaxstake: 50 at 20% stakes 10.
                         If exceloddsarray(z) < so1 Then
@@ -985,7 +986,7 @@ Partial Module carlo
                             setval = eleven
                         ElseIf exceloddsarray(z) >= so11 And exceloddsarray(z) < so12 Then
                             setval = twelve
-                        ElseIf exceloddsarray(z) >= so13 Then
+                        ElseIf exceloddsarray(z) >= so12 Then
                             setval = thirteen
                         End If
                         secstakearray(z) = minmax(secmaxstake / 100 * setval)
@@ -2131,6 +2132,9 @@ Partial Module carlo
                             Else
                                 infinitenextstake = (twodec(infinitestartbank / 100 * infinitepercent) * infinitelevel)
                             End If
+                            If infinitenextstake < 1 Then
+                                infinitenextstake = 1
+                            End If
                             infinitenextstake = minmax(infinitenextstake)
                             infinitestakearray(z + 1) = infinitenextstake
                         End If
@@ -2147,9 +2151,9 @@ Partial Module carlo
                 End If
             Else
                 If upxinteger = False Then
-                    infinitenextstake = minmax(Conversion.Int(infinitestartbank / 100) * infinitepercent)
+                    infinitenextstake = minmax(Conversion.Int(infinitestartbank / 100 * infinitepercent))
                 Else
-                    infinitenextstake = minmax(twodec(infinitestartbank / 100) * infinitepercent)
+                    infinitenextstake = minmax(twodec(infinitestartbank / 100 * infinitepercent))
                 End If
             End If
         End If
@@ -2592,18 +2596,18 @@ Partial Module carlo
                                     If sawlink = True Then
                                         If stoplosssaw = 0 Then
                                             plastcumsaw = Math.Round((sawcumprofitarray(z - 1) / 100) * sawtarget, 2)
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         Else
                                             plastcumsaw = plastcumsaw2 + p
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         End If
                                     Else
                                         If stoplosssaw = 0 Then
                                             plastcumsaw = Math.Round((sawstart / 100) * sawtarget, 2)
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         Else
                                             plastcumsaw = plastcumsaw2 + p
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         End If
                                     End If
                                     sawstakearray(z + 1) = sawnextstake
