@@ -135,6 +135,7 @@ Public Class changefilters
         Dim stringcon14 As String = Nothing
         Dim stringcon15 As String = Nothing
         Dim stringcon16 As String = Nothing
+        Dim oddsgood As Boolean = cgood
         ' Reset here so the text filters are checked whatever the odds result was.
         cgood = True
 
@@ -262,10 +263,12 @@ Public Class changefilters
             My.Settings.Save()
         End If
 
-        ' Runs and closes the dialog whether or not either group was saved. Edits that were
-        ' rejected are lost once the dialog closes.
+        ' Runs whether or not either group was saved. The dialog stays open when an entry was
+        ' rejected so that it can be corrected.
         appsettings()
-        Me.Close()
+        If oddsgood AndAlso cgood Then
+            Me.Close()
+        End If
     End Sub
 
     ''' <summary>
