@@ -247,7 +247,6 @@ Module displayingdata
                 Else
                     results.Label333.Text = "Initial target is dynamic"
                 End If
-                results.Label333.Text = ""
             ElseIf selectedback = "Recovery Type 2" Then
                 results.label111.Text = "Initial % to Bet = " & rt22
                 results.Label222.Text = "Recover over " & rt23 & " bets"
