@@ -202,7 +202,7 @@ Public Class drawdown
             'Give curve names and assign point
             ' Add a curve
             Dim myCurve As LineItem
-            myCurve = .AddCurve(ComboBox2.SelectedText, original1, colour1, ZedGraph.SymbolType.Plus)
+            myCurve = .AddCurve(ComboBox2.Text, original1, colour1, ZedGraph.SymbolType.Plus)
             myCurve.Line.Fill = New Fill(Color.Blue)
             myCurve.Symbol.IsVisible = False
 
