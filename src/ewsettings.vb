@@ -82,6 +82,11 @@ Public Class ewsettings
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         ' An exception at any step skips the save, the close and the reload, and shows the message
         ' instead.
+        Dim oldstake As Single = ewlevelstake
+        Dim oldbank As Single = ewlevelstartbank
+        Dim oldper As Single = ewcombinedper
+        Dim oldsettingstake As Single = My.Settings.ewstake
+        Dim oldsettingstart As Single = My.Settings.ewstart
         Try
             ewlevelstake = ewlevel1.Text
             ewlevelstartbank = ewlevel2.Text
@@ -113,6 +118,11 @@ Public Class ewsettings
             Me.Close()
             reload()
         Catch
+            ewlevelstake = oldstake
+            ewlevelstartbank = oldbank
+            ewcombinedper = oldper
+            My.Settings.ewstake = oldsettingstake
+            My.Settings.ewstart = oldsettingstart
             MessageBox.Show("One or more settings has not been filled in correctly")
 
         End Try
