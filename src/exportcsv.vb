@@ -18,7 +18,7 @@ Module exportcsv
                     Dim dRow As DataRow
                     ' A StreamWriter on a path creates the file, or overwrites it if it already
                     ' exists. It writes UTF-8 text.
-                    Dim objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
+                    Using objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
                     '======================================================================
                     'Write Bets Headers
                     Dim dTable As DataTable = CType(results.DataGrid2.DataSource, DataSet).Tables(0)
@@ -82,6 +82,7 @@ Module exportcsv
                     ' Process.Start, so the file is complete and not locked when another program
                     ' opens it.
                     objWriter.Close()
+                    End Using
                     MessageBox.Show("Results Table Bet Data Saved Succesfully !")
                     ' The saved file is opened only when csvo is True. Otherwise the save ends
                     ' with the message above.
@@ -119,7 +120,7 @@ Module exportcsv
             Else
                 If results.SaveFileDialog1.FileName <> "" Then
                     Dim dRow As DataRow
-                    Dim objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
+                    Using objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
                     '======================================================================
                     'Write Bets Headers
                     Dim dTable As DataTable = CType(results.DataGrid2.DataSource, DataSet).Tables(0)
@@ -163,6 +164,7 @@ Module exportcsv
                         objWriter.Write(objWriter.NewLine)
                     Next
                     objWriter.Close()
+                    End Using
                     ' The message shows only after Close, once the whole file is written.
                     MessageBox.Show("Results Table Bet Data Saved Succesfully !")
                     If csvo = True Then
@@ -202,7 +204,7 @@ Module exportcsv
         ' An empty file name skips the write, and only a message is shown.
         If results.SaveFileDialog1.FileName <> "" Then
             Dim dRow As DataRow
-            Dim objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
+            Using objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
             '======================================================================
             'Write Headers
             Dim dTable As DataTable
@@ -270,6 +272,7 @@ Module exportcsv
                 objWriter.Write(objWriter.NewLine)
             Next
             objWriter.Close()
+            End Using
             MessageBox.Show("Results Table Saved Succesfully !")
             If csvo = True Then
                 Try
@@ -438,7 +441,7 @@ Module exportcsv
                         End If
                         If results.SaveFileDialog1.FileName <> "" Then
                             Dim dRow As DataRow
-                            Dim objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
+                            Using objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
                             '======================================================================
                             'Write Headers
                             Dim dTable As DataTable
@@ -495,6 +498,7 @@ Module exportcsv
                                 objWriter.Write(objWriter.NewLine)
                             Next
                             objWriter.Close()
+                            End Using
                             MessageBox.Show("Results Table Saved Succesfully !")
                             If csvo = True Then
                                 Try
@@ -527,7 +531,7 @@ Module exportcsv
         End If
         If results.SaveFileDialog1.FileName <> "" Then
             Dim dRow As DataRow
-            Dim objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
+            Using objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
             '======================================================================
             'Write Headers
             Dim dTable As DataTable
@@ -585,6 +589,7 @@ Module exportcsv
                 objWriter.Write(objWriter.NewLine)
             Next
             objWriter.Close()
+            End Using
             MessageBox.Show(title & " Table Saved Succesfully !")
             If csvo = True Then
                 Try
@@ -744,7 +749,7 @@ Module exportcsv
                         End If
                         If results.SaveFileDialog1.FileName <> "" Then
                             Dim dRow As DataRow
-                            Dim objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
+                            Using objWriter As New System.IO.StreamWriter(results.SaveFileDialog1.FileName)
                             '======================================================================
                             'Write Headers
                             Dim dTable As DataTable
@@ -800,6 +805,7 @@ Module exportcsv
                                 objWriter.Write(objWriter.NewLine)
                             Next
                             objWriter.Close()
+                            End Using
                             MessageBox.Show("Results Table Saved Succesfully !")
                             If csvo = True Then
                                 Try
