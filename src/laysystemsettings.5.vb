@@ -254,14 +254,11 @@ Partial Public Class laysystemsettings
             My.Settings.lay14lastbet = lay14lb.Checked
             My.Settings.hipro3 = CSng(advhiprostart.Text)
             My.Settings.hipro4 = CSng(advhipropercent.Text)
-            ' layhiprolastbet is set here directly because hipro5 is not part of the copy into the
-            ' running values below.
+            ' layhiprolastbet is taken from hipro5 in the copy into the running values below.
             If CheckBox4.Checked = True Then
                 My.Settings.hipro5 = True
-                layhiprolastbet = True
             Else
                 My.Settings.hipro5 = False
-                layhiprolastbet = False
             End If
             My.Settings.perrecstart = CSng(perrecstart.Text)
             My.Settings.perrecpercent = CSng(perrecpercent.Text)
@@ -390,6 +387,7 @@ Partial Public Class laysystemsettings
             lay14lastbet = My.Settings.lay14lastbet
             layhiprostartbank = My.Settings.hipro3
             layhipropercent = My.Settings.hipro4
+            layhiprolastbet = My.Settings.hipro5
             layperrecstart = My.Settings.perrecstart
             layperrecpercent = My.Settings.perrecpercent
             layperrecamount = My.Settings.perrecamount
@@ -460,9 +458,11 @@ Partial Public Class laysystemsettings
     ''' Saves straight away, apart from the main save button, so the change persists even if the
     ''' window is closed without saving. When manual is on, the bets count field and its label are
     ''' disabled. laymariaman is updated at once, so the running program sees the change before any
-    ''' other setting.
+    ''' other setting. Settings assigned but not saved, such as those of a rejected save click, are
+    ''' dropped first, so only this change is written.
     ''' </summary>
     Private Sub mariaman_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mariaman.CheckedChanged
+        My.Settings.Reload()
         If mariaman.Checked = True Then
             My.Settings.maria3 = True
             My.Settings.Save()
