@@ -505,6 +505,27 @@ Module Module1
         x = Math.Round(x, 2)
         Return x
     End Function
+    ''' <summary>
+    ''' Splits a delimited line on the first character of sep. Double quotes are dropped, and a
+    ''' separator between them stays part of the value: a,"b,c",d gives a / b,c / d.
+    ''' </summary>
+    Public Function SplitQuoted(ByVal line As String, ByVal sep As String) As String()
+        Dim fields As New System.Collections.Generic.List(Of String)
+        Dim current As New System.Text.StringBuilder
+        Dim inQuotes As Boolean = False
+        For Each c As Char In line
+            If c = """"c Then
+                inQuotes = Not inQuotes
+            ElseIf Not inQuotes AndAlso sep.Length > 0 AndAlso c = sep(0) Then
+                fields.Add(current.ToString())
+                current.Length = 0
+            Else
+                current.Append(c)
+            End If
+        Next
+        fields.Add(current.ToString())
+        Return fields.ToArray()
+    End Function
     '***************** 1326 ********************************************************
 
     Public onethreeseries(3) As Single

@@ -4,6 +4,8 @@ Imports System.Net
 
 Public Class napstats
 
+    Private importing As Boolean = False
+
     ''' <summary>
     ''' The status strip stays disabled until an import starts, and the browser opens on the stats
     ''' site so its CSV link can be found.
@@ -58,15 +60,14 @@ Public Class napstats
                 lineCount = lineCount + 1 ' KEEP COUNT OF LINE NO  
                 another = sr.ReadLine()
 
-                ' Quotes are removed before splitting, so a separator inside a quoted value still
-                ' splits it.
-                another = another.Replace("""", String.Empty)
+                ' Quotes are removed while splitting, so a separator inside a quoted value stays
+                ' part of that value.
                 If (sepno = 4) Then ' check if char is specified as text or symbol.
                     ' When sepno is 4, sepChar holds a character code, for example "9" becomes a
                     ' tab.
-                    saImportedData = another.Split(Chr(sepChar))
+                    saImportedData = SplitQuoted(another, Chr(sepChar))
                 Else
-                    saImportedData = another.Split(sepChar)
+                    saImportedData = SplitQuoted(another, sepChar)
                 End If
 
                 Dim drNewRow As DataRow
@@ -77,10 +78,11 @@ Public Class napstats
                     For iColumnNo = 0 To saImportedData.GetUpperBound(0)
 
                         Try ' add a try or catch statment to stop errors with mismatch csv data...
-                            ' A duplicate or invalid header is skipped after the message, so the
-                            ' column count can be lower than the field count.
+                            ' A duplicate or invalid header gets a generated name after the
+                            ' message, so the column count stays equal to the field count.
                             dt.Columns.Add(CStr(saImportedData.GetValue(iColumnNo)))
                         Catch
+                            dt.Columns.Add()
                             MessageBox.Show("Data is unrecognisable. Please send your file to support@helpdesk.example for further help.")
                         End Try
                     Next
@@ -130,6 +132,7 @@ Public Class napstats
 
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
 
+        If importing Then Exit Sub
         strip1.Enabled = True  ' Enable Status strip on clickig Button
 
         Try
@@ -163,7 +166,13 @@ Public Class napstats
 
             'Globally save file to be used to use with the new table manager class
             betfair.autosavefilename = selectedfile 'create a global string to use with our new table manager class
-            Dim dt As DataTable = CSV2DataTableweb(selectedfile, sepglobal)   ' return the dt
+            importing = True
+            Dim dt As DataTable
+            Try
+                dt = CSV2DataTableweb(selectedfile, sepglobal)   ' return the dt
+            Finally
+                importing = False
+            End Try
 
             Dim BS As New BindingSource
             BS.DataSource = dt.DefaultView
