@@ -37,6 +37,7 @@ Partial Public Class results
             If bde.profitAndLoss = 0 Then
                 Result.Text = "Not Available"
             ElseIf bde.profitAndLoss > 0 Then
+                Result.Text = "Won"
 
                 Try
                     If SuperTabControl2.SelectedTabIndex = 0 Then
