@@ -84,6 +84,7 @@ Partial Public Class results
                 ElseIf z2 = "x" And z = testversionno2 Then
                     Dim a() As Object = ba.getSports()
                     comtimer.Enabled = True
+                    con = True
                     sessionstarttime = Date.Now
                     tablink.Enabled = False
                 ElseIf z2 = "x" And z = testversionno3 Then
@@ -95,7 +96,6 @@ Partial Public Class results
                 ElseIf z2 = "x" And z = testversionno4 Then
                     Dim a() As Object = ba.getSports()
                     comtimer.Enabled = True
-                    connection.Value = False
                     con = True
                     sessionstarttime = Date.Now
                     tablink.Enabled = False
