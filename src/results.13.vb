@@ -146,7 +146,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = events.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(events.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -266,7 +266,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = events.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(events.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -285,6 +285,9 @@ Partial Public Class results
                 x15 = InStr(ev.eventName, "UAE")
                 x14 = InStr(ev.eventName, "TUR")
                 spi4 = InStr(ev.eventName, "F/C")
+                x9 = InStr(ev.eventName, "AvB")
+                x10 = InStr(ev.eventName, "W/O")
+                x16 = InStr(ev.eventName, "SWE")
 
                 ' A place market needs "Place" present and every other checked marker absent,
                 ' including a 0 result from betfair.checkirish.
@@ -347,7 +350,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = events.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(events.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -425,7 +428,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = events.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(events.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -498,7 +501,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = events.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(events.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
