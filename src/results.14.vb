@@ -39,10 +39,10 @@ Partial Public Class results
         ' DoEvents also lets other buttons be clicked during the load, so these handlers can run
         ' inside one another and add to quick together.
         Application.DoEvents()
-        ' ProgressBar rejects a negative Maximum, so an empty event array makes this line throw
-        ' outside the Try below. With 5 events Maximum is 4: the fifth Increment clamps at 4 and
+        ' ProgressBar rejects a negative Maximum, so an empty event array keeps it at 0.
+        ' With 5 events Maximum is 4: the fifth Increment clamps at 4 and
         ' the text reads 4/5 twice.
-        progress.ProgressBar1.Maximum = theEvents.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(theEvents.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -119,7 +119,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = theEvents.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(theEvents.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -201,7 +201,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = theEvents.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(theEvents.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -277,7 +277,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = theEvents.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(theEvents.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -352,7 +352,7 @@ Partial Public Class results
 
         progress.Show()
         Application.DoEvents()
-        progress.ProgressBar1.Maximum = theEvents.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(theEvents.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -425,7 +425,7 @@ Partial Public Class results
         progress.Show()
         Application.DoEvents()
 
-        Dim aus_list() As Integer
+        Dim aus_list() As Integer = New Integer() {}
         Dim eventdescription() As String
         ' Used as the parent for the first lookup. If no child is named exactly "AUS", parentid
         ' keeps this value and the second lookup repeats the first.
@@ -448,10 +448,8 @@ Partial Public Class results
                 ReDim Preserve aus_list(flatfullcount)
                 aus_list(flatfullcount) = item.eventId
                 ReDim Preserve eventdescription(flatfullcount)
-                ' Each kept child name needs at least four characters. A shorter one makes
-                ' Substring throw, which ends the handler with the timer still stopped and the
-                ' progress window open.
-                eventdescription(flatfullcount) = item.eventName.Substring(0, 4)
+                ' A kept child name shorter than four characters is used whole.
+                eventdescription(flatfullcount) = item.eventName.Substring(0, Math.Min(4, item.eventName.Length))
                 flatfullcount += 1
             End If
         Next
@@ -463,9 +461,9 @@ Partial Public Class results
         Dim checkJC As Integer = 0
         Dim ajc As Integer = 0
 
-        ' aus_list is only allocated by ReDim Preserve above. If no child passed the filter it
-        ' stays Nothing, and Length throws here.
-        progress.ProgressBar1.Maximum = aus_list.Length - 1
+        ' aus_list starts empty and grows by ReDim Preserve above. If no child passed the filter it
+        ' stays empty, and Maximum is kept at 0.
+        progress.ProgressBar1.Maximum = Math.Max(aus_list.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -541,7 +539,7 @@ Partial Public Class results
         progress.Show()
         Application.DoEvents()
 
-        Dim aus_list() As Integer
+        Dim aus_list() As Integer = New Integer() {}
         Dim eventdescription() As String
         Dim parentid As Integer = 7
 
@@ -561,9 +559,9 @@ Partial Public Class results
             ReDim Preserve aus_list(flatfullcount)
             aus_list(flatfullcount) = item.eventId
             ReDim Preserve eventdescription(flatfullcount)
-            ' Every child name needs at least four characters here, since no child is filtered out
-            ' before Substring.
-            eventdescription(flatfullcount) = item.eventName.Substring(0, 4)
+            ' No child is filtered out before Substring, so a name shorter than four characters
+            ' is used whole.
+            eventdescription(flatfullcount) = item.eventName.Substring(0, Math.Min(4, item.eventName.Length))
             flatfullcount += 1
         Next
 
@@ -571,12 +569,12 @@ Partial Public Class results
         Dim checkFirstPlace As Integer = 0
         Dim checkJC As Integer = 0
         Dim checkwin As Integer = 0
-        ' Declared outside the meeting loop, so a flag left set by the last event of one meeting
-        ' also applies to the first event of the next.
+        ' Declared outside the meeting loop and cleared at the start of each meeting, so a flag
+        ' left set by the last event of one meeting does not apply to the next.
         Dim checkwinorder As Boolean = False
 
-        ' If the parent has no children, aus_list is still Nothing and Length throws here.
-        progress.ProgressBar1.Maximum = aus_list.Length - 1
+        ' If the parent has no children, aus_list stays empty and Maximum is kept at 0.
+        progress.ProgressBar1.Maximum = Math.Max(aus_list.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -584,6 +582,7 @@ Partial Public Class results
         For i = 0 To UBound(aus_list)
             theEvents = ba.getEvents(aus_list(i))
             ' iterate through all GB parent events...get the event id and name
+            checkwinorder = False
             For Each item As BfEvent In theEvents
                 checkFirstPlace = InStr(item.eventName, "Place")
                 checkwin = InStr(item.eventName, "AvB")
