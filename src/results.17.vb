@@ -649,7 +649,7 @@ Partial Public Class results
                 If (ido.GetDataPresent(DataFormats.CommaSeparatedValue)) Then
 
                     ' Retrieve clipboard data and put it to StreamReader object.
-                    Dim str As New System.IO.StreamReader(CType(ido.GetData(DataFormats.CommaSeparatedValue), System.IO.Stream))
+                    Using str As New System.IO.StreamReader(CType(ido.GetData(DataFormats.CommaSeparatedValue), System.IO.Stream))
 
                     ' If copy/paste editing, then convert separator to a CHR character, if decimal char,
                     ' long integer is expected, so, no alt+0 character input is allowed. For other cases
@@ -718,6 +718,7 @@ Partial Public Class results
 
                     ' Bind DataTable object with DataView of the DataGrid control.
                     Input2.DataSource = dt.DefaultView
+                    End Using
                 Else
 
                     customdia.desc.Text = "Clipboard data does not seem to be copied from Microsoft Excel or Microsoft Works!"
