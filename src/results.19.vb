@@ -380,8 +380,8 @@ Partial Public Class results
 
     ''' <summary>
     ''' This inverts converttobf by solving a*x^2 + b*x + (c - s) = 0 for x with the same
-    ''' coefficients. Its band limits are on the converted scale. The first two match converttobf at
-    ''' 2.0 and 3.0 (2.0 gives 2.16; 3.0 gives 3.22).
+    ''' coefficients. Its band limits are on the converted scale. They match converttobf at 2.0,
+    ''' 3.0, 20.0 and 30.0 (2.16, 3.22, 28.22 and 46.53).
     ''' </summary>
     Public Function converttosp(ByVal s As Double) As Double
         s = Math.Round(s, 2)
@@ -391,7 +391,7 @@ Partial Public Class results
             a = -0.125472747 : b = 1.507973167 : c = -0.355312639
         ElseIf s <= 3.22 Then
             a = 0.110942121 : b = 0.527350857 : c = 0.643678995
-        ElseIf s <= 26.4 Then
+        ElseIf s <= 28.22 Then
             a = 0.021898487 : b = 0.965738949 : c = 0.148764899
         ElseIf s <= 46.53 Then
             a = 0.105314961 : b = -3.51355643 : c = 57.15094488
@@ -465,6 +465,11 @@ Partial Public Class results
                         Catch ex As Exception
 
                             MsgBox("Problem:  Could not find the sheet 'Raw Data' inside " & excelFilePath)
+
+                            oBooks.Close(False)
+                            NAR(oBooks)
+                            oExcel.Quit()
+                            NAR(oExcel)
 
                             Exit Sub
 
@@ -557,6 +562,11 @@ Partial Public Class results
 
                         Catch
                             MessageBox.Show("An error occured whilst getting the data")
+                            NAR(oSheets)
+                            oBooks.Close(False)
+                            NAR(oBooks)
+                            oExcel.Quit()
+                            NAR(oExcel)
                             Exit Sub
                         End Try
 
