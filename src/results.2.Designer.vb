@@ -865,7 +865,7 @@ Partial Class results
         'ButtonItem69
         '
         Me.ButtonItem69.Name = "ButtonItem69"
-        Me.ButtonItem69.Shortcuts.Add(DevComponents.DotNetBar.eShortcut.CtrlR)
+        Me.ButtonItem69.Shortcuts.Add(DevComponents.DotNetBar.eShortcut.CtrlShiftR)
         Me.ButtonItem69.Text = "Copy Results Table Back to Master Table"
         '
         'ButtonItem70

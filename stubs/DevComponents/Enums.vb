@@ -153,6 +153,7 @@ Namespace DevComponents.DotNetBar
         CtrlShiftE
         CtrlShiftM
         CtrlShiftP
+        CtrlShiftR
         CtrlShiftT
         CtrlShiftX
         Del
