@@ -40,7 +40,7 @@ Partial Public Class results
                 For Each v As System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
 
                     ' Writes one "name,value" line per setting.
-                    writer.WriteLine(v.Name & "," & v.PropertyValue.ToString)
+                    writer.WriteLine(v.Name & "," & Convert.ToString(v.PropertyValue))
 
                 Next
 
