@@ -499,6 +499,18 @@ Module Module1
         Return x
     End Function
     ''' <summary>
+    ''' Carries the running bank over an entry that a plan skips for odds of zero or less: its slot
+    ''' holds the previous entry's bank, or the start bank on the first entry.
+    ''' </summary>
+    Public Sub carrybank(ByVal j As Integer, ByVal start As Single, ByVal plancum() As Single)
+        If j = 0 Then
+            excelcumarray(j) = start
+        Else
+            excelcumarray(j) = excelcumarray(j - 1)
+        End If
+        plancum(j) = excelcumarray(j)
+    End Sub
+    ''' <summary>
     ''' Always rounds to 2 places, whatever decimalplacevalue is set to.
     ''' </summary>
     Public Function twodec(ByVal x As Single) As Single

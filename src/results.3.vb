@@ -150,7 +150,8 @@ hell8:
             If k = 1 Then
 
                 ' Every row is added to the table, including rows with odds of zero or less.
-                ' Those rows stay blank, and their slots in the plan arrays keep 0.
+                ' Those rows stay blank. Their stake and profit slots keep 0, and their bank
+                ' slots carry the previous bank forward.
                 For Counteri = 0 To UBound(Module1.excelwinarray)
 
                     oRow = table.NewRow()
@@ -249,6 +250,8 @@ hell8:
                         ' that row is processed, so the preview only survives in the spare
                         ' slot after the last row, or in a slot skipped for zero odds.
                         Module1.levelstakearray(Counteri + 1) = Module1.levelnextstake
+                    Else
+                        Module1.carrybank(Counteri, Module1.leveladvstarty, Module1.excellevelcumprofitarray)
                     End If 'odds
                 Next
             End If 'k
@@ -1628,7 +1631,7 @@ hell8:
 
                         ' securemultiplier depends only on the odds band. Odds below so1 use
                         ' one, from so1 up to so2 use two, and so on up to twelve below so12;
-                        ' odds of so13 and above use thirteen. The so thresholds must be in
+                        ' odds of so12 and above use thirteen. The so thresholds must be in
                         ' ascending order for the bands to hold.
                         If Module1.exceloddsarray(Counteri) < Module1.so1 Then
                             securemultiplier = Module1.one
@@ -1666,10 +1669,7 @@ hell8:
                                                                     If Module1.exceloddsarray(Counteri) >= Module1.so11 And Module1.exceloddsarray(Counteri) < Module1.so12 Then
                                                                         securemultiplier = Module1.twelve
                                                                     Else
-                                                                        ' Odds from so12 up to so13 match no band.
-                                                                        ' securemultiplier then keeps the previous row's
-                                                                        ' value, which is 0 before any row has set it.
-                                                                        If Module1.exceloddsarray(Counteri) >= Module1.so13 Then
+                                                                        If Module1.exceloddsarray(Counteri) >= Module1.so12 Then
                                                                             securemultiplier = Module1.thirteen
                                                                         End If
 
@@ -1822,6 +1822,7 @@ hell8:
                             fixedprofit2 = levelstakerunning
                             bankrunning = fixedtarget
                             levelstakerunning = Module1.minmax(levelstakerunning)
+                            levelstakerunning = Module1.setstake(levelstakerunning, Module1.excelhorsearray(Counteri))
                             oRow("Target") = fixedtarget
                         Else
 
@@ -2087,7 +2088,7 @@ hell8:
                                     ' This preview is overwritten when the next row sets its
                                     ' own stake. It only stays in place for a row skipped for
                                     ' zero odds.
-                                    Module1.kellystakearray(Counteri + 1) = ((((Module1.exceloddsarray(Counteri + 1) * (Module1.kellypercent / 100) - 1) / (Module1.exceloddsarray(Counteri) - 1)) * Module1.kellystart) / Module1.kellydivisor)
+                                    Module1.kellystakearray(Counteri + 1) = ((((Module1.exceloddsarray(Counteri + 1) * (Module1.kellypercent / 100) - 1) / (Module1.exceloddsarray(Counteri + 1) - 1)) * Module1.kellystart) / Module1.kellydivisor)
 
                                     Module1.kellystakearray(Counteri + 1) = Module1.minmax(Module1.kellystakearray(Counteri + 1))
                                     If Module1.kellystakearray(Counteri + 1) <= 0 Then
@@ -2425,7 +2426,7 @@ hell8:
                     rootnegnow = 0
                     ' In normal mode, a win crosses off both ends of the list and a loss
                     ' appends the stake. labreverse swaps these two actions.
-                    If Module1.labreverse = False Then
+                    If Module1.labreverse = False And Module1.exceloddsarray(Counteri) > 0 Then
 
 
                         If winlosestring.wtemp = "1" Then
@@ -2486,7 +2487,7 @@ hell8:
                         End If
                     End If
 
-                    If Module1.labreverse = True Then
+                    If Module1.labreverse = True And Module1.exceloddsarray(Counteri) > 0 Then
 
 
                         If Not winlosestring.wtemp = "1" Then
@@ -3539,9 +3540,9 @@ hell8:
 
             Else
                 If Module1.upxinteger = False Then
-                    Module1.infinitenextstake = Module1.minmax(Int(Module1.infinitestartbank / 100) * Module1.infinitepercent)
+                    Module1.infinitenextstake = Module1.minmax(Int(Module1.infinitestartbank / 100 * Module1.infinitepercent))
                 Else
-                    Module1.infinitenextstake = Module1.minmax((twodec(Module1.infinitestartbank / 100)) * Module1.infinitepercent)
+                    Module1.infinitenextstake = Module1.minmax(twodec(Module1.infinitestartbank / 100 * Module1.infinitepercent))
                 End If
 
             End If
@@ -4225,21 +4226,21 @@ hell8:
                                     If Module1.sawlink = True Then
                                         If firstrun = 0 Then
                                             totalproffy = Math.Round((Module1.sawcumprofitarray(Counteri - 1) / 100) * Module1.sawtarget, 2)
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
                                         Else
 
                                             totalproffy = runningproffy + firstprofit
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
 
                                         End If
                                     Else
                                         If firstrun = 0 Then
                                             totalproffy = Math.Round((Module1.sawstart / 100) * Module1.sawtarget, 2)
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
                                         Else
 
                                             totalproffy = runningproffy + firstprofit
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
                                         End If
                                     End If
 
