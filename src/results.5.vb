@@ -122,7 +122,7 @@ Partial Public Class results
                 nextbet = table1.NewRow()
                 table1.Rows.Add(nextbet)
                 ' The row is added before this check, so a race with zero or negative odds
-                ' leaves a blank row and no array entries.
+                ' leaves a blank row and only carries the running bank forward.
                 If exceloddsarray(s) > 0 Then 'strange bug where odds get lost on new data import
                     If dutchmode = True Then
                         ' leveli has to be set to the current race before dutchall is called.
@@ -171,6 +171,8 @@ Partial Public Class results
                     excelcumarray(s) = takemoney(excelcumarray(s), excelhorsearray(s))
                     nextbet.Item("Cum.Profit") = excelcumarray(s)
                     ewlevelcumprofitarray(s) = excelcumarray(s)
+                Else
+                    carrybank(s, ewlevelstartbank, ewlevelcumprofitarray)
                 End If
             Next
         End If
