@@ -108,6 +108,7 @@ Partial Public Class results
                 connectiontext.BackColor = Color.Red
                 connectiontext.ForeColor = Color.Black
             End If
+            Exit Sub
         End Try
 
         ' Leaves without reading prices, so the arrays keep the values from the previous refresh.
@@ -172,7 +173,7 @@ Partial Public Class results
             Dim mysource As New BindingSource
             mysource.DataSource = tablelayout.DefaultView
             market.DataSource = mysource
-            market.FirstDisplayedScrollingRowIndex = scrollpos
+            If scrollpos < market.RowCount Then market.FirstDisplayedScrollingRowIndex = scrollpos
             market.Columns(0).DefaultCellStyle.BackColor = Color.White
             market.Columns(1).DefaultCellStyle.BackColor = Color.LightBlue
             market.Columns(2).DefaultCellStyle.BackColor = Color.Pink
@@ -311,8 +312,9 @@ Partial Public Class results
                 Dim nowindex As Integer = quick.SelectedIndex
                 Dim listnumber As Integer = quick.Items.Count
 
-                Dim date1 As DateTime = textinfo(0)
                 Dim datenow2 As DateTime = Date.Now
+                Dim date1 As DateTime = datenow2
+                If IsDate(textinfo(0)) Then date1 = textinfo(0)
 
 
                 Dim diff2 As TimeSpan
