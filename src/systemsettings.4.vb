@@ -3,10 +3,9 @@ Partial Public Class systemsettings
 	Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Saves every staking plan entry in two independent Try blocks. A failure in the first block
-    ''' does not stop the second, so the form can still close and reload with only part of the first
-    ''' block's values applied. Nothing is rolled back: entries converted before a failing one keep
-    ''' their new values in My.Settings.
+    ''' Saves every staking plan entry in two Try blocks. A failure in the first block leaves the
+    ''' form open and skips the second. Nothing is rolled back: entries converted before a failing
+    ''' one keep their new values in My.Settings.
     ''' </summary>
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         Try
@@ -207,6 +206,7 @@ Partial Public Class systemsettings
             My.Settings.Save()
         Catch
             MessageBox.Show("Unable to update settings as one or more of the settings for Back Part 1 are not a number!")
+            Exit Sub
         End Try
 
         ' labo
@@ -473,8 +473,7 @@ Partial Public Class systemsettings
             recthreebets = My.Settings.recthreebets
             recthreecom = My.Settings.recthreecom
             recthreestake = My.Settings.recthreestake
-            ' Persists every assignment made since the last save. That includes any Part 1
-            ' settings assigned before a Part 1 failure.
+            ' Persists every assignment made since the last save.
             My.Settings.Save()
             ' Close and reload are reached only when the range check passed and all of Part 2
             ' converted. Otherwise the form stays open and the plans are not reloaded.
