@@ -17,7 +17,7 @@ Partial Public Class results
         progress.Show()
         Application.DoEvents()
 
-        Dim events() As Int32
+        Dim events() As Int32 = New Int32() {}
         Dim eventsnames() As String
         Dim currentevent As Int32 = 7
 
@@ -38,9 +38,9 @@ Partial Public Class results
             ReDim Preserve events(j)
             events(j) = row.eventId
             ReDim Preserve eventsnames(j)
-            ' Each child name needs at least four characters, because Substring(0, 4) throws
-            ' otherwise. The four-letter prefix is put in front of every list line.
-            eventsnames(j) = row.eventName.Substring(0, 4)
+            ' The first four characters of the child name, or the whole of a shorter name, are put
+            ' in front of every list line.
+            eventsnames(j) = row.eventName.Substring(0, Math.Min(4, row.eventName.Length))
 
             j = j + 1
         Next
@@ -50,7 +50,7 @@ Partial Public Class results
         Dim myString As String
         ' Maximum is one less than the event count, and Increment stops at Maximum. With 5 events
         ' the bar is full after the fourth, so the 400 ms pause below runs on the last two passes.
-        progress.ProgressBar1.Maximum = events.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(events.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
@@ -110,7 +110,7 @@ Partial Public Class results
         progress.Show()
         Application.DoEvents()
 
-        Dim events() As Int32
+        Dim events() As Int32 = New Int32() {}
         Dim eventsnames() As String
         Dim currentevent As Int32 = 7
 
@@ -130,7 +130,7 @@ Partial Public Class results
             ReDim Preserve events(j)
             events(j) = row.eventId
             ReDim Preserve eventsnames(j)
-            eventsnames(j) = row.eventName.Substring(0, 4)
+            eventsnames(j) = row.eventName.Substring(0, Math.Min(4, row.eventName.Length))
             j = j + 1
         Next
         Dim place As Integer = 0
@@ -138,7 +138,7 @@ Partial Public Class results
         Dim iAvB As Integer = 0
         Dim myString As String
         Dim skip As Boolean = False
-        progress.ProgressBar1.Maximum = events.Length - 1
+        progress.ProgressBar1.Maximum = Math.Max(events.Length - 1, 0)
         progress.ProgressBar1.Minimum = 0
         progress.ProgressBar1.Step = 1
         progress.ProgressBar1.Value = 0
