@@ -599,7 +599,6 @@ Partial Public Class results
                 If openCSVFileDialog1.CheckFileExists And openCSVFileDialog1.CheckPathExists Then
 
                     selectedfile = openCSVFileDialog1.FileName
-                    betfair.autosavefilename = selectedfile
 
                     Dim newdata As DataTable = Nothing
 
@@ -613,6 +612,7 @@ Partial Public Class results
                     bsource.DataSource = newdata.DefaultView
                     BindingNavigator1.BindingSource = bsource
                     Me.Ninput.DataSource = bsource
+                    betfair.autosavefilename = openCSVFileDialog1.FileName
 
                     secondstring = "\"
                     position = InStr(selectedfile, secondstring)
@@ -633,6 +633,8 @@ Partial Public Class results
             End If
         Catch
             MessageBox.Show("Unable to Load File")
+        Finally
+            openCSVFileDialog1.Dispose()
         End Try
 
 
