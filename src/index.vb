@@ -37,9 +37,8 @@ Public Class index
             Next
         Else
             For Each another As String In page.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-                another = another.Replace("""", String.Empty)
                 ' When sepno is 4, sepChar holds a character code, for example "9" for a tab.
-                If sepno = 4 Then lines.Add(another.Split(Chr(sepChar))) Else lines.Add(another.Split(sepChar))
+                If sepno = 4 Then lines.Add(SplitQuoted(another, Chr(sepChar))) Else lines.Add(SplitQuoted(another, sepChar))
             Next
         End If
 

@@ -685,11 +685,9 @@ Partial Public Class results
 
                         s = str.ReadLine()
 
-                        ' All double quotes are removed before splitting, so a separator inside a
-                        ' quoted field still splits that field.
-                        s = s.Replace("""", String.Empty)
-
-                        Dim arr() As String = s.Split(sep)
+                        ' Double quotes are removed while splitting, so a separator inside a quoted
+                        ' field stays part of that field.
+                        Dim arr() As String = SplitQuoted(s, sep)
 
                         ' The column count is fixed by the first line. A later line with more
                         ' fields throws at row(i), and the Catch below shows the message.

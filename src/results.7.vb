@@ -198,17 +198,16 @@ Partial Public Class results
             While objReader.Peek() >= 0
 
                 sLine = objReader.ReadLine
-                ' Quotes are stripped, not parsed, so a separator inside a quoted field still
-                ' splits that field.
-                sLine = sLine.Replace(Chr(34), String.Empty)
+                ' Quotes are removed while splitting, so a separator inside a quoted value stays
+                ' part of that value.
 
 
                 ' As in saving, sepno 4 means sepChar holds a character code rather than the
                 ' separator itself, unless the caller passed the comma for a RENTELIO file.
                 If sepno = 4 And sepChar <> "," Then
-                    arrList = sLine.Split(Chr(sepChar))
+                    arrList = SplitQuoted(sLine, Chr(sepChar))
                 Else
-                    arrList = sLine.Split(sepChar)
+                    arrList = SplitQuoted(sLine, sepChar)
                 End If
 
 
