@@ -223,10 +223,11 @@ Partial Public Class results
 
                                 Try
                                     ' If a name is rejected, for example a duplicate, the message
-                                    ' is shown and that column is skipped. The table then has
-                                    ' fewer columns than the header has fields.
+                                    ' is shown and the column gets a generated name, so the table
+                                    ' keeps one column for each header field.
                                     tb.Columns.Add(CStr(arrList.GetValue(l)))
                                 Catch
+                                    tb.Columns.Add()
                                     MessageBox.Show("Data is unrecognisable. Please send your file to support@help.example for further help.")
 
                                 End Try
