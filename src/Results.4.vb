@@ -172,6 +172,8 @@ Partial Public Class results
 
                         ' Copied here because the next plan's block re-dims excelcumarray.
                         excellaylevelcumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, laylevelstart, excellaylevelcumprofitarray)
                     End If
                 Next
             End If
@@ -286,6 +288,8 @@ Partial Public Class results
                         dr("Cum.Profit") = excelcumarray(j)
 
                         layliabcumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, layliabstart, layliabcumprofitarray)
                     End If
                 Next
             End If
@@ -506,6 +510,8 @@ Partial Public Class results
                         dr("Cum.Profit") = excelcumarray(j)
 
                         laymixedcumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, laymixstart, laymixedcumprofitarray)
                     End If
                 Next
             End If
@@ -666,6 +672,8 @@ Partial Public Class results
 
                         End If
 
+                    Else
+                        carrybank(j, layperliabilitybank, layperliabcumprofitarray)
                     End If
 
                 Next
@@ -834,6 +842,8 @@ Partial Public Class results
                             laypercentagenextstake = laypercentagestakearray(j + 1)
                         End Try
 
+                    Else
+                        carrybank(j, laypercentagestart, laypercentagecumprofitarray)
                     End If
 
                 Next
@@ -1499,6 +1509,8 @@ Partial Public Class results
                         layladderstakearray(j + 1) = layladderstake1
                         layladdernextstake = layladderstakearray(j + 1)
 
+                    Else
+                        carrybank(j, layladderstart, layladdercumprofitarray)
                     End If
 
                 Next
@@ -1645,6 +1657,8 @@ Partial Public Class results
                         ' entries with odds of zero or below leave it unchanged.
                         laykellystake = laykellycumprofitarray(j)
 
+                    Else
+                        carrybank(j, laykellybank, laykellycumprofitarray)
                     End If
 
                     If Not excelwinarray(j) = Nothing Then
@@ -1836,6 +1850,8 @@ Partial Public Class results
                         dr("Cum.Profit") = excelcumarray(j)
 
                         lay14cumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, lay14start, lay14cumprofitarray)
                     End If
 
                     ' The series bank is re-based to the running bank only when no deficit is
@@ -2161,6 +2177,8 @@ Partial Public Class results
 
                         layhiprocumprofitarray(j) = excelcumarray(j)
 
+                    Else
+                        carrybank(j, layhiprostartbank, layhiprocumprofitarray)
                     End If
                     ' The forecast follows the same state rules as the top of the loop, so it
                     ' matches the stake the next entry will compute.
@@ -2437,6 +2455,8 @@ Partial Public Class results
                             End If
                         End If
 
+                    Else
+                        carrybank(j, layperrecstart, layperreccumprofitarray)
                     End If
                     ' The forecast uses the same three cases as the stake at the top of the loop:
                     ' base, held, or recalculated from the deficit.
@@ -2594,6 +2614,8 @@ Partial Public Class results
 
                         laylabocumprofitarray(j) = excelcumarray(j)
 
+                    Else
+                        carrybank(j, laylabstart, laylabocumprofitarray)
                     End If
 
                     Dim ash As Integer
@@ -2995,6 +3017,8 @@ Partial Public Class results
                             xyznextstake = 0
                         End Try
 
+                    Else
+                        carrybank(j, layxyzstart, layxyzcumprofitarray)
                     End If
 
                 Next
@@ -3172,6 +3196,8 @@ Partial Public Class results
                         Catch
                             layupdownnextstake = 0
                         End Try
+                    Else
+                        carrybank(j, layupdownstart, layupdowncumprofitarray)
                     End If
 
                 Next
@@ -3907,6 +3933,8 @@ Partial Public Class results
                             laygoffstakearray(j + 1) = laygoffnextstake
                         End Try
 
+                    Else
+                        carrybank(j, laygoffstart, laygoffcumprofitarray)
                     End If
 
                 Next

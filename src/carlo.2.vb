@@ -138,6 +138,8 @@ Partial Module carlo
 
 
                         excellaylevelcumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, laylevelstart, excellaylevelcumprofitarray)
                     End If
                 Next
             End If
@@ -220,6 +222,8 @@ Partial Module carlo
                         excelcumarray(reccount) = takemoney(excelcumarray(reccount), excelhorsearray(reccount))
 
                         layliabcumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, layliabstart, layliabcumprofitarray)
                     End If
                 Next
             End If
@@ -404,6 +408,8 @@ Partial Module carlo
 
 
                         laymixedcumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, laymixstart, laymixedcumprofitarray)
                     End If
                 Next
             End If
@@ -531,6 +537,8 @@ Partial Module carlo
                         End If
 
 
+                    Else
+                        carrybank(reccount, layperliabilitybank, layperliabcumprofitarray)
                     End If
                 Next
             End If
@@ -661,6 +669,8 @@ Partial Module carlo
                         End Try
 
 
+                    Else
+                        carrybank(reccount, laypercentagestart, laypercentagecumprofitarray)
                     End If
                 Next
             End If
@@ -1325,6 +1335,8 @@ Partial Module carlo
                         End Try
                         layladderstakearray(reccount + 1) = layladder4
                         layladdernextstake = layladderstakearray(reccount + 1)
+                    Else
+                        carrybank(reccount, layladderstart, layladdercumprofitarray)
                     End If
 
                 Next
@@ -1446,6 +1458,8 @@ Partial Module carlo
 
                         laykellycumprofitarray(reccount) = excelcumarray(reccount)
                         laykellybank1 = laykellycumprofitarray(reccount)
+                    Else
+                        carrybank(reccount, laykellybank, laykellycumprofitarray)
                     End If
                     If Not excelwinarray(reccount) = Nothing Then
                         Try
@@ -1603,6 +1617,8 @@ Partial Module carlo
 
 
                         lay14cumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, lay14start, lay14cumprofitarray)
                     End If
                     ' The base bank only moves when there is no deficit. With lay14lastbet it
                     ' moves only on rows marked "<LB>"; without it, it moves on every row after
@@ -1902,6 +1918,8 @@ Partial Module carlo
 
                         layhiprocumprofitarray(reccount) = excelcumarray(reccount)
 
+                    Else
+                        carrybank(reccount, layhiprostartbank, layhiprocumprofitarray)
                     End If
                     ' The preview follows the same three states, so the next stake matches what
                     ' the next pass will stake.
@@ -2135,6 +2153,8 @@ Partial Module carlo
                                 layperrecstart1 = layperrecstart1
                             End If
                         End If
+                    Else
+                        carrybank(reccount, layperrecstart, layperreccumprofitarray)
                     End If
                     ' The preview follows the same base and recovery rules for the bet after this
                     ' row.
@@ -2261,6 +2281,8 @@ Partial Module carlo
                         excelcumarray(reccount) = takemoney(excelcumarray(reccount), excelhorsearray(reccount))
 
                         laylabocumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, laylabstart, laylabocumprofitarray)
                     End If
                     Dim laylabtempcount As Integer = 0
                     ' In normal mode a win removes both ends of the list and a loss appends the
@@ -2593,6 +2615,8 @@ Partial Module carlo
                         Catch
                             xyznextstake = 0
                         End Try
+                    Else
+                        carrybank(reccount, layxyzstart, layxyzcumprofitarray)
                     End If
                 Next
             End If
@@ -2715,6 +2739,8 @@ Partial Module carlo
                         Catch
                             layupdownnextstake = 0
                         End Try
+                    Else
+                        carrybank(reccount, layupdownstart, layupdowncumprofitarray)
                     End If
                 Next
             End If
@@ -3473,6 +3499,8 @@ Partial Module carlo
                         End Try
 
 
+                    Else
+                        carrybank(reccount, laygoffstart, laygoffcumprofitarray)
                     End If
                 Next
             End If

@@ -208,6 +208,8 @@ Partial Module carlo
                         ' This writes into slot z + 1. On the last row that is the spare slot.
                         ' Otherwise the next row replaces it with its own stake.
                         levelstakearray(z + 1) = levelnextstake
+                    Else
+                        carrybank(z, leveladvstarty, excellevelcumprofitarray)
                     End If
                 Next
             End If
@@ -562,6 +564,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         fibonaccicumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, fibstart, fibonaccicumprofitarray)
                     End If
                 Next
             End If
@@ -681,6 +685,8 @@ Partial Module carlo
                         percentagenextstake = (percentagelev / 100) * percentagestakepercent
                         percentagenextstake = minmax(percentagenextstake)
                         percentagestakearray(z + 1) = percentagenextstake
+                    Else
+                        carrybank(z, percentagestart, percentagecumprofitarray)
                     End If
                 Next
             End If
@@ -928,6 +934,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         procumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, proadvancedbank, procumprofitarray)
                     End If
                 Next
             End If
@@ -1018,6 +1026,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         seccumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, secstart, seccumprofitarray)
                     End If
                 Next
             End If
@@ -1155,6 +1165,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         fixcumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, advfixed2, fixcumprofitarray)
                     End If
                 Next
             End If
@@ -1248,6 +1260,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         kellycumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, kellystart, kellycumprofitarray)
                     End If
                 Next
             End If
@@ -1313,6 +1327,8 @@ Partial Module carlo
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         rootcumprofitarray(z) = excelcumarray(z)
 
+                    Else
+                        carrybank(z, rootstart, rootcumprofitarray)
                     End If
                     ' In mode 1, rootadd is the square root of the profit above the start, or 0
                     ' when there is none. In mode 2 it is the square root of the whole bank.
@@ -1415,6 +1431,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         labocumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, labstart, labocumprofitarray)
                     End If
                     cum = 0
 
@@ -1657,6 +1675,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         retirecumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, retirestartbank, retirecumprofitarray)
                     End If
                     ' Each full 200 by which the bank stands above retbank adds 10 to both the
                     ' base target and the current target, and moves retbank up 200. Example:
@@ -1818,6 +1838,8 @@ Partial Module carlo
                                 bookiestakearray(z + 1) = minmax(bookienextstake)
                             End If
                         End If
+                    Else
+                        carrybank(z, bookiebank, bookiecumprofitarray)
                     End If
                 Next
             End If
@@ -1998,6 +2020,8 @@ Partial Module carlo
                         Catch
                             xyznextstake = 0
                         End Try
+                    Else
+                        carrybank(z, xyzstart, xyzcumprofitarray)
                     End If
                 Next
             End If
@@ -2629,6 +2653,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         sawcumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, sawstart, sawcumprofitarray)
                     End If
                 Next
             End If
@@ -2770,6 +2796,8 @@ Partial Module carlo
                         Catch
                             rollnextstake = 0
                         End Try
+                    Else
+                        carrybank(z, rollbank, rollcumprofitarray)
                     End If
                 Next
             End If
@@ -2914,6 +2942,8 @@ Partial Module carlo
                         Catch
                             rt2nextstake = 0
                         End Try
+                    Else
+                        carrybank(z, rt21, rt2cumprofitarray)
                     End If
                 Next
             End If
@@ -3087,6 +3117,8 @@ Partial Module carlo
                                 htnextstake = 0
                             End Try
                         End If
+                    Else
+                        carrybank(z, ht1, htcumprofitarray)
                     End If
                 Next
             End If
@@ -3257,6 +3289,8 @@ Partial Module carlo
                                 recbank = recbank
                             End If
                         End If
+                    Else
+                        carrybank(z, recthreestart, rt3cumprofitarray)
                     End If
                     If excelwinarray(z) = Nothing = False Then
                         Try

@@ -917,6 +917,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.fibonaccicumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.fibstart, Module1.fibonaccicumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -1115,6 +1117,8 @@ hell8:
 
                         Module1.percentagenextstake = Module1.minmax(Module1.percentagenextstake)
                         Module1.percentagestakearray(Counteri + 1) = Module1.percentagenextstake
+                    Else
+                        Module1.carrybank(Counteri, Module1.percentagestart, Module1.percentagecumprofitarray)
                     End If 'odds
 
                 Next Counteri
@@ -1564,6 +1568,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.procumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.proadvancedbank, Module1.procumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -1739,6 +1745,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.seccumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.secstart, Module1.seccumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -1960,6 +1968,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.fixcumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.advfixed2, Module1.fixcumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -2117,6 +2127,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.kellycumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.kellystart, Module1.kellycumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -2235,6 +2247,8 @@ hell8:
                         Module1.excelcumarray(Counteri) = Module1.takemoney(Module1.excelcumarray(Counteri), Module1.excelhorsearray(Counteri))
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.rootcumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
+                    Else
+                        Module1.carrybank(Counteri, Module1.rootstart, Module1.rootcumprofitarray)
                     End If
 
                     ' squareglobal 1 takes the square root of the profit above rootstart;
@@ -2422,6 +2436,8 @@ hell8:
                         Module1.excelcumarray(Counteri) = Module1.takemoney(Module1.excelcumarray(Counteri), Module1.excelhorsearray(Counteri))
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.labocumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
+                    Else
+                        Module1.carrybank(Counteri, Module1.labstart, Module1.labocumprofitarray)
                     End If
                     rootnegnow = 0
                     ' In normal mode, a win crosses off both ends of the list and a loss
@@ -2834,6 +2850,8 @@ hell8:
                         Module1.retirecumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.retirestartbank, Module1.retirecumprofitarray)
                     End If
 
                     ' Each full 200 of bank above lossame raises both targets by 10 and moves
@@ -3073,6 +3091,8 @@ hell8:
 
                             End If
                         End If
+                    Else
+                        Module1.carrybank(Counteri, Module1.bookiebank, Module1.bookiecumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -3321,6 +3341,8 @@ hell8:
                         Catch
                             Module1.xyznextstake = 0
                         End Try
+                    Else
+                        Module1.carrybank(Counteri, Module1.xyzstart, Module1.xyzcumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -4002,6 +4024,8 @@ hell8:
                                 recstart = recstart
                             End If
                         End If
+                    Else
+                        Module1.carrybank(Counteri, Module1.recstart, Module1.reccumprofitarray)
                     End If 'odds
 
 
@@ -4267,6 +4291,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.sawcumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.sawstart, Module1.sawcumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -4480,6 +4506,8 @@ hell8:
                             Module1.rollnextstake = 0
                         End Try
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.rollbank, Module1.rollcumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -4707,6 +4735,8 @@ hell8:
                             Module1.rt2nextstake = 0
                         End Try
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.rt21, Module1.rt2cumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -4986,6 +5016,8 @@ hell8:
 
                         End If
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.ht1, Module1.htcumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -5247,6 +5279,8 @@ hell8:
                             End If
                         End If
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.recthreestart, Module1.rt3cumprofitarray)
                     End If  'odds
                     If Not Module1.excelwinarray(Counteri) = Nothing Then
 
