@@ -2448,7 +2448,7 @@ Partial Module carlo
                             losstotal = nsumr + winlose
                             recstakecounter = recstakecounter + 1
                             reccycles3 = 0
-                            If recstakecounter - 1 = reccycle Then
+                            If recstakecounter = reccycle Then
                                 recstakecounter = 0
                                 reccycles3 = 0
                                 nsumr = 0

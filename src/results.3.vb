@@ -3978,9 +3978,9 @@ hell8:
                                     runningnumbers = 0
 
 
-                                    ' On later rows, the series is abandoned when
-                                    ' recoverylines is one past reccycle.
-                                    If recoverylines - 1 = Module1.reccycle Then
+                                    ' On later rows too, reaching reccycle losses abandons
+                                    ' the series.
+                                    If recoverylines = Module1.reccycle Then
                                         recoverylines = 0
                                         runningnumbers = 0
                                         rectotalrun = 0
