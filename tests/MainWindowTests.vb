@@ -307,6 +307,18 @@ Public Class MainWindowTests
         Assert.Equal({"1.25", "-2"}, Column("Profit"))
         r.ListBox1.SelectedIndex = 1
         Assert.Equal({"101.55", "99.55"}, Column("Cum.Profit"))
+        ' A bet with no odds carries each plan's bank over it. At 40 a 3% Lay Kelly has no edge, so
+        ' the lay stakes 0 and the winner costs nothing. An <LB> mark on the first bet re-bases
+        ' Lay % Up Down on its start bank.
+        LoadBets("Alpha <LB>,40,1", "Void,0,L", "Bravo,3,L")
+        Assert.Equal(Module1.percentagecumprofitarray(0), Module1.percentagecumprofitarray(1))
+        r.SuperTabControl2.SelectedTabIndex = 1
+        Assert.Equal(Module1.layliabcumprofitarray(0), Module1.layliabcumprofitarray(1))
+        Assert.Equal(0.0F, Module1.laykellyprofitarray(0))
+        Module1.layupdownlb = True
+        r.Button6.PerformClick()
+        r.ListBox2.SelectedItem = "Lay % Up Down"
+        Assert.Equal(3, Shown.Rows.Count)
     End Sub
 
     <Fact>
