@@ -906,9 +906,9 @@ Partial Public Class results
                             todaybank = laymariabank
                             yesterbank = todaybank
                         Else
-                            Dim shit3 As Single = j Mod betnum
+                            Dim reviewpos As Single = j Mod betnum
 
-                            If shit3 = 0 Then
+                            If reviewpos = 0 Then
                                 yesterbank = laymariacumprofitarray(j - 1)
 
                                 If yesterbank > todaybank Then
@@ -1224,9 +1224,9 @@ Partial Public Class results
                             todaybanktemp = laymariabank
                             yesterbanktemp = todaybanktemp
                         Else
-                            Dim shit3 As Single = (j + 1) Mod betnum
+                            Dim reviewpos As Single = (j + 1) Mod betnum
 
-                            If shit3 = 0 Then
+                            If reviewpos = 0 Then
                                 yesterbanktemp = laymariacumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
@@ -1728,7 +1728,7 @@ Partial Public Class results
             Dim lay14profit As Single
             Dim serieslose As Single
 
-            Dim lay14shit As Single
+            Dim lay14stake As Single
 
             Dim dt As New System.Data.DataTable("Lay 1-4")
             layresults.Tables.Add(dt)
@@ -1742,7 +1742,7 @@ Partial Public Class results
             dt.Columns.Add("Series Defecit", GetType(Single))
             dt.Columns.Add("Cum.Profit", GetType(Single))
 
-            lay14shit = 1
+            lay14stake = 1
             lay14counter = 1
 
             If i = 1 Then
@@ -1758,7 +1758,7 @@ Partial Public Class results
                         dr("No.") = j + 1
 
                         If j = 0 Then
-                            lay14shit = lay14series / 100 * lay14per
+                            lay14stake = lay14series / 100 * lay14per
                         End If
 
                         ' While a series is in deficit the base stake is multiplied by
@@ -1766,17 +1766,17 @@ Partial Public Class results
                         ' gives 10, then 20, 30 and 40 after one, two and three losses, never more
                         ' than 40.
                         If serieslose < 0 Then
-                            lay14shit = lay14counter * (lay14series / 100 * lay14per)
+                            lay14stake = lay14counter * (lay14series / 100 * lay14per)
                         Else
-                            lay14shit = lay14series / 100 * lay14per
+                            lay14stake = lay14series / 100 * lay14per
                         End If
 
-                        lay14shit = layminmax(lay14shit, exceloddsarray(j))
-                        lay14shit = setstake(lay14shit, excelhorsearray(j))
+                        lay14stake = layminmax(lay14stake, exceloddsarray(j))
+                        lay14stake = setstake(lay14stake, excelhorsearray(j))
                         wtemp = excelwinarray(j)
                         wtemp = layiswin(wtemp)
                         If j = 0 And wtemp <> "1" Then
-                            lay14profit = lay14shit
+                            lay14profit = lay14stake
                             excelprofitarray(j) = profit(lay14profit)
                             lay14counter = lay14counter
                             If serieslose > 0 Then
@@ -1786,7 +1786,7 @@ Partial Public Class results
                             End If
 
                         ElseIf j = 0 And wtemp = "1" Then
-                            lay14profit = -(exceloddsarray(j) * lay14shit - lay14shit)
+                            lay14profit = -(exceloddsarray(j) * lay14stake - lay14stake)
                             excelprofitarray(j) = decplace(lay14profit)
                             ' raise the stake multiplier, up to 4
                             If lay14counter < 4 Then
@@ -1797,7 +1797,7 @@ Partial Public Class results
                             ' zero or above the deficit clears and the multiplier returns to 1.
                             serieslose = decplace(lay14profit) + serieslose
                         ElseIf wtemp <> "1" Then
-                            lay14profit = lay14shit
+                            lay14profit = lay14stake
                             excelprofitarray(j) = profit(lay14profit)
                             lay14counter = lay14counter
                             If serieslose > 0 Then
@@ -1807,7 +1807,7 @@ Partial Public Class results
                             End If
 
                         Else
-                            lay14profit = -(exceloddsarray(j) * lay14shit - lay14shit)
+                            lay14profit = -(exceloddsarray(j) * lay14stake - lay14stake)
                             excelprofitarray(j) = decplace(lay14profit)
                             ' raise the stake multiplier, up to 4
                             If lay14counter < 4 Then
@@ -1834,7 +1834,7 @@ Partial Public Class results
                         dr("Series Defecit") = laymarianextstake
                         dr("Profit") = excelprofitarray(j)
                         lay14profitarray(j) = excelprofitarray(j)
-                        lay14stakearray(j) = lay14shit
+                        lay14stakearray(j) = lay14stake
                         dr("Stake") = lay14stakearray(j)
                         'Cumulative bank
 
@@ -2810,8 +2810,8 @@ Partial Public Class results
             Dim xyzlose As Integer = 0
             xyzlose = layxyzlose
 
-            Dim shit As Integer
-            shit = 0
+            Dim layxyzpos As Integer
+            layxyzpos = 0
 
             ' Each stake is the current series multiple times this base unit. Example: multiples
             ' 1, 2, 3 with a base of 10 give stakes of 10, 20 or 30.
@@ -2843,8 +2843,8 @@ Partial Public Class results
                         dr("WinLose") = excelwinarray(j)
                         dr(hlabel) = excelhorsearray(j)
                         dr("No.") = j + 1
-                        dr("Multiple") = layxyzseries(shit)
-                        delaystake = layxyzseries(shit) * delaystart
+                        dr("Multiple") = layxyzseries(layxyzpos)
+                        delaystake = layxyzseries(layxyzpos) * delaystart
                         delaystake = layminmax(delaystake, exceloddsarray(j))
                         delaystake = setstake(delaystake, excelhorsearray(j))
                         wtemp = excelwinarray(j)
@@ -2860,32 +2860,32 @@ Partial Public Class results
                             ' −2, 5 → −3, 6 stays, 7 back to the start. Any other value leaves the
                             ' index unchanged.
                             If xseries = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xseries = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xseries = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xseries = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xseries = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xseries = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xseries = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xseries = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
                             ' The index is clamped at 0 below and wraps to 0 at or past the end,
                             ' so a forward step from near the end restarts the series. Example:
                             ' length 3, index 2, step +2 gives 4, which wraps to 0.
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
 
                         ElseIf j = 0 And wtemp = "1" Then
@@ -2896,29 +2896,29 @@ Partial Public Class results
                             layxyzstakearray(j) = delaystake
 
                             If xyzlose = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xyzlose = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xyzlose = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xyzlose = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xyzlose = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xyzlose = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xyzlose = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xyzlose = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
 
                         ElseIf wtemp <> "1" Then
@@ -2928,29 +2928,29 @@ Partial Public Class results
                             layxyzstakearray(j) = delaystake
 
                             If xseries = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xseries = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xseries = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xseries = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xseries = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xseries = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xseries = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xseries = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
                         Else
                             profitnum1 = -(exceloddsarray(j) * delaystake - delaystake)
@@ -2959,29 +2959,29 @@ Partial Public Class results
                             layxyzstakearray(j) = delaystake
 
                             If xyzlose = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xyzlose = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xyzlose = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xyzlose = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xyzlose = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xyzlose = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xyzlose = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xyzlose = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
 
                         End If
@@ -3006,7 +3006,7 @@ Partial Public Class results
 
                         Try
                             'stake
-                            layxyznextstake = layxyzseries(shit) * delaystart
+                            layxyznextstake = layxyzseries(layxyzpos) * delaystart
 
                             Try
                                 layxyznextstake = layminmax(layxyznextstake, exceloddsarray(j + 1))
@@ -3254,9 +3254,9 @@ Partial Public Class results
                         Else
                             ' Same review rule as the Maria plan; laymarialiabdaysbets must be
                             ' non-zero, since Integer Mod by zero throws.
-                            Dim shit3 As Single = j Mod betnum
+                            Dim reviewpos As Single = j Mod betnum
 
-                            If shit3 = 0 Then
+                            If reviewpos = 0 Then
                                 yesterbank = laymarialiabcumprofitarray(j - 1)
 
                                 If yesterbank > todaybank Then
@@ -3565,9 +3565,9 @@ Partial Public Class results
                             todaybanktemp = laymarialiabbank
                             yesterbanktemp = todaybanktemp
                         Else
-                            Dim shit3 As Single = (j + 1) Mod betnum
+                            Dim reviewpos As Single = (j + 1) Mod betnum
 
-                            If shit3 = 0 Then
+                            If reviewpos = 0 Then
                                 yesterbanktemp = laymarialiabcumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
