@@ -307,7 +307,6 @@ Partial Module carlo
                                     laymixed3 = -((exceloddsarray(reccount) * liabtemp) - liabtemp)
                                     excelprofitarray(reccount) = decplace(laymixed3)
                                 End If
-                                Dim bojcounter7 As Single = excelprofitarray(reccount)
 
 
                                 laymixedprofitarray(reccount) = excelprofitarray(reccount)
@@ -375,7 +374,6 @@ Partial Module carlo
                                     laymixed3 = -((exceloddsarray(reccount) * liabtemp) - liabtemp)
                                     excelprofitarray(reccount) = decplace(laymixed3)
                                 End If
-                                Dim bojcounter7 As Single = laymixed3
 
                                 laymixedprofitarray(reccount) = excelprofitarray(reccount)
                                 laymixedstakearray(reccount) = liabtemp
@@ -434,7 +432,7 @@ Partial Module carlo
             ReDim layperliabcumprofitarray(count2)
             Dim layperliabilityamount As Single = 0
             Dim layperliabilitybank2 As Single = 0
-            Dim bojcounter7 As Single
+            Dim profitnum1 As Single
 
             If e = 1 Then
                 For reccount As Integer = 0 To UBound(excelwinarray)
@@ -455,20 +453,20 @@ Partial Module carlo
                         wtemp = winlosestring.layiswin(wtemp)
                         If reccount = 0 And Not wtemp = "1" Then
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = layperliabstakearray(reccount)
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = layperliabstakearray(reccount)
+                            excelprofitarray(reccount) = profit(profitnum1)
                         ElseIf reccount = 0 And wtemp = "1" Then
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         ElseIf Not wtemp = "1" Then
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = layperliabstakearray(reccount)
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = layperliabstakearray(reccount)
+                            excelprofitarray(reccount) = profit(profitnum1)
                         Else
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         End If
 
                         layperliabprofitarray(reccount) = excelprofitarray(reccount)
@@ -573,23 +571,23 @@ Partial Module carlo
                         laypercentagestake3 = setstake(laypercentagestake3, excelhorsearray(reccount))
                         wtemp = excelwinarray(reccount)
                         wtemp = winlosestring.layiswin(wtemp)
-                        Dim bojcounter7 As Single
+                        Dim profitnum1 As Single
                         If reccount = 0 And Not wtemp = "1" Then
-                            bojcounter7 = laypercentagestake3
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = laypercentagestake3
+                            excelprofitarray(reccount) = profit(profitnum1)
                             laypercentagestakearray(reccount) = laypercentagestake3
                         ElseIf reccount = 0 And wtemp = "1" Then
                             laypercentagestakearray(reccount) = laypercentagestake3
-                            bojcounter7 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         ElseIf Not wtemp = "1" Then
-                            bojcounter7 = laypercentagestake3
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = laypercentagestake3
+                            excelprofitarray(reccount) = profit(profitnum1)
                             laypercentagestakearray(reccount) = laypercentagestake3
                         Else
                             laypercentagestakearray(reccount) = laypercentagestake3
-                            bojcounter7 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         End If
 
                         laypercentageprofitarray(reccount) = excelprofitarray(reccount)
@@ -1596,9 +1594,6 @@ Partial Module carlo
                         End If
 
 
-                        Dim bojcounter7 As Single = lay14recbank
-
-                        bojcounter7 = Math.Round(bojcounter7, decimalplacevalue)
 
 
                         lay14profitarray(reccount) = excelprofitarray(reccount)
@@ -2125,8 +2120,6 @@ Partial Module carlo
                             End If
                         End If
 
-                        Dim bojcounter7 As Single = layperrectemprec1
-                        bojcounter7 = Math.Round(bojcounter7, decimalplacevalue)
 
                         layperrecprofitarray(reccount) = excelprofitarray(reccount)
 
@@ -2307,17 +2300,17 @@ Partial Module carlo
                                 ' [2,3,4,5,7] becomes [3,4,5].
                                 laylabtemplist(0) = Nothing
                                 laylabtemplist(laylabtempcount) = Nothing
-                                Dim bojterpppp((laylabtempcount - 2)) As Integer
-                                Dim laylabbojcounter1 As Integer = 0
+                                Dim laylabshortlist((laylabtempcount - 2)) As Integer
+                                Dim laylabshortcount As Integer = 0
                                 For laylabi As Integer = 0 To UBound(laylabtemplist)
                                     If Not laylabtemplist(laylabi) = Nothing Then
-                                        bojterpppp(laylabbojcounter1) = laylabtemplist(laylabi)
-                                        laylabbojcounter1 = laylabbojcounter1 + 1
+                                        laylabshortlist(laylabshortcount) = laylabtemplist(laylabi)
+                                        laylabshortcount = laylabshortcount + 1
                                     End If
                                 Next
-                                ReDim laylabtemplist(bojterpppp.Length - 1)
+                                ReDim laylabtemplist(laylabshortlist.Length - 1)
 
-                                bojterpppp.CopyTo(laylabtemplist, 0)
+                                laylabshortlist.CopyTo(laylabtemplist, 0)
                             End If
                         End If
                         ' A loss appends the last stake. For example, [2,3,4,5] after losing 7
@@ -2345,17 +2338,17 @@ Partial Module carlo
                             Else
                                 laylabtemplist(0) = Nothing
                                 laylabtemplist(laylabtempcount) = Nothing
-                                Dim bojterpppp((laylabtempcount - 2)) As Integer
-                                Dim laylabbojcounter1 As Integer = 0
+                                Dim laylabshortlist((laylabtempcount - 2)) As Integer
+                                Dim laylabshortcount As Integer = 0
                                 For laylabi As Integer = 0 To UBound(laylabtemplist)
                                     If Not laylabtemplist(laylabi) = Nothing Then
-                                        bojterpppp(laylabbojcounter1) = laylabtemplist(laylabi)
-                                        laylabbojcounter1 = laylabbojcounter1 + 1
+                                        laylabshortlist(laylabshortcount) = laylabtemplist(laylabi)
+                                        laylabshortcount = laylabshortcount + 1
                                     End If
                                 Next
-                                ReDim laylabtemplist(bojterpppp.Length - 1)
+                                ReDim laylabtemplist(laylabshortlist.Length - 1)
 
-                                bojterpppp.CopyTo(laylabtemplist, 0)
+                                laylabshortlist.CopyTo(laylabtemplist, 0)
                             End If
                         End If
                         If Not wtemp = "1" Then
@@ -2473,8 +2466,8 @@ Partial Module carlo
                         wtemp = winlosestring.layiswin(wtemp)
 
                         If reccount = 0 And Not wtemp = "1" Then
-                            Dim bojcounter24 As Single = layxyzbet
-                            excelprofitarray(reccount) = profit(bojcounter24)
+                            Dim profitnum1 As Single = layxyzbet
+                            excelprofitarray(reccount) = profit(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
                             ' Codes 0, 1 and 2 move the position forward 1, 2 or 3, codes 3, 4 and
                             ' 5 move it back 1, 2 or 3, code 6 stays, and code 7 restarts at 0.
@@ -2506,8 +2499,8 @@ Partial Module carlo
                                 xyzcounter = 0
                             End If
                         ElseIf reccount = 0 And wtemp = "1" Then
-                            Dim bojcounter24 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
-                            excelprofitarray(reccount) = decplace(bojcounter24)
+                            Dim profitnum1 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
+                            excelprofitarray(reccount) = decplace(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
                             If xyzlose = 0 Then
                                 xyzcounter = xyzcounter + 1
@@ -2533,8 +2526,8 @@ Partial Module carlo
                                 xyzcounter = 0
                             End If
                         ElseIf Not wtemp = "1" Then
-                            Dim bojcounter24 As Single = layxyzbet
-                            excelprofitarray(reccount) = profit(bojcounter24)
+                            Dim profitnum1 As Single = layxyzbet
+                            excelprofitarray(reccount) = profit(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
 
                             If xyzwin = 0 Then
@@ -2561,8 +2554,8 @@ Partial Module carlo
                                 xyzcounter = 0
                             End If
                         Else
-                            Dim bojcounter24 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
-                            excelprofitarray(reccount) = decplace(bojcounter24)
+                            Dim profitnum1 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
+                            excelprofitarray(reccount) = decplace(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
                             If xyzlose = 0 Then
                                 xyzcounter = xyzcounter + 1
