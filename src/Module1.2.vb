@@ -499,11 +499,44 @@ Module Module1
         Return x
     End Function
     ''' <summary>
+    ''' Carries the running bank over an entry that a plan skips for odds of zero or less: its slot
+    ''' holds the previous entry's bank, or the start bank on the first entry.
+    ''' </summary>
+    Public Sub carrybank(ByVal j As Integer, ByVal start As Single, ByVal plancum() As Single)
+        If j = 0 Then
+            excelcumarray(j) = start
+        Else
+            excelcumarray(j) = excelcumarray(j - 1)
+        End If
+        plancum(j) = excelcumarray(j)
+    End Sub
+    ''' <summary>
     ''' Always rounds to 2 places, whatever decimalplacevalue is set to.
     ''' </summary>
     Public Function twodec(ByVal x As Single) As Single
         x = Math.Round(x, 2)
         Return x
+    End Function
+    ''' <summary>
+    ''' Splits a delimited line on the first character of sep. Double quotes are dropped, and a
+    ''' separator between them stays part of the value: a,"b,c",d gives a / b,c / d.
+    ''' </summary>
+    Public Function SplitQuoted(ByVal line As String, ByVal sep As String) As String()
+        Dim fields As New System.Collections.Generic.List(Of String)
+        Dim current As New System.Text.StringBuilder
+        Dim inQuotes As Boolean = False
+        For Each c As Char In line
+            If c = """"c Then
+                inQuotes = Not inQuotes
+            ElseIf Not inQuotes AndAlso sep.Length > 0 AndAlso c = sep(0) Then
+                fields.Add(current.ToString())
+                current.Length = 0
+            Else
+                current.Append(c)
+            End If
+        Next
+        fields.Add(current.ToString())
+        Return fields.ToArray()
     End Function
     '***************** 1326 ********************************************************
 

@@ -172,6 +172,8 @@ Partial Public Class results
 
                         ' Copied here because the next plan's block re-dims excelcumarray.
                         excellaylevelcumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, laylevelstart, excellaylevelcumprofitarray)
                     End If
                 Next
             End If
@@ -286,6 +288,8 @@ Partial Public Class results
                         dr("Cum.Profit") = excelcumarray(j)
 
                         layliabcumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, layliabstart, layliabcumprofitarray)
                     End If
                 Next
             End If
@@ -410,7 +414,7 @@ Partial Public Class results
                                 'next stake
                                 If Not excelwinarray(j) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(j + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(j + 1))
                                         laymixedstakearray(j + 1) = laymixednextstake
                                     Catch
@@ -449,7 +453,7 @@ Partial Public Class results
 
                                 If Not excelwinarray(j) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(j + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(j + 1))
                                         laymixedstakearray(j + 1) = laymixednextstake
                                     Catch
@@ -506,6 +510,8 @@ Partial Public Class results
                         dr("Cum.Profit") = excelcumarray(j)
 
                         laymixedcumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, laymixstart, laymixedcumprofitarray)
                     End If
                 Next
             End If
@@ -666,6 +672,8 @@ Partial Public Class results
 
                         End If
 
+                    Else
+                        carrybank(j, layperliabilitybank, layperliabcumprofitarray)
                     End If
 
                 Next
@@ -834,6 +842,8 @@ Partial Public Class results
                             laypercentagenextstake = laypercentagestakearray(j + 1)
                         End Try
 
+                    Else
+                        carrybank(j, laypercentagestart, laypercentagecumprofitarray)
                     End If
 
                 Next
@@ -896,9 +906,9 @@ Partial Public Class results
                             todaybank = laymariabank
                             yesterbank = todaybank
                         Else
-                            Dim shit3 As Single = j Mod betnum
+                            Dim reviewpos As Single = j Mod betnum
 
-                            If shit3 = 0 Then
+                            If reviewpos = 0 Then
                                 yesterbank = laymariacumprofitarray(j - 1)
 
                                 If yesterbank > todaybank Then
@@ -1214,10 +1224,10 @@ Partial Public Class results
                             todaybanktemp = laymariabank
                             yesterbanktemp = todaybanktemp
                         Else
-                            Dim shit3 As Single = j Mod betnum
+                            Dim reviewpos As Single = (j + 1) Mod betnum
 
-                            If shit3 = 0 Then
-                                yesterbanktemp = laymariacumprofitarray(j - 1)
+                            If reviewpos = 0 Then
+                                yesterbanktemp = laymariacumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -1236,7 +1246,7 @@ Partial Public Class results
                                     laymarianextstake = todaybanktemp / 100 * laymariap2
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
-                                ElseIf exceloddsarray(j) <= laymarial3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarial3 Then
                                     laymarianextstake = todaybanktemp / 100 * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
@@ -1246,7 +1256,7 @@ Partial Public Class results
                                             laymarianextstake = todaybanktemp / 100 * laymariap4
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
-                                        ElseIf exceloddsarray(j) <= laymarial5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarial5 Then
                                             laymarianextstake = todaybanktemp / 100 * laymariap5
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
@@ -1280,7 +1290,7 @@ Partial Public Class results
                             secondstring = "<LB>"
                             position = InStr(firststring, secondstring)
                             If position > 0 Then
-                                yesterbanktemp = laymariacumprofitarray(j - 1)
+                                yesterbanktemp = laymariacumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -1299,7 +1309,7 @@ Partial Public Class results
                                     laymarianextstake = todaybanktemp / 100 * laymariap2
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
-                                ElseIf exceloddsarray(j) <= laymarial3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarial3 Then
                                     laymarianextstake = todaybanktemp / 100 * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                     laymariastakearray(j + 1) = laymarianextstake
@@ -1309,7 +1319,7 @@ Partial Public Class results
                                             laymarianextstake = todaybanktemp / 100 * laymariap4
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
-                                        ElseIf exceloddsarray(j) <= laymarial5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarial5 Then
                                             laymarianextstake = todaybanktemp / 100 * laymariap5
                                             laymarianextstake = layminmax(laymarianextstake, exceloddsarray(j + 1))
                                             laymariastakearray(j + 1) = laymarianextstake
@@ -1491,10 +1501,16 @@ Partial Public Class results
                             layladderstake1 = layladderstart / 100 * layladderper + (-1 * layladdererror)
                         End If
 
-                        layladderstake1 = layminmax(layladderstake1, exceloddsarray(j))
+                        Try
+                            layladderstake1 = layminmax(layladderstake1, exceloddsarray(j + 1))
+                        Catch
+                            layladderstake1 = layminmax(layladderstake1, exceloddsarray(j))
+                        End Try
                         layladderstakearray(j + 1) = layladderstake1
                         layladdernextstake = layladderstakearray(j + 1)
 
+                    Else
+                        carrybank(j, layladderstart, layladdercumprofitarray)
                     End If
 
                 Next
@@ -1596,7 +1612,7 @@ Partial Public Class results
                                 laykellystakearray(j) = 0
                             End If
                             Dim profitnum1 As Single
-                            profitnum1 = -(exceloddsarray(j) * kostake - kostake)
+                            profitnum1 = -(exceloddsarray(j) * laykellystakearray(j) - laykellystakearray(j))
                             excelprofitarray(j) = decplace(profitnum1)
 
                         ElseIf wtemp <> "1" Then
@@ -1614,7 +1630,7 @@ Partial Public Class results
                                 laykellystakearray(j) = 0
                             End If
                             Dim profitnum1 As Single
-                            profitnum1 = -(exceloddsarray(j) * kostake - kostake)
+                            profitnum1 = -(exceloddsarray(j) * laykellystakearray(j) - laykellystakearray(j))
                             excelprofitarray(j) = decplace(profitnum1)
 
                         End If
@@ -1641,6 +1657,8 @@ Partial Public Class results
                         ' entries with odds of zero or below leave it unchanged.
                         laykellystake = laykellycumprofitarray(j)
 
+                    Else
+                        carrybank(j, laykellybank, laykellycumprofitarray)
                     End If
 
                     If Not excelwinarray(j) = Nothing Then
@@ -1650,22 +1668,25 @@ Partial Public Class results
 
                             laykellyfraction4 = laykellyexpected / 100
 
-                            laykellyfraction3 = 1 - laykellyfraction4 - laykellyfraction4 * (exceloddsarray(j) + 1) / (exceloddsarray(j) + 1)
+                            laykellyfraction3 = 1 - laykellyfraction4 - laykellyfraction4 * (exceloddsarray(j + 1) - 1)
+                            laykellyfraction3 = laykellyfraction3 / (exceloddsarray(j + 1) - 1)
+                            laykellyfraction3 = laykellyfraction3 / laykellydivisor
 
                             Dim nextstake As Single
                             If laykellyfixed = True Then
                                 nextstake = laykellyfraction3 * laykellybank
                                 If laykellyliab = True Then
-                                    nextstake = nextstake / (exceloddsarray(j) - 1)
+                                    nextstake = nextstake / (exceloddsarray(j + 1) - 1)
                                 End If
                             Else
                                 nextstake = laykellyfraction3 * laykellystake
                                 If laykellyliab = True Then
-                                    nextstake = nextstake / (exceloddsarray(j) - 1)
+                                    nextstake = nextstake / (exceloddsarray(j + 1) - 1)
                                 End If
                             End If
 
                             nextstake = layminmax(nextstake, exceloddsarray(j + 1))
+                            laykellystakearray(j + 1) = nextstake
 
                             If laykellystakearray(j + 1) <= 0 Then
                                 laykellystakearray(j + 1) = 0
@@ -1707,7 +1728,7 @@ Partial Public Class results
             Dim lay14profit As Single
             Dim serieslose As Single
 
-            Dim lay14shit As Single
+            Dim lay14stake As Single
 
             Dim dt As New System.Data.DataTable("Lay 1-4")
             layresults.Tables.Add(dt)
@@ -1721,7 +1742,7 @@ Partial Public Class results
             dt.Columns.Add("Series Defecit", GetType(Single))
             dt.Columns.Add("Cum.Profit", GetType(Single))
 
-            lay14shit = 1
+            lay14stake = 1
             lay14counter = 1
 
             If i = 1 Then
@@ -1737,7 +1758,7 @@ Partial Public Class results
                         dr("No.") = j + 1
 
                         If j = 0 Then
-                            lay14shit = lay14series / 100 * lay14per
+                            lay14stake = lay14series / 100 * lay14per
                         End If
 
                         ' While a series is in deficit the base stake is multiplied by
@@ -1745,17 +1766,17 @@ Partial Public Class results
                         ' gives 10, then 20, 30 and 40 after one, two and three losses, never more
                         ' than 40.
                         If serieslose < 0 Then
-                            lay14shit = lay14counter * (lay14series / 100 * lay14per)
+                            lay14stake = lay14counter * (lay14series / 100 * lay14per)
                         Else
-                            lay14shit = lay14series / 100 * lay14per
+                            lay14stake = lay14series / 100 * lay14per
                         End If
 
-                        lay14shit = layminmax(lay14shit, exceloddsarray(j))
-                        lay14shit = setstake(lay14shit, excelhorsearray(j))
+                        lay14stake = layminmax(lay14stake, exceloddsarray(j))
+                        lay14stake = setstake(lay14stake, excelhorsearray(j))
                         wtemp = excelwinarray(j)
                         wtemp = layiswin(wtemp)
                         If j = 0 And wtemp <> "1" Then
-                            lay14profit = lay14shit
+                            lay14profit = lay14stake
                             excelprofitarray(j) = profit(lay14profit)
                             lay14counter = lay14counter
                             If serieslose > 0 Then
@@ -1765,7 +1786,7 @@ Partial Public Class results
                             End If
 
                         ElseIf j = 0 And wtemp = "1" Then
-                            lay14profit = -(exceloddsarray(j) * lay14shit - lay14shit)
+                            lay14profit = -(exceloddsarray(j) * lay14stake - lay14stake)
                             excelprofitarray(j) = decplace(lay14profit)
                             ' raise the stake multiplier, up to 4
                             If lay14counter < 4 Then
@@ -1776,7 +1797,7 @@ Partial Public Class results
                             ' zero or above the deficit clears and the multiplier returns to 1.
                             serieslose = decplace(lay14profit) + serieslose
                         ElseIf wtemp <> "1" Then
-                            lay14profit = lay14shit
+                            lay14profit = lay14stake
                             excelprofitarray(j) = profit(lay14profit)
                             lay14counter = lay14counter
                             If serieslose > 0 Then
@@ -1786,7 +1807,7 @@ Partial Public Class results
                             End If
 
                         Else
-                            lay14profit = -(exceloddsarray(j) * lay14shit - lay14shit)
+                            lay14profit = -(exceloddsarray(j) * lay14stake - lay14stake)
                             excelprofitarray(j) = decplace(lay14profit)
                             ' raise the stake multiplier, up to 4
                             If lay14counter < 4 Then
@@ -1813,7 +1834,7 @@ Partial Public Class results
                         dr("Series Defecit") = laymarianextstake
                         dr("Profit") = excelprofitarray(j)
                         lay14profitarray(j) = excelprofitarray(j)
-                        lay14stakearray(j) = lay14shit
+                        lay14stakearray(j) = lay14stake
                         dr("Stake") = lay14stakearray(j)
                         'Cumulative bank
 
@@ -1829,6 +1850,8 @@ Partial Public Class results
                         dr("Cum.Profit") = excelcumarray(j)
 
                         lay14cumprofitarray(j) = excelcumarray(j)
+                    Else
+                        carrybank(j, lay14start, lay14cumprofitarray)
                     End If
 
                     ' The series bank is re-based to the running bank only when no deficit is
@@ -2154,6 +2177,8 @@ Partial Public Class results
 
                         layhiprocumprofitarray(j) = excelcumarray(j)
 
+                    Else
+                        carrybank(j, layhiprostartbank, layhiprocumprofitarray)
                     End If
                     ' The forecast follows the same state rules as the top of the loop, so it
                     ' matches the stake the next entry will compute.
@@ -2388,7 +2413,7 @@ Partial Public Class results
                             layperrecacc = layperrecacc + 1
 
                             layperrecloses = 0
-                            If layperrecacc - 1 = layperreccycle Then
+                            If layperrecacc = layperreccycle Then
                                 layperrecacc = 0
                                 layperrecloses = 0
                                 layperrecseriesamount = 0
@@ -2430,6 +2455,8 @@ Partial Public Class results
                             End If
                         End If
 
+                    Else
+                        carrybank(j, layperrecstart, layperreccumprofitarray)
                     End If
                     ' The forecast uses the same three cases as the stake at the top of the loop:
                     ' base, held, or recalculated from the deficit.
@@ -2441,7 +2468,7 @@ Partial Public Class results
                         layperrecnextstake = layperrecseriesamount * -1 / 100 * layperrecamount1 / layperrecrel
 
                         If layperrecstake = True Then
-                            layperseries = layperseries + layperrecfirststake
+                            layperrecnextstake = layperrecnextstake + layperrecfirststake
                         End If
                         If layperrecreverse = True Then
                             If comswitch = True Then
@@ -2454,7 +2481,11 @@ Partial Public Class results
                         End If
                     End If
 
-                    layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(j))
+                    Try
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(j + 1))
+                    Catch
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(j))
+                    End Try
 
                     layperrecstakearray(j + 1) = layperrecnextstake
 
@@ -2583,6 +2614,8 @@ Partial Public Class results
 
                         laylabocumprofitarray(j) = excelcumarray(j)
 
+                    Else
+                        carrybank(j, laylabstart, laylabocumprofitarray)
                     End If
 
                     Dim ash As Integer
@@ -2592,7 +2625,7 @@ Partial Public Class results
                     ' lay appends the stake; reverse mode swaps these. Example: from 1 to 5, a win
                     ' leaves 2, 3, 4 (next stake 6), while a loss gives 1 to 5 plus 6 (next stake
                     ' 7).
-                    If laylabreverse = False Then
+                    If laylabreverse = False And exceloddsarray(j) > 0 Then
                         If wtemp <> "1" Then
                             'decrease: strike out the first and last numbers
                             ash = UBound(laybostakearray) - LBound(laybostakearray)
@@ -2643,7 +2676,7 @@ Partial Public Class results
 
                     End If
 
-                    If laylabreverse = True Then
+                    If laylabreverse = True And exceloddsarray(j) > 0 Then
                         If wtemp = "1" Then
                             ash = UBound(laybostakearray) - LBound(laybostakearray)
                             If ash = 0 Or ash = 1 Then
@@ -2777,8 +2810,8 @@ Partial Public Class results
             Dim xyzlose As Integer = 0
             xyzlose = layxyzlose
 
-            Dim shit As Integer
-            shit = 0
+            Dim layxyzpos As Integer
+            layxyzpos = 0
 
             ' Each stake is the current series multiple times this base unit. Example: multiples
             ' 1, 2, 3 with a base of 10 give stakes of 10, 20 or 30.
@@ -2810,8 +2843,8 @@ Partial Public Class results
                         dr("WinLose") = excelwinarray(j)
                         dr(hlabel) = excelhorsearray(j)
                         dr("No.") = j + 1
-                        dr("Multiple") = layxyzseries(shit)
-                        delaystake = layxyzseries(shit) * delaystart
+                        dr("Multiple") = layxyzseries(layxyzpos)
+                        delaystake = layxyzseries(layxyzpos) * delaystart
                         delaystake = layminmax(delaystake, exceloddsarray(j))
                         delaystake = setstake(delaystake, excelhorsearray(j))
                         wtemp = excelwinarray(j)
@@ -2827,32 +2860,32 @@ Partial Public Class results
                             ' −2, 5 → −3, 6 stays, 7 back to the start. Any other value leaves the
                             ' index unchanged.
                             If xseries = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xseries = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xseries = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xseries = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xseries = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xseries = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xseries = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xseries = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
                             ' The index is clamped at 0 below and wraps to 0 at or past the end,
                             ' so a forward step from near the end restarts the series. Example:
                             ' length 3, index 2, step +2 gives 4, which wraps to 0.
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
 
                         ElseIf j = 0 And wtemp = "1" Then
@@ -2863,29 +2896,29 @@ Partial Public Class results
                             layxyzstakearray(j) = delaystake
 
                             If xyzlose = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xyzlose = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xyzlose = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xyzlose = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xyzlose = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xyzlose = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xyzlose = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xyzlose = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
 
                         ElseIf wtemp <> "1" Then
@@ -2895,29 +2928,29 @@ Partial Public Class results
                             layxyzstakearray(j) = delaystake
 
                             If xseries = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xseries = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xseries = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xseries = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xseries = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xseries = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xseries = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xseries = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
                         Else
                             profitnum1 = -(exceloddsarray(j) * delaystake - delaystake)
@@ -2926,29 +2959,29 @@ Partial Public Class results
                             layxyzstakearray(j) = delaystake
 
                             If xyzlose = 0 Then
-                                shit = shit + 1
+                                layxyzpos = layxyzpos + 1
                             ElseIf xyzlose = 1 Then
-                                shit = shit + 2
+                                layxyzpos = layxyzpos + 2
                             ElseIf xyzlose = 2 Then
-                                shit = shit + 3
+                                layxyzpos = layxyzpos + 3
                             ElseIf xyzlose = 3 Then
-                                shit = shit - 1
+                                layxyzpos = layxyzpos - 1
                             ElseIf xyzlose = 4 Then
-                                shit = shit - 2
+                                layxyzpos = layxyzpos - 2
                             ElseIf xyzlose = 5 Then
-                                shit = shit - 3
+                                layxyzpos = layxyzpos - 3
                             ElseIf xyzlose = 6 Then
-                                shit = shit
+                                layxyzpos = layxyzpos
                             ElseIf xyzlose = 7 Then
-                                shit = 0
+                                layxyzpos = 0
                             End If
 
-                            If shit < 0 Then
-                                shit = 0
+                            If layxyzpos < 0 Then
+                                layxyzpos = 0
                             End If
 
-                            If shit >= seriesl Then
-                                shit = 0
+                            If layxyzpos >= seriesl Then
+                                layxyzpos = 0
                             End If
 
                         End If
@@ -2973,7 +3006,7 @@ Partial Public Class results
 
                         Try
                             'stake
-                            layxyznextstake = layxyzseries(shit) * delaystart
+                            layxyznextstake = layxyzseries(layxyzpos) * delaystart
 
                             Try
                                 layxyznextstake = layminmax(layxyznextstake, exceloddsarray(j + 1))
@@ -2984,6 +3017,8 @@ Partial Public Class results
                             xyznextstake = 0
                         End Try
 
+                    Else
+                        carrybank(j, layxyzstart, layxyzcumprofitarray)
                     End If
 
                 Next
@@ -3068,7 +3103,11 @@ Partial Public Class results
                             End If
 
                             If restartbank = True Then
-                                start = layupdowncumprofitarray(j - 1)
+                                If j = 0 Then
+                                    start = layupdownstart
+                                Else
+                                    start = layupdowncumprofitarray(j - 1)
+                                End If
                                 LowestStake = start / 100 * layupdownper
                             End If
                         End If
@@ -3157,6 +3196,8 @@ Partial Public Class results
                         Catch
                             layupdownnextstake = 0
                         End Try
+                    Else
+                        carrybank(j, layupdownstart, layupdowncumprofitarray)
                     End If
 
                 Next
@@ -3213,9 +3254,9 @@ Partial Public Class results
                         Else
                             ' Same review rule as the Maria plan; laymarialiabdaysbets must be
                             ' non-zero, since Integer Mod by zero throws.
-                            Dim shit3 As Single = j Mod betnum
+                            Dim reviewpos As Single = j Mod betnum
 
-                            If shit3 = 0 Then
+                            If reviewpos = 0 Then
                                 yesterbank = laymarialiabcumprofitarray(j - 1)
 
                                 If yesterbank > todaybank Then
@@ -3524,10 +3565,10 @@ Partial Public Class results
                             todaybanktemp = laymarialiabbank
                             yesterbanktemp = todaybanktemp
                         Else
-                            Dim shit3 As Single = j Mod betnum
+                            Dim reviewpos As Single = (j + 1) Mod betnum
 
-                            If shit3 = 0 Then
-                                yesterbanktemp = laymarialiabcumprofitarray(j - 1)
+                            If reviewpos = 0 Then
+                                yesterbanktemp = laymarialiabcumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -3548,24 +3589,24 @@ Partial Public Class results
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                ElseIf exceloddsarray(j) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarialiabl3 Then
                                     laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
                                 Else
                                     If laymarialiabbands = True Then
-                                        If exceloddsarray(j) <= laymarialiabl4 Then
+                                        If exceloddsarray(j + 1) <= laymarialiabl4 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp4
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl5 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp5
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl6 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl6 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp6
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
@@ -3596,7 +3637,7 @@ Partial Public Class results
                             secondstring = "<LB>"
                             position = InStr(firststring, secondstring)
                             If position > 0 Then
-                                yesterbanktemp = laymarialiabcumprofitarray(j - 1)
+                                yesterbanktemp = laymarialiabcumprofitarray(j)
                                 If yesterbanktemp > todaybanktemp Then
                                     todaybanktemp = yesterbanktemp
                                 ElseIf yesterbanktemp <= todaybankexit Then
@@ -3617,24 +3658,24 @@ Partial Public Class results
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                ElseIf exceloddsarray(j) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(j + 1) <= laymarialiabl3 Then
                                     laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                     laymarialiabstakearray(j + 1) = laymarialiabnextstake
                                 Else
                                     If laymarialiabbands = True Then
-                                        If exceloddsarray(j) <= laymarialiabl4 Then
+                                        If exceloddsarray(j + 1) <= laymarialiabl4 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp4
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl5 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl5 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp5
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
                                             laymarialiabstakearray(j + 1) = laymarialiabnextstake
-                                        ElseIf exceloddsarray(j) <= laymarialiabl6 Then
+                                        ElseIf exceloddsarray(j + 1) <= laymarialiabl6 Then
                                             laymarialiabnextstake = todaybanktemp / 100 * laymarialiabp6
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(j + 1) - 1)
                                             laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(j + 1))
@@ -3857,7 +3898,7 @@ Partial Public Class results
 
                         End If
 
-                        dr("Stake") = profit(laygoffstakearray(j))
+                        dr("Stake") = laygoffstakearray(j)
                         dr("Profit") = excelprofitarray(j)
                         laygoffprofitarray(j) = excelprofitarray(j)
                         'cumulativebank
@@ -3892,6 +3933,8 @@ Partial Public Class results
                             laygoffstakearray(j + 1) = laygoffnextstake
                         End Try
 
+                    Else
+                        carrybank(j, laygoffstart, laygoffcumprofitarray)
                     End If
 
                 Next

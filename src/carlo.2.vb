@@ -138,6 +138,8 @@ Partial Module carlo
 
 
                         excellaylevelcumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, laylevelstart, excellaylevelcumprofitarray)
                     End If
                 Next
             End If
@@ -220,6 +222,8 @@ Partial Module carlo
                         excelcumarray(reccount) = takemoney(excelcumarray(reccount), excelhorsearray(reccount))
 
                         layliabcumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, layliabstart, layliabcumprofitarray)
                     End If
                 Next
             End If
@@ -303,14 +307,13 @@ Partial Module carlo
                                     laymixed3 = -((exceloddsarray(reccount) * liabtemp) - liabtemp)
                                     excelprofitarray(reccount) = decplace(laymixed3)
                                 End If
-                                Dim bojcounter7 As Single = excelprofitarray(reccount)
 
 
                                 laymixedprofitarray(reccount) = excelprofitarray(reccount)
                                 laymixedstakearray(reccount) = liabtemp
                                 If Not excelwinarray(reccount) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(reccount + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(reccount + 1))
                                         laymixedstakearray(reccount + 1) = laymixednextstake
                                     Catch
@@ -347,7 +350,7 @@ Partial Module carlo
                                 End If
                                 If Not excelwinarray(reccount) = Nothing Then
                                     Try
-                                        laymixednextstake = laymixedstakevalue / (exceloddsarray(reccount + 1) - 1)
+                                        laymixednextstake = laymixedstakevalue
                                         laymixednextstake = layminmax(laymixednextstake, exceloddsarray(reccount + 1))
                                         laymixedstakearray(reccount + 1) = laymixednextstake
                                     Catch
@@ -371,7 +374,6 @@ Partial Module carlo
                                     laymixed3 = -((exceloddsarray(reccount) * liabtemp) - liabtemp)
                                     excelprofitarray(reccount) = decplace(laymixed3)
                                 End If
-                                Dim bojcounter7 As Single = laymixed3
 
                                 laymixedprofitarray(reccount) = excelprofitarray(reccount)
                                 laymixedstakearray(reccount) = liabtemp
@@ -404,6 +406,8 @@ Partial Module carlo
 
 
                         laymixedcumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, laymixstart, laymixedcumprofitarray)
                     End If
                 Next
             End If
@@ -428,7 +432,7 @@ Partial Module carlo
             ReDim layperliabcumprofitarray(count2)
             Dim layperliabilityamount As Single = 0
             Dim layperliabilitybank2 As Single = 0
-            Dim bojcounter7 As Single
+            Dim profitnum1 As Single
 
             If e = 1 Then
                 For reccount As Integer = 0 To UBound(excelwinarray)
@@ -449,20 +453,20 @@ Partial Module carlo
                         wtemp = winlosestring.layiswin(wtemp)
                         If reccount = 0 And Not wtemp = "1" Then
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = layperliabstakearray(reccount)
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = layperliabstakearray(reccount)
+                            excelprofitarray(reccount) = profit(profitnum1)
                         ElseIf reccount = 0 And wtemp = "1" Then
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         ElseIf Not wtemp = "1" Then
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = layperliabstakearray(reccount)
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = layperliabstakearray(reccount)
+                            excelprofitarray(reccount) = profit(profitnum1)
                         Else
                             layperliabstakearray(reccount) = layperliabilityvalue
-                            bojcounter7 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * layperliabstakearray(reccount)) - layperliabstakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         End If
 
                         layperliabprofitarray(reccount) = excelprofitarray(reccount)
@@ -531,6 +535,8 @@ Partial Module carlo
                         End If
 
 
+                    Else
+                        carrybank(reccount, layperliabilitybank, layperliabcumprofitarray)
                     End If
                 Next
             End If
@@ -565,23 +571,23 @@ Partial Module carlo
                         laypercentagestake3 = setstake(laypercentagestake3, excelhorsearray(reccount))
                         wtemp = excelwinarray(reccount)
                         wtemp = winlosestring.layiswin(wtemp)
-                        Dim bojcounter7 As Single
+                        Dim profitnum1 As Single
                         If reccount = 0 And Not wtemp = "1" Then
-                            bojcounter7 = laypercentagestake3
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = laypercentagestake3
+                            excelprofitarray(reccount) = profit(profitnum1)
                             laypercentagestakearray(reccount) = laypercentagestake3
                         ElseIf reccount = 0 And wtemp = "1" Then
                             laypercentagestakearray(reccount) = laypercentagestake3
-                            bojcounter7 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         ElseIf Not wtemp = "1" Then
-                            bojcounter7 = laypercentagestake3
-                            excelprofitarray(reccount) = profit(bojcounter7)
+                            profitnum1 = laypercentagestake3
+                            excelprofitarray(reccount) = profit(profitnum1)
                             laypercentagestakearray(reccount) = laypercentagestake3
                         Else
                             laypercentagestakearray(reccount) = laypercentagestake3
-                            bojcounter7 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
-                            excelprofitarray(reccount) = decplace(bojcounter7)
+                            profitnum1 = -((exceloddsarray(reccount) * laypercentagestakearray(reccount)) - laypercentagestakearray(reccount))
+                            excelprofitarray(reccount) = decplace(profitnum1)
                         End If
 
                         laypercentageprofitarray(reccount) = excelprofitarray(reccount)
@@ -661,6 +667,8 @@ Partial Module carlo
                         End Try
 
 
+                    Else
+                        carrybank(reccount, laypercentagestart, laypercentagecumprofitarray)
                     End If
                 Next
             End If
@@ -1011,9 +1019,9 @@ Partial Module carlo
                             laymariabank3 = laymariabank
                             laymariabank2 = laymariabank3
                         Else
-                            Dim laymariatemp As Single = reccount Mod laymariadaysbets2
+                            Dim laymariatemp As Single = (reccount + 1) Mod laymariadaysbets2
                             If laymariatemp = 0 Then
-                                laymariabank2 = laymariacumprofitarray(reccount - 1)
+                                laymariabank2 = laymariacumprofitarray(reccount)
 
                                 If laymariabank2 > laymariabank3 Then
                                     laymariabank3 = laymariabank2
@@ -1046,7 +1054,7 @@ Partial Module carlo
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
 
                                     laymariastakearray(reccount + 1) = laymarianextstake
-                                ElseIf exceloddsarray(reccount) <= laymarial3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarial3 Then
 
                                     laymarianextstake = (laymariabank3 / 100) * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1063,7 +1071,7 @@ Partial Module carlo
                                             laymariastakearray(reccount + 1) = laymarianextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarial5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarial5 Then
 
                                                 laymarianextstake = (laymariabank3 / 100) * laymariap5
                                                 laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1118,7 +1126,7 @@ Partial Module carlo
                             position = InStr(firststring, secondstring)
 
                             If position > 0 Then
-                                laymariabank2 = laymariacumprofitarray(reccount - 1)
+                                laymariabank2 = laymariacumprofitarray(reccount)
 
                                 If laymariabank2 > laymariabank3 Then
                                     laymariabank3 = laymariabank2
@@ -1148,7 +1156,7 @@ Partial Module carlo
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
 
                                     laymariastakearray(reccount + 1) = laymarianextstake
-                                ElseIf exceloddsarray(reccount) <= laymarial3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarial3 Then
 
                                     laymarianextstake = (laymariabank3 / 100) * laymariap3
                                     laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1165,7 +1173,7 @@ Partial Module carlo
                                             laymariastakearray(reccount + 1) = laymarianextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarial5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarial5 Then
 
                                                 laymarianextstake = (laymariabank3 / 100) * laymariap5
                                                 laymarianextstake = layminmax(laymarianextstake, exceloddsarray(reccount + 1))
@@ -1318,9 +1326,15 @@ Partial Module carlo
                                 layladder4 = (((layladderstart / 100) * layladderper) + (-1 * layladderrectemp1))
                             End If
                         End If
-                        layladder4 = layminmax(layladder4, exceloddsarray(reccount))
+                        Try
+                            layladder4 = layminmax(layladder4, exceloddsarray(reccount + 1))
+                        Catch
+                            layladder4 = layminmax(layladder4, exceloddsarray(reccount))
+                        End Try
                         layladderstakearray(reccount + 1) = layladder4
                         layladdernextstake = layladderstakearray(reccount + 1)
+                    Else
+                        carrybank(reccount, layladderstart, layladdercumprofitarray)
                     End If
 
                 Next
@@ -1400,7 +1414,7 @@ Partial Module carlo
                             If laykellystakearray(reccount) <= 0 Then
                                 laykellystakearray(reccount) = 0
                             End If
-                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellybettemp) - laykellybettemp)
+                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellystakearray(reccount)) - laykellystakearray(reccount))
                             excelprofitarray(reccount) = decplace(laykellytemp)
 
                         ElseIf Not wtemp = "1" Then
@@ -1421,7 +1435,7 @@ Partial Module carlo
 
                             End If
 
-                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellybettemp) - laykellybettemp)
+                            Dim laykellytemp As Single = -((exceloddsarray(reccount) * laykellystakearray(reccount)) - laykellystakearray(reccount))
                             excelprofitarray(reccount) = decplace(laykellytemp)
 
                         End If
@@ -1442,6 +1456,8 @@ Partial Module carlo
 
                         laykellycumprofitarray(reccount) = excelcumarray(reccount)
                         laykellybank1 = laykellycumprofitarray(reccount)
+                    Else
+                        carrybank(reccount, laykellybank, laykellycumprofitarray)
                     End If
                     If Not excelwinarray(reccount) = Nothing Then
                         Try
@@ -1451,22 +1467,25 @@ Partial Module carlo
 
                             Dim laykellyexpectedtemp As Single = 0
                             laykellyexpectedtemp = laykellyexpected / 100
-                            laykellybet = 1 - laykellyexpectedtemp - (laykellyexpectedtemp * (exceloddsarray(reccount) + 1)) / (exceloddsarray(reccount) + 1)
+                            laykellybet = 1 - laykellyexpectedtemp - (laykellyexpectedtemp * (exceloddsarray(reccount + 1) - 1))
+                            laykellybet = laykellybet / (exceloddsarray(reccount + 1) - 1)
+                            laykellybet = laykellybet / laykellydivisor
                             Dim laykellybettemp As Single
                             If laykellyfixed Then
                                 laykellybettemp = laykellybet * laykellybank
                                 If laykellyliab Then
-                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount) - 1)
+                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount + 1) - 1)
                                 End If
                             Else
                                 laykellybettemp = laykellybet * laykellybank1
                                 If laykellyliab Then
-                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount) - 1)
+                                    laykellybettemp = laykellybettemp / (exceloddsarray(reccount + 1) - 1)
                                 End If
                             End If
 
 
                             laykellybettemp = layminmax(laykellybettemp, exceloddsarray(reccount + 1))
+                            laykellystakearray(reccount + 1) = laykellybettemp
 
                             If laykellystakearray(reccount + 1) <= 0 Then
                                 laykellystakearray(reccount + 1) = 0
@@ -1575,9 +1594,6 @@ Partial Module carlo
                         End If
 
 
-                        Dim bojcounter7 As Single = lay14recbank
-
-                        bojcounter7 = Math.Round(bojcounter7, decimalplacevalue)
 
 
                         lay14profitarray(reccount) = excelprofitarray(reccount)
@@ -1596,6 +1612,8 @@ Partial Module carlo
 
 
                         lay14cumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, lay14start, lay14cumprofitarray)
                     End If
                     ' The base bank only moves when there is no deficit. With lay14lastbet it
                     ' moves only on rows marked "<LB>"; without it, it moves on every row after
@@ -1895,6 +1913,8 @@ Partial Module carlo
 
                         layhiprocumprofitarray(reccount) = excelcumarray(reccount)
 
+                    Else
+                        carrybank(reccount, layhiprostartbank, layhiprocumprofitarray)
                     End If
                     ' The preview follows the same three states, so the next stake matches what
                     ' the next pass will stake.
@@ -2093,15 +2113,13 @@ Partial Module carlo
                             layperrectemprec1 = layperrectemprec1 + layperrectemp2
                             layperreclosscount1 = layperreclosscount1 + 1
                             layperrectempbetcounter1 = 0
-                            If layperreclosscount1 - 1 = layperreccycle Then
+                            If layperreclosscount1 = layperreccycle Then
                                 layperreclosscount1 = 0
                                 layperrectempbetcounter1 = 0
                                 layperrectemprec1 = 0
                             End If
                         End If
 
-                        Dim bojcounter7 As Single = layperrectemprec1
-                        bojcounter7 = Math.Round(bojcounter7, decimalplacevalue)
 
                         layperrecprofitarray(reccount) = excelprofitarray(reccount)
 
@@ -2128,6 +2146,8 @@ Partial Module carlo
                                 layperrecstart1 = layperrecstart1
                             End If
                         End If
+                    Else
+                        carrybank(reccount, layperrecstart, layperreccumprofitarray)
                     End If
                     ' The preview follows the same base and recovery rules for the bet after this
                     ' row.
@@ -2139,7 +2159,7 @@ Partial Module carlo
                         Else
                             layperrecnextstake = (((layperrectemprec1 * -1) / 100) * layperrecamount1) / layperrecbets1
                             If layperrecinitialstake1 Then
-                                layperrectemp1 = layperrectemp1 + layperrecinitialstakeamount
+                                layperrecnextstake = layperrecnextstake + layperrecinitialstakeamount
                             End If
                             If layperreccom1 Then
                                 If comswitch Then
@@ -2154,7 +2174,11 @@ Partial Module carlo
                         End If
                     End If
 
-                    layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(reccount))
+                    Try
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(reccount + 1))
+                    Catch
+                        layperrecnextstake = layminmax(layperrecnextstake, exceloddsarray(reccount))
+                    End Try
 
                     layperrecstakearray(reccount + 1) = layperrecnextstake
 
@@ -2250,11 +2274,13 @@ Partial Module carlo
                         excelcumarray(reccount) = takemoney(excelcumarray(reccount), excelhorsearray(reccount))
 
                         laylabocumprofitarray(reccount) = excelcumarray(reccount)
+                    Else
+                        carrybank(reccount, laylabstart, laylabocumprofitarray)
                     End If
                     Dim laylabtempcount As Integer = 0
                     ' In normal mode a win removes both ends of the list and a loss appends the
                     ' stake just used.
-                    If Not laylabreverse Then
+                    If Not laylabreverse And exceloddsarray(reccount) > 0 Then
                         If Not wtemp = "1" Then
                             laylabtempcount = UBound(laylabtemplist) - LBound(laylabtemplist)
                             ' A span of 0 or 1 means only one or two entries remain, and removing
@@ -2274,17 +2300,17 @@ Partial Module carlo
                                 ' [2,3,4,5,7] becomes [3,4,5].
                                 laylabtemplist(0) = Nothing
                                 laylabtemplist(laylabtempcount) = Nothing
-                                Dim bojterpppp((laylabtempcount - 2)) As Integer
-                                Dim laylabbojcounter1 As Integer = 0
+                                Dim laylabshortlist((laylabtempcount - 2)) As Integer
+                                Dim laylabshortcount As Integer = 0
                                 For laylabi As Integer = 0 To UBound(laylabtemplist)
                                     If Not laylabtemplist(laylabi) = Nothing Then
-                                        bojterpppp(laylabbojcounter1) = laylabtemplist(laylabi)
-                                        laylabbojcounter1 = laylabbojcounter1 + 1
+                                        laylabshortlist(laylabshortcount) = laylabtemplist(laylabi)
+                                        laylabshortcount = laylabshortcount + 1
                                     End If
                                 Next
-                                ReDim laylabtemplist(bojterpppp.Length - 1)
+                                ReDim laylabtemplist(laylabshortlist.Length - 1)
 
-                                bojterpppp.CopyTo(laylabtemplist, 0)
+                                laylabshortlist.CopyTo(laylabtemplist, 0)
                             End If
                         End If
                         ' A loss appends the last stake. For example, [2,3,4,5] after losing 7
@@ -2298,7 +2324,7 @@ Partial Module carlo
 
                     ' Reverse mode swaps the two rules: a loss removes both ends and a win appends
                     ' the stake.
-                    If laylabreverse Then
+                    If laylabreverse And exceloddsarray(reccount) > 0 Then
 
                         If wtemp = "1" Then
                             laylabtempcount = UBound(laylabtemplist) - LBound(laylabtemplist)
@@ -2312,17 +2338,17 @@ Partial Module carlo
                             Else
                                 laylabtemplist(0) = Nothing
                                 laylabtemplist(laylabtempcount) = Nothing
-                                Dim bojterpppp((laylabtempcount - 2)) As Integer
-                                Dim laylabbojcounter1 As Integer = 0
+                                Dim laylabshortlist((laylabtempcount - 2)) As Integer
+                                Dim laylabshortcount As Integer = 0
                                 For laylabi As Integer = 0 To UBound(laylabtemplist)
                                     If Not laylabtemplist(laylabi) = Nothing Then
-                                        bojterpppp(laylabbojcounter1) = laylabtemplist(laylabi)
-                                        laylabbojcounter1 = laylabbojcounter1 + 1
+                                        laylabshortlist(laylabshortcount) = laylabtemplist(laylabi)
+                                        laylabshortcount = laylabshortcount + 1
                                     End If
                                 Next
-                                ReDim laylabtemplist(bojterpppp.Length - 1)
+                                ReDim laylabtemplist(laylabshortlist.Length - 1)
 
-                                bojterpppp.CopyTo(laylabtemplist, 0)
+                                laylabshortlist.CopyTo(laylabtemplist, 0)
                             End If
                         End If
                         If Not wtemp = "1" Then
@@ -2440,8 +2466,8 @@ Partial Module carlo
                         wtemp = winlosestring.layiswin(wtemp)
 
                         If reccount = 0 And Not wtemp = "1" Then
-                            Dim bojcounter24 As Single = layxyzbet
-                            excelprofitarray(reccount) = profit(bojcounter24)
+                            Dim profitnum1 As Single = layxyzbet
+                            excelprofitarray(reccount) = profit(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
                             ' Codes 0, 1 and 2 move the position forward 1, 2 or 3, codes 3, 4 and
                             ' 5 move it back 1, 2 or 3, code 6 stays, and code 7 restarts at 0.
@@ -2473,8 +2499,8 @@ Partial Module carlo
                                 xyzcounter = 0
                             End If
                         ElseIf reccount = 0 And wtemp = "1" Then
-                            Dim bojcounter24 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
-                            excelprofitarray(reccount) = decplace(bojcounter24)
+                            Dim profitnum1 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
+                            excelprofitarray(reccount) = decplace(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
                             If xyzlose = 0 Then
                                 xyzcounter = xyzcounter + 1
@@ -2500,8 +2526,8 @@ Partial Module carlo
                                 xyzcounter = 0
                             End If
                         ElseIf Not wtemp = "1" Then
-                            Dim bojcounter24 As Single = layxyzbet
-                            excelprofitarray(reccount) = profit(bojcounter24)
+                            Dim profitnum1 As Single = layxyzbet
+                            excelprofitarray(reccount) = profit(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
 
                             If xyzwin = 0 Then
@@ -2528,8 +2554,8 @@ Partial Module carlo
                                 xyzcounter = 0
                             End If
                         Else
-                            Dim bojcounter24 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
-                            excelprofitarray(reccount) = decplace(bojcounter24)
+                            Dim profitnum1 As Single = -((exceloddsarray(reccount) * layxyzbet) - layxyzbet)
+                            excelprofitarray(reccount) = decplace(profitnum1)
                             layxyzstakearray(reccount) = layxyzbet
                             If xyzlose = 0 Then
                                 xyzcounter = xyzcounter + 1
@@ -2582,6 +2608,8 @@ Partial Module carlo
                         Catch
                             xyznextstake = 0
                         End Try
+                    Else
+                        carrybank(reccount, layxyzstart, layxyzcumprofitarray)
                     End If
                 Next
             End If
@@ -2704,6 +2732,8 @@ Partial Module carlo
                         Catch
                             layupdownnextstake = 0
                         End Try
+                    Else
+                        carrybank(reccount, layupdownstart, layupdowncumprofitarray)
                     End If
                 Next
             End If
@@ -3035,9 +3065,9 @@ Partial Module carlo
                             laymarialiabbank3 = laymarialiabbank
                             laymarialiabbank2 = laymarialiabbank3
                         Else
-                            Dim laymarialiabtemp As Single = reccount Mod laymarialiabdaysbets2
+                            Dim laymarialiabtemp As Single = (reccount + 1) Mod laymarialiabdaysbets2
                             If laymarialiabtemp = 0 Then
-                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount - 1)
+                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount)
 
                                 If laymarialiabbank2 > laymarialiabbank3 Then
                                     laymarialiabbank3 = laymarialiabbank2
@@ -3071,7 +3101,7 @@ Partial Module carlo
                                     laymarialiabnextstake = layminmax(laymarialiabnextstake, exceloddsarray(reccount + 1))
 
                                     laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
-                                ElseIf exceloddsarray(reccount) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarialiabl3 Then
 
                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3080,7 +3110,7 @@ Partial Module carlo
                                 Else
                                     If laymarialiabbands Then
 
-                                        If exceloddsarray(reccount) <= laymarialiabl4 Then
+                                        If exceloddsarray(reccount + 1) <= laymarialiabl4 Then
 
 
                                             laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp4
@@ -3089,7 +3119,7 @@ Partial Module carlo
                                             laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarialiabl5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarialiabl5 Then
 
 
                                                 laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp5
@@ -3099,7 +3129,7 @@ Partial Module carlo
                                             Else
 
 
-                                                If exceloddsarray(reccount) <= laymarialiabl6 Then
+                                                If exceloddsarray(reccount + 1) <= laymarialiabl6 Then
 
 
                                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp6
@@ -3136,7 +3166,7 @@ Partial Module carlo
                             position = InStr(firststring, secondstring)
 
                             If position > 0 Then
-                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount - 1)
+                                laymarialiabbank2 = laymarialiabcumprofitarray(reccount)
 
                                 If laymarialiabbank2 > laymarialiabbank3 Then
                                     laymarialiabbank3 = laymarialiabbank2
@@ -3170,7 +3200,7 @@ Partial Module carlo
 
                                     laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
 
-                                ElseIf exceloddsarray(reccount) <= laymarialiabl3 Then
+                                ElseIf exceloddsarray(reccount + 1) <= laymarialiabl3 Then
 
                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp3
                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3179,7 +3209,7 @@ Partial Module carlo
                                 Else
                                     If laymarialiabbands Then
 
-                                        If exceloddsarray(reccount) <= laymarialiabl4 Then
+                                        If exceloddsarray(reccount + 1) <= laymarialiabl4 Then
 
                                             laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp4
                                             laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3187,7 +3217,7 @@ Partial Module carlo
                                             laymarialiabstakearray(reccount + 1) = laymarialiabnextstake
                                         Else
 
-                                            If exceloddsarray(reccount) <= laymarialiabl5 Then
+                                            If exceloddsarray(reccount + 1) <= laymarialiabl5 Then
 
                                                 laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp5
                                                 laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3196,7 +3226,7 @@ Partial Module carlo
                                             Else
 
 
-                                                If exceloddsarray(reccount) <= laymarialiabl6 Then
+                                                If exceloddsarray(reccount + 1) <= laymarialiabl6 Then
 
                                                     laymarialiabnextstake = (laymarialiabbank3 / 100) * laymarialiabp6
                                                     laymarialiabnextstake = laymarialiabnextstake / (exceloddsarray(reccount + 1) - 1)
@@ -3462,6 +3492,8 @@ Partial Module carlo
                         End Try
 
 
+                    Else
+                        carrybank(reccount, laygoffstart, laygoffcumprofitarray)
                     End If
                 Next
             End If

@@ -208,6 +208,8 @@ Partial Module carlo
                         ' This writes into slot z + 1. On the last row that is the spare slot.
                         ' Otherwise the next row replaces it with its own stake.
                         levelstakearray(z + 1) = levelnextstake
+                    Else
+                        carrybank(z, leveladvstarty, excellevelcumprofitarray)
                     End If
                 Next
             End If
@@ -562,6 +564,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         fibonaccicumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, fibstart, fibonaccicumprofitarray)
                     End If
                 Next
             End If
@@ -681,6 +685,8 @@ Partial Module carlo
                         percentagenextstake = (percentagelev / 100) * percentagestakepercent
                         percentagenextstake = minmax(percentagenextstake)
                         percentagestakearray(z + 1) = percentagenextstake
+                    Else
+                        carrybank(z, percentagestart, percentagecumprofitarray)
                     End If
                 Next
             End If
@@ -846,8 +852,9 @@ Partial Module carlo
                                     cx = ((proadvancedbank) / 100) * proadvancedper
                                 End If
                                 wl = True
+                            Else
+                                cx = cx + (((proadvancedbank) / 100) * proadvancedper)
                             End If
-                            If cx >= 0 Then cx = cx + (((proadvancedbank) / 100) * proadvancedper)
                         ElseIf z = 0 And wtemp <> "1" Then
                             winlose = -prostakearray(z)
                             excelprofitarray(z) = winlose
@@ -927,6 +934,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         procumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, proadvancedbank, procumprofitarray)
                     End If
                 Next
             End If
@@ -958,7 +967,7 @@ Partial Module carlo
                     If exceloddsarray(z) > 0 Then
                         wtemp = excelwinarray(z)
                         wtemp = iswin(wtemp)
-                        ' The odds fall into bands marked by so1 to so13, and each band picks a
+                        ' The odds fall into bands marked by so1 to so12, and each band picks a
                         ' percentage, one to thirteen. The stake is that percentage of
                         ' secmaxstake: 50 at 20% stakes 10.
                         If exceloddsarray(z) < so1 Then
@@ -985,7 +994,7 @@ Partial Module carlo
                             setval = eleven
                         ElseIf exceloddsarray(z) >= so11 And exceloddsarray(z) < so12 Then
                             setval = twelve
-                        ElseIf exceloddsarray(z) >= so13 Then
+                        ElseIf exceloddsarray(z) >= so12 Then
                             setval = thirteen
                         End If
                         secstakearray(z) = minmax(secmaxstake / 100 * setval)
@@ -1017,6 +1026,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         seccumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, secstart, seccumprofitarray)
                     End If
                 Next
             End If
@@ -1154,6 +1165,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         fixcumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, advfixed2, fixcumprofitarray)
                     End If
                 Next
             End If
@@ -1247,6 +1260,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         kellycumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, kellystart, kellycumprofitarray)
                     End If
                 Next
             End If
@@ -1312,6 +1327,8 @@ Partial Module carlo
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         rootcumprofitarray(z) = excelcumarray(z)
 
+                    Else
+                        carrybank(z, rootstart, rootcumprofitarray)
                     End If
                     ' In mode 1, rootadd is the square root of the profit above the start, or 0
                     ' when there is none. In mode 2 it is the square root of the whole bank.
@@ -1414,6 +1431,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         labocumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, labstart, labocumprofitarray)
                     End If
                     cum = 0
 
@@ -1656,6 +1675,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         retirecumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, retirestartbank, retirecumprofitarray)
                     End If
                     ' Each full 200 by which the bank stands above retbank adds 10 to both the
                     ' base target and the current target, and moves retbank up 200. Example:
@@ -1817,6 +1838,8 @@ Partial Module carlo
                                 bookiestakearray(z + 1) = minmax(bookienextstake)
                             End If
                         End If
+                    Else
+                        carrybank(z, bookiebank, bookiecumprofitarray)
                     End If
                 Next
             End If
@@ -1997,6 +2020,8 @@ Partial Module carlo
                         Catch
                             xyznextstake = 0
                         End Try
+                    Else
+                        carrybank(z, xyzstart, xyzcumprofitarray)
                     End If
                 Next
             End If
@@ -2131,6 +2156,9 @@ Partial Module carlo
                             Else
                                 infinitenextstake = (twodec(infinitestartbank / 100 * infinitepercent) * infinitelevel)
                             End If
+                            If infinitenextstake < 1 Then
+                                infinitenextstake = 1
+                            End If
                             infinitenextstake = minmax(infinitenextstake)
                             infinitestakearray(z + 1) = infinitenextstake
                         End If
@@ -2147,9 +2175,9 @@ Partial Module carlo
                 End If
             Else
                 If upxinteger = False Then
-                    infinitenextstake = minmax(Conversion.Int(infinitestartbank / 100) * infinitepercent)
+                    infinitenextstake = minmax(Conversion.Int(infinitestartbank / 100 * infinitepercent))
                 Else
-                    infinitenextstake = minmax(twodec(infinitestartbank / 100) * infinitepercent)
+                    infinitenextstake = minmax(twodec(infinitestartbank / 100 * infinitepercent))
                 End If
             End If
         End If
@@ -2420,7 +2448,7 @@ Partial Module carlo
                             losstotal = nsumr + winlose
                             recstakecounter = recstakecounter + 1
                             reccycles3 = 0
-                            If recstakecounter - 1 = reccycle Then
+                            If recstakecounter = reccycle Then
                                 recstakecounter = 0
                                 reccycles3 = 0
                                 nsumr = 0
@@ -2592,18 +2620,18 @@ Partial Module carlo
                                     If sawlink = True Then
                                         If stoplosssaw = 0 Then
                                             plastcumsaw = Math.Round((sawcumprofitarray(z - 1) / 100) * sawtarget, 2)
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         Else
                                             plastcumsaw = plastcumsaw2 + p
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         End If
                                     Else
                                         If stoplosssaw = 0 Then
                                             plastcumsaw = Math.Round((sawstart / 100) * sawtarget, 2)
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         Else
                                             plastcumsaw = plastcumsaw2 + p
-                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z) + 1))
+                                            sawnextstake = minmax(plastcumsaw / (exceloddsarray(z + 1) - 1))
                                         End If
                                     End If
                                     sawstakearray(z + 1) = sawnextstake
@@ -2625,6 +2653,8 @@ Partial Module carlo
                         End If
                         excelcumarray(z) = takemoney(excelcumarray(z), excelhorsearray(z))
                         sawcumprofitarray(z) = excelcumarray(z)
+                    Else
+                        carrybank(z, sawstart, sawcumprofitarray)
                     End If
                 Next
             End If
@@ -2766,6 +2796,8 @@ Partial Module carlo
                         Catch
                             rollnextstake = 0
                         End Try
+                    Else
+                        carrybank(z, rollbank, rollcumprofitarray)
                     End If
                 Next
             End If
@@ -2910,6 +2942,8 @@ Partial Module carlo
                         Catch
                             rt2nextstake = 0
                         End Try
+                    Else
+                        carrybank(z, rt21, rt2cumprofitarray)
                     End If
                 Next
             End If
@@ -3083,6 +3117,8 @@ Partial Module carlo
                                 htnextstake = 0
                             End Try
                         End If
+                    Else
+                        carrybank(z, ht1, htcumprofitarray)
                     End If
                 Next
             End If
@@ -3253,6 +3289,8 @@ Partial Module carlo
                                 recbank = recbank
                             End If
                         End If
+                    Else
+                        carrybank(z, recthreestart, rt3cumprofitarray)
                     End If
                     If excelwinarray(z) = Nothing = False Then
                         Try

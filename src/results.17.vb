@@ -649,7 +649,7 @@ Partial Public Class results
                 If (ido.GetDataPresent(DataFormats.CommaSeparatedValue)) Then
 
                     ' Retrieve clipboard data and put it to StreamReader object.
-                    Dim str As New System.IO.StreamReader(CType(ido.GetData(DataFormats.CommaSeparatedValue), System.IO.Stream))
+                    Using str As New System.IO.StreamReader(CType(ido.GetData(DataFormats.CommaSeparatedValue), System.IO.Stream))
 
                     ' If copy/paste editing, then convert separator to a CHR character, if decimal char,
                     ' long integer is expected, so, no alt+0 character input is allowed. For other cases
@@ -685,11 +685,9 @@ Partial Public Class results
 
                         s = str.ReadLine()
 
-                        ' All double quotes are removed before splitting, so a separator inside a
-                        ' quoted field still splits that field.
-                        s = s.Replace("""", String.Empty)
-
-                        Dim arr() As String = s.Split(sep)
+                        ' Double quotes are removed while splitting, so a separator inside a quoted
+                        ' field stays part of that field.
+                        Dim arr() As String = SplitQuoted(s, sep)
 
                         ' The column count is fixed by the first line. A later line with more
                         ' fields throws at row(i), and the Catch below shows the message.
@@ -718,6 +716,7 @@ Partial Public Class results
 
                     ' Bind DataTable object with DataView of the DataGrid control.
                     Input2.DataSource = dt.DefaultView
+                    End Using
                 Else
 
                     customdia.desc.Text = "Clipboard data does not seem to be copied from Microsoft Excel or Microsoft Works!"

@@ -150,7 +150,8 @@ hell8:
             If k = 1 Then
 
                 ' Every row is added to the table, including rows with odds of zero or less.
-                ' Those rows stay blank, and their slots in the plan arrays keep 0.
+                ' Those rows stay blank. Their stake and profit slots keep 0, and their bank
+                ' slots carry the previous bank forward.
                 For Counteri = 0 To UBound(Module1.excelwinarray)
 
                     oRow = table.NewRow()
@@ -249,6 +250,8 @@ hell8:
                         ' that row is processed, so the preview only survives in the spare
                         ' slot after the last row, or in a slot skipped for zero odds.
                         Module1.levelstakearray(Counteri + 1) = Module1.levelnextstake
+                    Else
+                        Module1.carrybank(Counteri, Module1.leveladvstarty, Module1.excellevelcumprofitarray)
                     End If 'odds
                 Next
             End If 'k
@@ -914,6 +917,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.fibonaccicumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.fibstart, Module1.fibonaccicumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -1112,6 +1117,8 @@ hell8:
 
                         Module1.percentagenextstake = Module1.minmax(Module1.percentagenextstake)
                         Module1.percentagestakearray(Counteri + 1) = Module1.percentagenextstake
+                    Else
+                        Module1.carrybank(Counteri, Module1.percentagestart, Module1.percentagecumprofitarray)
                     End If 'odds
 
                 Next Counteri
@@ -1561,6 +1568,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.procumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.proadvancedbank, Module1.procumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -1628,7 +1637,7 @@ hell8:
 
                         ' securemultiplier depends only on the odds band. Odds below so1 use
                         ' one, from so1 up to so2 use two, and so on up to twelve below so12;
-                        ' odds of so13 and above use thirteen. The so thresholds must be in
+                        ' odds of so12 and above use thirteen. The so thresholds must be in
                         ' ascending order for the bands to hold.
                         If Module1.exceloddsarray(Counteri) < Module1.so1 Then
                             securemultiplier = Module1.one
@@ -1666,10 +1675,7 @@ hell8:
                                                                     If Module1.exceloddsarray(Counteri) >= Module1.so11 And Module1.exceloddsarray(Counteri) < Module1.so12 Then
                                                                         securemultiplier = Module1.twelve
                                                                     Else
-                                                                        ' Odds from so12 up to so13 match no band.
-                                                                        ' securemultiplier then keeps the previous row's
-                                                                        ' value, which is 0 before any row has set it.
-                                                                        If Module1.exceloddsarray(Counteri) >= Module1.so13 Then
+                                                                        If Module1.exceloddsarray(Counteri) >= Module1.so12 Then
                                                                             securemultiplier = Module1.thirteen
                                                                         End If
 
@@ -1739,6 +1745,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.seccumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.secstart, Module1.seccumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -1822,6 +1830,7 @@ hell8:
                             fixedprofit2 = levelstakerunning
                             bankrunning = fixedtarget
                             levelstakerunning = Module1.minmax(levelstakerunning)
+                            levelstakerunning = Module1.setstake(levelstakerunning, Module1.excelhorsearray(Counteri))
                             oRow("Target") = fixedtarget
                         Else
 
@@ -1959,6 +1968,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.fixcumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.advfixed2, Module1.fixcumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -2087,7 +2098,7 @@ hell8:
                                     ' This preview is overwritten when the next row sets its
                                     ' own stake. It only stays in place for a row skipped for
                                     ' zero odds.
-                                    Module1.kellystakearray(Counteri + 1) = ((((Module1.exceloddsarray(Counteri + 1) * (Module1.kellypercent / 100) - 1) / (Module1.exceloddsarray(Counteri) - 1)) * Module1.kellystart) / Module1.kellydivisor)
+                                    Module1.kellystakearray(Counteri + 1) = ((((Module1.exceloddsarray(Counteri + 1) * (Module1.kellypercent / 100) - 1) / (Module1.exceloddsarray(Counteri + 1) - 1)) * Module1.kellystart) / Module1.kellydivisor)
 
                                     Module1.kellystakearray(Counteri + 1) = Module1.minmax(Module1.kellystakearray(Counteri + 1))
                                     If Module1.kellystakearray(Counteri + 1) <= 0 Then
@@ -2116,6 +2127,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.kellycumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.kellystart, Module1.kellycumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -2234,6 +2247,8 @@ hell8:
                         Module1.excelcumarray(Counteri) = Module1.takemoney(Module1.excelcumarray(Counteri), Module1.excelhorsearray(Counteri))
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.rootcumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
+                    Else
+                        Module1.carrybank(Counteri, Module1.rootstart, Module1.rootcumprofitarray)
                     End If
 
                     ' squareglobal 1 takes the square root of the profit above rootstart;
@@ -2421,11 +2436,13 @@ hell8:
                         Module1.excelcumarray(Counteri) = Module1.takemoney(Module1.excelcumarray(Counteri), Module1.excelhorsearray(Counteri))
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.labocumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
+                    Else
+                        Module1.carrybank(Counteri, Module1.labstart, Module1.labocumprofitarray)
                     End If
                     rootnegnow = 0
                     ' In normal mode, a win crosses off both ends of the list and a loss
                     ' appends the stake. labreverse swaps these two actions.
-                    If Module1.labreverse = False Then
+                    If Module1.labreverse = False And Module1.exceloddsarray(Counteri) > 0 Then
 
 
                         If winlosestring.wtemp = "1" Then
@@ -2486,7 +2503,7 @@ hell8:
                         End If
                     End If
 
-                    If Module1.labreverse = True Then
+                    If Module1.labreverse = True And Module1.exceloddsarray(Counteri) > 0 Then
 
 
                         If Not winlosestring.wtemp = "1" Then
@@ -2833,6 +2850,8 @@ hell8:
                         Module1.retirecumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.retirestartbank, Module1.retirecumprofitarray)
                     End If
 
                     ' Each full 200 of bank above lossame raises both targets by 10 and moves
@@ -3072,6 +3091,8 @@ hell8:
 
                             End If
                         End If
+                    Else
+                        Module1.carrybank(Counteri, Module1.bookiebank, Module1.bookiecumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -3320,6 +3341,8 @@ hell8:
                         Catch
                             Module1.xyznextstake = 0
                         End Try
+                    Else
+                        Module1.carrybank(Counteri, Module1.xyzstart, Module1.xyzcumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -3539,9 +3562,9 @@ hell8:
 
             Else
                 If Module1.upxinteger = False Then
-                    Module1.infinitenextstake = Module1.minmax(Int(Module1.infinitestartbank / 100) * Module1.infinitepercent)
+                    Module1.infinitenextstake = Module1.minmax(Int(Module1.infinitestartbank / 100 * Module1.infinitepercent))
                 Else
-                    Module1.infinitenextstake = Module1.minmax((twodec(Module1.infinitestartbank / 100)) * Module1.infinitepercent)
+                    Module1.infinitenextstake = Module1.minmax(twodec(Module1.infinitestartbank / 100 * Module1.infinitepercent))
                 End If
 
             End If
@@ -3955,9 +3978,9 @@ hell8:
                                     runningnumbers = 0
 
 
-                                    ' On later rows, the series is abandoned when
-                                    ' recoverylines is one past reccycle.
-                                    If recoverylines - 1 = Module1.reccycle Then
+                                    ' On later rows too, reaching reccycle losses abandons
+                                    ' the series.
+                                    If recoverylines = Module1.reccycle Then
                                         recoverylines = 0
                                         runningnumbers = 0
                                         rectotalrun = 0
@@ -4001,6 +4024,8 @@ hell8:
                                 recstart = recstart
                             End If
                         End If
+                    Else
+                        Module1.carrybank(Counteri, Module1.recstart, Module1.reccumprofitarray)
                     End If 'odds
 
 
@@ -4225,21 +4250,21 @@ hell8:
                                     If Module1.sawlink = True Then
                                         If firstrun = 0 Then
                                             totalproffy = Math.Round((Module1.sawcumprofitarray(Counteri - 1) / 100) * Module1.sawtarget, 2)
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
                                         Else
 
                                             totalproffy = runningproffy + firstprofit
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
 
                                         End If
                                     Else
                                         If firstrun = 0 Then
                                             totalproffy = Math.Round((Module1.sawstart / 100) * Module1.sawtarget, 2)
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
                                         Else
 
                                             totalproffy = runningproffy + firstprofit
-                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri) + 1))
+                                            Module1.sawnextstake = Module1.minmax(totalproffy / (Module1.exceloddsarray(Counteri + 1) - 1))
                                         End If
                                     End If
 
@@ -4266,6 +4291,8 @@ hell8:
                         oRow("Cum.Profit") = Module1.excelcumarray(Counteri)
                         Module1.sawcumprofitarray(Counteri) = Module1.excelcumarray(Counteri)
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.sawstart, Module1.sawcumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -4479,6 +4506,8 @@ hell8:
                             Module1.rollnextstake = 0
                         End Try
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.rollbank, Module1.rollcumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -4706,6 +4735,8 @@ hell8:
                             Module1.rt2nextstake = 0
                         End Try
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.rt21, Module1.rt2cumprofitarray)
                     End If 'odds
                 Next Counteri
             End If
@@ -4985,6 +5016,8 @@ hell8:
 
                         End If
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.ht1, Module1.htcumprofitarray)
                     End If
                 Next Counteri
             End If
@@ -5246,6 +5279,8 @@ hell8:
                             End If
                         End If
 
+                    Else
+                        Module1.carrybank(Counteri, Module1.recthreestart, Module1.rt3cumprofitarray)
                     End If  'odds
                     If Not Module1.excelwinarray(Counteri) = Nothing Then
 

@@ -198,17 +198,16 @@ Partial Public Class results
             While objReader.Peek() >= 0
 
                 sLine = objReader.ReadLine
-                ' Quotes are stripped, not parsed, so a separator inside a quoted field still
-                ' splits that field.
-                sLine = sLine.Replace(Chr(34), String.Empty)
+                ' Quotes are removed while splitting, so a separator inside a quoted value stays
+                ' part of that value.
 
 
                 ' As in saving, sepno 4 means sepChar holds a character code rather than the
                 ' separator itself, unless the caller passed the comma for a RENTELIO file.
                 If sepno = 4 And sepChar <> "," Then
-                    arrList = sLine.Split(Chr(sepChar))
+                    arrList = SplitQuoted(sLine, Chr(sepChar))
                 Else
-                    arrList = sLine.Split(sepChar)
+                    arrList = SplitQuoted(sLine, sepChar)
                 End If
 
 
@@ -224,10 +223,11 @@ Partial Public Class results
 
                                 Try
                                     ' If a name is rejected, for example a duplicate, the message
-                                    ' is shown and that column is skipped. The table then has
-                                    ' fewer columns than the header has fields.
+                                    ' is shown and the column gets a generated name, so the table
+                                    ' keeps one column for each header field.
                                     tb.Columns.Add(CStr(arrList.GetValue(l)))
                                 Catch
+                                    tb.Columns.Add()
                                     MessageBox.Show("Data is unrecognisable. Please send your file to support@help.example for further help.")
 
                                 End Try
@@ -599,7 +599,6 @@ Partial Public Class results
                 If openCSVFileDialog1.CheckFileExists And openCSVFileDialog1.CheckPathExists Then
 
                     selectedfile = openCSVFileDialog1.FileName
-                    betfair.autosavefilename = selectedfile
 
                     Dim newdata As DataTable = Nothing
 
@@ -613,6 +612,7 @@ Partial Public Class results
                     bsource.DataSource = newdata.DefaultView
                     BindingNavigator1.BindingSource = bsource
                     Me.Ninput.DataSource = bsource
+                    betfair.autosavefilename = openCSVFileDialog1.FileName
 
                     secondstring = "\"
                     position = InStr(selectedfile, secondstring)
@@ -633,6 +633,8 @@ Partial Public Class results
             End If
         Catch
             MessageBox.Show("Unable to Load File")
+        Finally
+            openCSVFileDialog1.Dispose()
         End Try
 
 
