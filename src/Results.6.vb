@@ -13,11 +13,8 @@ Partial Public Class results
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
 
 
-        Dim testfont As Font
-        testfont = Me.nextstake2.Font
         ' Resets the label to size 10 regular on every selection, keeping the current font family.
-        nextstake2.Font = New Font(testfont.Name, 10, FontStyle.Regular)
-        If nextstake2.Parent IsNot Nothing AndAlso testfont IsNot nextstake2.Parent.Font Then testfont.Dispose()
+        resetnextstakefont(10)
 
         If ListBox3.SelectedItem = "Level" Then
             DataGrid2.DataMember() = "Level"

@@ -8,9 +8,7 @@ Partial Public Class results
 
    ' Only the size and style are reset. The font family stays, at 10 points here against 9 for the
    ' EW list.
-   Dim x As Font = nextstake2.Font
-    nextstake2.Font = New Font(x.Name, 10, FontStyle.Regular)
-    If nextstake2.Parent IsNot Nothing AndAlso x IsNot nextstake2.Parent.Font Then x.Dispose()
+    resetnextstakefont(10)
 
 
     ' Each branch points the grid at the plan's table and sets the labels before the display,
@@ -323,11 +321,19 @@ Partial Public Class results
 
     End Sub
 
+    ''' <summary>
+    ''' Sets the next-stake label to regular text of this size in its current font family, and
+    ''' disposes the font it replaces unless that font is the one inherited from the parent.
+    ''' </summary>
+    Private Sub resetnextstakefont(ByVal size As Single)
+        Dim old As Font = nextstake2.Font
+        nextstake2.Font = New Font(old.Name, size, FontStyle.Regular)
+        If nextstake2.Parent IsNot Nothing AndAlso old IsNot nextstake2.Parent.Font Then old.Dispose()
+    End Sub
+
   Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
 
-   Dim x As Font = nextstake2.Font
-    nextstake2.Font = New Font(x.Name, 9, FontStyle.Regular)
-    If nextstake2.Parent IsNot Nothing AndAlso x IsNot nextstake2.Parent.Font Then x.Dispose()
+    resetnextstakefont(9)
 
         ' Index 0 is EW Level and index 1 is EW Combined. ewlocknumber records which one is shown.
         If ListBox1.SelectedIndex = 0 Then
@@ -349,9 +355,6 @@ Partial Public Class results
         ElseIf ListBox1.SelectedIndex = 1 Then
 
             DataGrid2.DataMember = "EW Combined"
-            Dim y As Font = nextstake2.Font
-            nextstake2.Font = New Font(y.Name, 9, FontStyle.Regular)
-            y.Dispose()
 
             ewlocknumber = 1
 
