@@ -320,7 +320,7 @@ Partial Public Class results
                     Me.BindingNavigator1.BindingSource = data_source
                     Me.Ninput.DataSource = data_source
                     ' Later autosaves write to the file just opened.
-                    betfair.autosavefilename = openFileDialog1.FileName
+                    betfair.autosavefilename = selectedfile
                     secondstring = "\"
                     ' Strips the folder part so only the file name is shown. Each pass removes
                     ' everything up to and including the first backslash. For example,

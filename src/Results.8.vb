@@ -475,7 +475,7 @@ Partial Public Class results
 
                     'Bind data to DGV
                     Ninput.DataSource = bs
-                    betfair.autosavefilename = openTXT.FileName
+                    betfair.autosavefilename = selectedfile
 
                     'Show file opened in label
                     'Shortern filename to display

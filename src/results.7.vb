@@ -612,7 +612,7 @@ Partial Public Class results
                     bsource.DataSource = newdata.DefaultView
                     BindingNavigator1.BindingSource = bsource
                     Me.Ninput.DataSource = bsource
-                    betfair.autosavefilename = openCSVFileDialog1.FileName
+                    betfair.autosavefilename = selectedfile
 
                     secondstring = "\"
                     position = InStr(selectedfile, secondstring)
