@@ -422,7 +422,6 @@ Partial Module Module1
         com = My.Settings.comlevel
         bwdswitch = My.Settings.bwdon
         fixstake = My.Settings.setstake
-        My.Settings.backstart = back
         back = My.Settings.backstart
         sepno = My.Settings.listsepno
         csvhead = My.Settings.csvheader

@@ -30,6 +30,20 @@ Public Class SettingsRestartTests
     End Sub
 
     <Fact>
+    Public Sub EachProfileOpensOnItsOwnTab()
+        Dim w = UserSteps.Update(0, "Red Rum,5.5,1", "Arkle,3.25,L")
+        ChooseProfile(w, "Slot2")
+        w.SuperTabControl2.SelectedTabIndex = 1
+        Application.DoEvents()
+        ChooseProfile(w, "Default")
+        Assert.Equal(0, w.SuperTabControl2.SelectedTabIndex)
+        ChooseProfile(w, "Slot2")
+        Assert.Equal(1, w.SuperTabControl2.SelectedTabIndex)
+        w.SuperTabControl2.SelectedTabIndex = 0
+        ChooseProfile(w, "Default")
+    End Sub
+
+    <Fact>
     Public Sub DelimiterChoicesSurviveARestartAndAProfileSwitch()
         Dim w = UserSteps.Update(0, "Red Rum,5.5,1", "Arkle,3.25,L")
         Harness.OnDialog = Sub(f)
