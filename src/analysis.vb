@@ -44,8 +44,7 @@ Public Class analysis
         agrid3.Rows.Clear()
 
         ' Drops any sort left on the views so rows appear in the order they are added. The export
-        ' reads the three grids by row position, so all three must list the plans in the same
-        ' order.
+        ' reads the three tables by row position, which a sort of their views does not change.
         agrid.DefaultView.Sort = String.Empty
         agrid2.DefaultView.Sort = String.Empty
         agrid3.DefaultView.Sort = String.Empty
@@ -1032,30 +1031,31 @@ Public Class analysis
             exporttable.Columns.Add("ROI", GetType(String))
 
             numweeks = 0
-            ' One export row is read per entry in custombackplans, so each grid must hold at least
-            ' that many rows. Row numweeks of every grid is taken to be the same plan.
+            ' One export row is read per entry in custombackplans, so each table must hold at least
+            ' that many rows. Row numweeks of every table is the same plan, however the grids are
+            ' sorted.
             For numweeks = 0 To custombackplans.Count - 1 Step 1 'custombackplans.count must be set to number of staking plan radio tabs
                 ' The upper bound is 14, giving 15 slots, one per export column, filled by
                 ' position.
                 ReDim rowobj(14) 'where bigger=number of columns
-                ' Grid indexes follow the createtables order: grid columns 0 to 6, grid2 columns 1
-                ' and 2, and grid3 columns 1 to 6. Cumulative profit and ROI are read from grid3
-                ' only, since the same values are stored in all three tables.
-                rowobj(0) = grid.Item(0, numweeks).Value
-                rowobj(1) = grid.Item(1, numweeks).Value
-                rowobj(2) = grid.Item(2, numweeks).Value
-                rowobj(3) = grid.Item(3, numweeks).Value
-                rowobj(4) = grid.Item(4, numweeks).Value
-                rowobj(5) = grid.Item(5, numweeks).Value
-                rowobj(6) = grid2.Item(1, numweeks).Value
-                rowobj(7) = grid2.Item(2, numweeks).Value
-                rowobj(8) = grid3.Item(1, numweeks).Value
-                rowobj(9) = grid3.Item(2, numweeks).Value
-                rowobj(10) = grid3.Item(3, numweeks).Value
-                rowobj(11) = grid3.Item(4, numweeks).Value
-                rowobj(12) = grid.Item(6, numweeks).Value
-                rowobj(13) = grid3.Item(5, numweeks).Value
-                rowobj(14) = grid3.Item(6, numweeks).Value
+                ' Column indexes follow the createtables order: agrid columns 0 to 6, agrid2
+                ' columns 1 and 2, and agrid3 columns 1 to 6. Cumulative profit and ROI are read
+                ' from agrid3 only, since the same values are stored in all three tables.
+                rowobj(0) = agrid.Rows(numweeks)(0)
+                rowobj(1) = agrid.Rows(numweeks)(1)
+                rowobj(2) = agrid.Rows(numweeks)(2)
+                rowobj(3) = agrid.Rows(numweeks)(3)
+                rowobj(4) = agrid.Rows(numweeks)(4)
+                rowobj(5) = agrid.Rows(numweeks)(5)
+                rowobj(6) = agrid2.Rows(numweeks)(1)
+                rowobj(7) = agrid2.Rows(numweeks)(2)
+                rowobj(8) = agrid3.Rows(numweeks)(1)
+                rowobj(9) = agrid3.Rows(numweeks)(2)
+                rowobj(10) = agrid3.Rows(numweeks)(3)
+                rowobj(11) = agrid3.Rows(numweeks)(4)
+                rowobj(12) = agrid.Rows(numweeks)(6)
+                rowobj(13) = agrid3.Rows(numweeks)(5)
+                rowobj(14) = agrid3.Rows(numweeks)(6)
                 exporttable.Rows.Add(rowobj)
 
             Next

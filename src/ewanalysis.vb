@@ -593,28 +593,31 @@ Public Class ewanalysis
                 Dim rows As Integer = 0
 
                 rows = 0
-                ' Exactly two rows, level then combined, so each grid must hold those two rows in
-                ' the same order.
+                ' Exactly two rows, level then combined. They are read from the grids' tables,
+                ' which keep that order however the grids are sorted.
+                Dim table1 As DataTable = CType(CType(grid.DataSource, BindingSource).DataSource, DataView).Table
+                Dim table2 As DataTable = CType(CType(grid2.DataSource, BindingSource).DataSource, DataView).Table
+                Dim table3 As DataTable = CType(CType(grid3.DataSource, BindingSource).DataSource, DataView).Table
                 Do
                     Dim items(13) As Object
                     ' The cells hold Single values, so the file gets ToString in the current
                     ' culture, not the grid's display format.
-                    items(0) = grid.Item(0, rows).Value
-                    items(1) = grid.Item(1, rows).Value
-                    items(2) = grid.Item(2, rows).Value
-                    items(3) = grid.Item(3, rows).Value
-                    items(4) = grid.Item(4, rows).Value
-                    items(5) = grid.Item(5, rows).Value
-                    ' Only the peak and trough come from grid2. From grid3 come the four drop
+                    items(0) = table1.Rows(rows)(0)
+                    items(1) = table1.Rows(rows)(1)
+                    items(2) = table1.Rows(rows)(2)
+                    items(3) = table1.Rows(rows)(3)
+                    items(4) = table1.Rows(rows)(4)
+                    items(5) = table1.Rows(rows)(5)
+                    ' Only the peak and trough come from table2. From table3 come the four drop
                     ' columns plus cumulative profit and ROI, which match the same fields on grid.
-                    items(6) = grid2.Item(1, rows).Value
-                    items(7) = grid2.Item(2, rows).Value
-                    items(8) = grid3.Item(1, rows).Value
-                    items(9) = grid3.Item(2, rows).Value
-                    items(10) = grid3.Item(3, rows).Value
-                    items(11) = grid3.Item(4, rows).Value
-                    items(12) = grid3.Item(5, rows).Value
-                    items(13) = grid3.Item(6, rows).Value
+                    items(6) = table2.Rows(rows)(1)
+                    items(7) = table2.Rows(rows)(2)
+                    items(8) = table3.Rows(rows)(1)
+                    items(9) = table3.Rows(rows)(2)
+                    items(10) = table3.Rows(rows)(3)
+                    items(11) = table3.Rows(rows)(4)
+                    items(12) = table3.Rows(rows)(5)
+                    items(13) = table3.Rows(rows)(6)
                     dt2.Rows.Add(items)
                     rows = rows + 1
                 Loop While rows <= 1

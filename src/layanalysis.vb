@@ -753,9 +753,9 @@ Public Class layanalysis
     End Sub
 
     ''' <summary>
-    ''' Builds one flat table by joining the three grids row by row by position. All three grids
-    ''' must therefore list the plans in the same order, and customlayplans.Count must not exceed
-    ''' the number of rows added in Load.
+    ''' Builds one flat table by joining the three grids' tables row by row by position. The
+    ''' tables keep the plans in the order Load added them however the grids are sorted, and
+    ''' customlayplans.Count must not exceed the number of rows added in Load.
     ''' </summary>
     Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem4.Click
         SaveFileDialog1.Filter = "CSV files (*.CSV)|*.CSV"
@@ -789,8 +789,8 @@ Public Class layanalysis
                     ' Cells are read as their stored values, not their formatted text. The file
                     ' therefore holds full Single precision in the current culture rather than the
                     ' grid's N format. Average Stake and Total of All Stakes come from the
-                    ' liability columns, and Cumulative Profit and ROI come from grid3.
-                    row = New Object() {grid.Item(0, itera).Value, grid.Item(1, itera).Value, grid.Item(2, itera).Value, grid.Item(3, itera).Value, grid.Item(4, itera).Value, grid.Item(5, itera).Value, grid2.Item(1, itera).Value, grid2.Item(2, itera).Value, grid3.Item(1, itera).Value, grid3.Item(2, itera).Value, grid3.Item(3, itera).Value, grid3.Item(4, itera).Value, grid.Item(6, itera).Value, grid3.Item(5, itera).Value, grid3.Item(6, itera).Value}
+                    ' liability columns, and Cumulative Profit and ROI come from agrid3.
+                    row = New Object() {agrid.Rows(itera)(0), agrid.Rows(itera)(1), agrid.Rows(itera)(2), agrid.Rows(itera)(3), agrid.Rows(itera)(4), agrid.Rows(itera)(5), agrid2.Rows(itera)(1), agrid2.Rows(itera)(2), agrid3.Rows(itera)(1), agrid3.Rows(itera)(2), agrid3.Rows(itera)(3), agrid3.Rows(itera)(4), agrid.Rows(itera)(6), agrid3.Rows(itera)(5), agrid3.Rows(itera)(6)}
                     tables.Rows.Add(row)
                 Next
                 Dim columnsCount As Integer = tables.Columns.Count
