@@ -264,11 +264,38 @@ Partial Public Class autosettings
 
     ''' <summary>
     ''' Copies each group of controls into its field and My.Settings entry in turn. A group that
-    ''' throws is reset to its own defaults without affecting the others. The store is persisted
-    ''' only when every check passes.
+    ''' throws is reset to its own defaults without affecting the others. The checks run first, so
+    ''' a rejected save changes nothing.
     ''' </summary>
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         'save settings
+        ' All four trap numbers must differ even when no.Value enables fewer filters. For example,
+        ' traps 1, 2, 2, 4 are rejected with no = 1. The checks come before anything is copied,
+        ' so returning here keeps the dialog open with every field and setting unchanged.
+        If tr1.Value <> tr2.Value And tr1.Value <> tr3.Value And tr1.Value <> tr4.Value And tr2.Value <> tr3.Value And tr2.Value <> tr4.Value And tr3.Value <> tr4.Value Then
+            'they are all different and its ok
+        Else
+            MessageBox.Show("You cannot select the same trap number more than once. Each Trap Number must be different. Look at each filter and check for any duplications. Even if you are only using 1 or 2 filters, all 4 filters used still need to have a different trap number.")
+            Return
+        End If
+        ' Same rule for all four favourite numbers, whatever fno.Value is.
+        If f1.Value <> f2.Value And f1.Value <> f3.Value And f1.Value <> f4.Value And f2.Value <> f3.Value And f2.Value <> f4.Value And f3.Value <> f4.Value Then
+            'they are all different and its ok
+        Else
+            MessageBox.Show("You cannot select the same Favourite number more than once. Each Favourite Number must be different. Look at each filter and check for any duplications. Even if you are only using 1 or 2 filters, all 4 filters used still need to have a different favourite number.")
+            Return
+        End If
+        ' An empty reference keeps the dialog open without saving.
+        If owncell.Text = "" Then
+            MessageBox.Show("Cell Reference for Excel Cell Automated System can not be empty")
+            Return
+        ElseIf owncell.Text Is Nothing Then
+            MessageBox.Show("Cell Reference for Excel Cell Automated System can not be empty")
+            Return
+        Else
+            cellno = owncell.Text
+            My.Settings.cellno = cellno
+        End If
         'first favnumber
         Try
             ' CInt on a Decimal throws OverflowException outside the Integer range, which sends
@@ -321,29 +348,6 @@ Partial Public Class autosettings
         My.Settings.oddslower = oddslower
 
         My.Settings.oddsupper = oddsupper
-        ' This check runs after the favourite, plan and odds values were already copied into
-        ' fields and My.Settings. An empty reference leaves those copies in place and keeps the
-        ' dialog open without saving.
-        If owncell.Text = "" Then
-            MessageBox.Show("Cell Reference for Excel Cell Automated System can not be empty")
-            Return
-        ElseIf owncell.Text Is Nothing Then
-            MessageBox.Show("Cell Reference for Excel Cell Automated System can not be empty")
-            Return
-        Else
-            cellno = owncell.Text
-            My.Settings.cellno = cellno
-        End If
-        ' All four trap numbers must differ even when no.Value enables fewer filters. For example,
-        ' traps 1, 2, 2, 4 are rejected with no = 1. Returning here skips My.Settings.Save and
-        ' Close, so the dialog stays open, but the fields and My.Settings entries assigned above
-        ' keep their new values.
-        If tr1.Value <> tr2.Value And tr1.Value <> tr3.Value And tr1.Value <> tr4.Value And tr2.Value <> tr3.Value And tr2.Value <> tr4.Value And tr3.Value <> tr4.Value Then
-            'they are all different and its ok
-        Else
-            MessageBox.Show("You cannot select the same trap number more than once. Each Trap Number must be different. Look at each filter and check for any duplications. Even if you are only using 1 or 2 filters, all 4 filters used still need to have a different trap number.")
-            Return
-        End If
         Try
             buildno = CInt(no.Value)
             My.Settings.buildno = buildno
@@ -416,14 +420,6 @@ Partial Public Class autosettings
             My.Settings.build333 = build333
             My.Settings.build444 = build444
         End Try
-        ' Same rule for all four favourite numbers, whatever fno.Value is. Everything assigned
-        ' above, including the build values, stays changed in memory when this returns.
-        If f1.Value <> f2.Value And f1.Value <> f3.Value And f1.Value <> f4.Value And f2.Value <> f3.Value And f2.Value <> f4.Value And f3.Value <> f4.Value Then
-            'they are all different and its ok
-        Else
-            MessageBox.Show("You cannot select the same Favourite number more than once. Each Favourite Number must be different. Look at each filter and check for any duplications. Even if you are only using 1 or 2 filters, all 4 filters used still need to have a different favourite number.")
-            Return
-        End If
         Try
 
             favnumber = CInt(fno.Value)

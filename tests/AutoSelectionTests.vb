@@ -63,6 +63,22 @@ Public Class AutoSelectionTests
         Module1.betsystem = 0
     End Sub
 
+    ''' <summary>A save that the settings dialog rejects (a trap number twice) changes nothing, and
+    ''' Cancel leaves it so.</summary>
+    <Fact>
+    Public Sub RejectedSettingsSaveChangesNothing()
+        Dim w As results = Harness.MainWindow()
+        Dim favno As Integer = Module1.favno
+        OnWindow(Of autosettings)(Sub(d)
+                                      d.NumericUpDown1.Value = If(favno = 3, 4, 3)
+                                      d.tr2.Value = d.tr1.Value
+                                      d.ButtonX1.PerformClick()
+                                      d.ButtonX3.PerformClick()
+                                  End Sub)
+        AutomatedBettingTests.Handler(w, "ButtonItem49_Click")
+        Assert.Equal({favno, favno}, {Module1.favno, MySettings.Default.favno})
+    End Sub
+
     <Fact>
     Public Sub EachSystemAddsTheRunnerItsSettingsPick()
         Harness.MainWindow()
