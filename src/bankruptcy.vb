@@ -530,7 +530,7 @@ Module bankruptcy
                 Dim q As Integer = 0
                 For q = 0 To UBound(rt3stakearray)
                     If q = 0 Then
-                        If rt3stakearray(q) >= ht1 Then
+                        If rt3stakearray(q) >= recthreestart Then
                             results.bankruptno.Text = q + 1
                             results.bankrupt.Text = "Bankrupt = YES"
                             results.bankrupt.BackColor = Color.Red
