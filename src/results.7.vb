@@ -84,11 +84,11 @@ Partial Public Class results
                     ' In VB, comparing a string with Nothing treats Nothing as empty, so a blank
                     ' name also fails this test: its row is skipped, as the new-entry row is.
                     If horses(b) <> Nothing Then
-                        objWriter.Write(horses(b))
+                        objWriter.Write(QuoteField(horses(b), F))
                         objWriter.Write(F)
-                        objWriter.Write(odds(b))
+                        objWriter.Write(QuoteField(odds(b), F))
                         objWriter.Write(F)
-                        objWriter.Write(winlose(b))
+                        objWriter.Write(QuoteField(winlose(b), F))
                         objWriter.Write(objWriter.NewLine)
                     End If
                 Next
@@ -767,11 +767,10 @@ Partial Public Class results
 
     Public Sub quicksavetsmfile()
         Try
-            Dim objWriter As New System.IO.StreamWriter(betfair.autosavefilename)
-
             ' DataGrid2 must be bound to a DataSet; any other source throws and the Save As
-            ' message is shown.
+            ' message is shown before the file is opened.
             Dim Table As DataTable = CType(DataGrid2.DataSource, DataSet).Tables(0)
+            Using objWriter As New System.IO.StreamWriter(betfair.autosavefilename)
             Dim C As Integer
             Dim r As DataRow
             Dim b As Integer
@@ -795,7 +794,7 @@ Partial Public Class results
                     ' A DBNull value is written as an empty field, so every line keeps three
                     ' fields.
                     If Not Convert.IsDBNull(r(b)) Then
-                        objWriter.Write(r(b).ToString)
+                        objWriter.Write(QuoteField(r(b).ToString, ","))
                     End If
 
                     If b < 3 Then
@@ -806,7 +805,7 @@ Partial Public Class results
                 objWriter.Write(objWriter.NewLine)
             Next
 
-            objWriter.Close()
+            End Using
 
             MessageBox.Show("Results Table Data Saved Succesfully to" & selectedfile)
 
