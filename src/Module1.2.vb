@@ -518,6 +518,14 @@ Module Module1
         Return x
     End Function
     ''' <summary>
+    ''' A value as the bet files write it: in double quotes when it holds sep, so that SplitQuoted
+    ''' reads it back as one value.
+    ''' </summary>
+    Public Function QuoteField(ByVal value As String, ByVal sep As String) As String
+        If InStr(value, sep) > 0 Then Return """" & value & """"
+        Return value
+    End Function
+    ''' <summary>
     ''' Splits a delimited line on the first character of sep. Double quotes are dropped, and a
     ''' separator between them stays part of the value: a,"b,c",d gives a / b,c / d.
     ''' </summary>

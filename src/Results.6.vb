@@ -403,9 +403,9 @@ Partial Public Class results
                     ' A null cell is written as an empty field. The separators are still written,
                     ' so every line keeps three fields.
                     If Not Convert.IsDBNull(datarowsaveas(o)) Then
-                        ' Values are neither quoted nor escaped. A value that contains the
-                        ' separator will read back as extra fields.
-                        writer.Write(CStr(datarowsaveas(o).ToString))
+                        ' A value that contains the separator is quoted, so it reads back as
+                        ' one field.
+                        writer.Write(QuoteField(datarowsaveas(o).ToString, stringofwriting))
                     End If
                     If o < 3 Then
                         writer.Write(stringofwriting)

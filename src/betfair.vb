@@ -412,7 +412,7 @@ Module betfair
                 If tsmnotes <> "" Then w.WriteLine("<TSMnotes>" & tsmnotes & "</TSMnotes>")
                 w.WriteLine(hlabel & ",odds,WinLose")
                 For Each r As DataRow In mastertable().Rows
-                    w.WriteLine(r(0) & "," & r(1) & "," & r(2))
+                    w.WriteLine(QuoteField(r(0).ToString, ",") & "," & QuoteField(r(1).ToString, ",") & "," & QuoteField(r(2).ToString, ","))
                 Next
             End Using
         Catch ex As Exception

@@ -60,11 +60,11 @@ Module exportcsv
                     For Each dRow In dTable.Rows  ' process one row
                         For j = 1 To 3 'total headers from column headers
                             ' A DBNull cell writes nothing, but its separator still follows, so
-                            ' every row keeps the same field count. Values go out through ToString
-                            ' with no quoting. A value that contains the separator therefore reads
-                            ' as more than one field.
+                            ' every row keeps the same field count. Values go out through ToString,
+                            ' quoted when they contain the separator so that they read back as one
+                            ' field.
                             If Not Convert.IsDBNull(dRow(j)) Then
-                                objWriter.Write(dRow(j).ToString)
+                                objWriter.Write(QuoteField(dRow(j).ToString, If(exportsepno = 4, Microsoft.VisualBasic.Chr(exportsepglobal), exportsepglobal)))
                             End If
                             ' The separator goes between fields only, never after the third one.
                             If j < 3 Then
@@ -150,7 +150,7 @@ Module exportcsv
                             ' A DBNull cell writes nothing, but its separator still follows, so
                             ' every row keeps three fields.
                             If Not Convert.IsDBNull(dRow(j)) Then
-                                objWriter.Write(dRow(j).ToString)
+                                objWriter.Write(QuoteField(dRow(j).ToString, If(exportsepno = 4, Microsoft.VisualBasic.Chr(exportsepglobal), exportsepglobal)))
                             End If
                             If j < 3 Then
                                 If exportsepno = 4 Then

@@ -195,6 +195,14 @@ Public Class MainWindowTests
         AnswerFileDialog(txt)
         Click("Save as RENTELIO/CSV File", "Save Results Table Data as TXT File")
         Assert.Equal({"Alpha|2|1", "Bravo|3|L"}, File.ReadAllLines(txt))
+        ' A name holding the separator is quoted, so it reads back as one field.
+        LoadBets("""Arkle, IRE"",3.25,L")
+        For Each caption In {"Save Master Table Data as RENTELIO File", "Save Results Table Data as RENTELIO File", "Save Results Table Data as CSV File"}
+            Dim copy As String = TempFile(".RENTELIO")
+            AnswerFileDialog(copy)
+            Click("Save as RENTELIO/CSV File", caption)
+            Assert.Equal("""Arkle, IRE"",3.25,L", File.ReadAllLines(copy).Last())
+        Next
     End Sub
 
     <Fact>
