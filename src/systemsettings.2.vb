@@ -192,6 +192,9 @@ Partial Public Class systemsettings
             advfixed2 = 200
             advfixed3 = 5
             advfixed4 = False
+            advfixedstart.Text = advfixed2
+            advfixedper.Value = advfixed3
+            advfixedlb.Checked = advfixed4
             My.Settings.advfixed2 = advfixed2
             My.Settings.advfixed3 = advfixed3
             My.Settings.advfixed4 = advfixed4

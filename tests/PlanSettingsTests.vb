@@ -49,18 +49,20 @@ Public Class PlanSettingsTests
     Public Sub BackPlanFallbacksShowAndSaveTheDefaults()
         Dim w = UserSteps.Update(0, "Red Rum,5.5,1", "Arkle,3.25,L")
         ' Pro: a stop loss below the control's range; Labouchere: a low stake above it; Recovery
-        ' Type 2: a bet count above it. The other values of those plans are not their defaults.
+        ' Type 2: a bet count above it; Fixed: a percentage above it. The other values of those
+        ' plans are not their defaults.
         Module1.prodivisor = 7 : Module1.prostoploss = 0
+        Module1.advfixed2 = 555 : Module1.advfixed3 = 500 : Module1.advfixed4 = True
         Module1.labostakevalue = 20000 : Module1.labstart = 555
         Module1.rt21 = 500 : Module1.rt22 = 3 : Module1.rt23 = 9 : Module1.rt24 = True
         Dim shown = ShownThenSaved(w, 0, Function(f)
                                              Dim s = CType(f, systemsettings)
-                                             Return {s.lprodivisor.Text, s.labolow.Value.ToString(), s.labohigh.Value.ToString(), s.labstartbankl.Text, s.rt2start.Text, s.rt2per.Text, s.rt2bets.Value.ToString(), s.rt2link.Checked.ToString()}
+                                             Return {s.lprodivisor.Text, s.labolow.Value.ToString(), s.labohigh.Value.ToString(), s.labstartbankl.Text, s.rt2start.Text, s.rt2per.Text, s.rt2bets.Value.ToString(), s.rt2link.Checked.ToString(), s.advfixedstart.Text, s.advfixedper.Value.ToString(), s.advfixedlb.Checked.ToString()}
                                          End Function)
-        Dim defaults = {"3", "1", "6", "100", "100", "1", "2", "False"}
+        Dim defaults = {"3", "1", "6", "100", "100", "1", "2", "False", "200", "5", "False"}
         Assert.Equal(defaults, shown)
         Dim st = MySettings.Default
-        Assert.Equal(defaults, {st.pro2, st.labo1, st.labo2, st.labstartbank, st.rt21, st.rt22, st.rt23, st.rt24}.Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal(defaults, {st.pro2, st.labo1, st.labo2, st.labstartbank, st.rt21, st.rt22, st.rt23, st.rt24, st.advfixed2, st.advfixed3, st.advfixed4}.Select(Function(v) CStr(v)).ToArray())
     End Sub
 
     <Fact>
