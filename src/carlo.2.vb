@@ -2648,8 +2648,7 @@ Partial Module carlo
                         ' The stake is lifted back to oldtemp whenever it has fallen below it.
                         If layupdownper1 < oldtemp Then layupdownper1 = oldtemp
                         ' With layupdownlb, a row marked "<LB>" re-bases oldtemp on the previous
-                        ' row's bank. The first row therefore must not carry "<LB>", because
-                        ' reccount − 1 would be out of range there.
+                        ' row's bank, or on the start bank when it is the first row.
                         If layupdownlb Then
                             firststring = excelhorsearray(reccount)
                             secondstring = "<LB>"
@@ -2661,7 +2660,11 @@ Partial Module carlo
                                 lb = False
                             End If
                             If lb Then
-                                layupdowntempstart = layupdowncumprofitarray(reccount - 1)
+                                If reccount = 0 Then
+                                    layupdowntempstart = layupdownstart
+                                Else
+                                    layupdowntempstart = layupdowncumprofitarray(reccount - 1)
+                                End If
                                 oldtemp = layupdowntempstart / 100 * layupdownper
                             End If
                         End If

@@ -144,6 +144,10 @@ Public Class ConfidenceTests
             Module1.dalembertper = 100
             Module1.recthreepercent = 50
             Dim w = GraphTests.Loaded({Header, "Alpha,2,1", "Alpha,2,1"}, 0)
+            ' Recovery Type 3's first stake of 100 is half its own bank (Bookies Bank V2's is 100).
+            w.ListBox3.SelectedItem = "Recovery Type 3"
+            Assert.Equal("Bankrupt = NO", w.bankrupt.Text)
+            w.ListBox3.SelectedItem = "Level"
             Dim bars As New List(Of Double)
 
             Dim shown = Run(w, 5, "Dalembert", bars)
@@ -155,6 +159,20 @@ Public Class ConfidenceTests
         Finally
             Module1.dalembertper = per
             Module1.recthreepercent = rt3
+        End Try
+    End Sub
+
+    ''' <summary>Lay % Up Down's last-bet option with "&lt;LB&gt;" on whichever bet a run puts
+    ''' first.</summary>
+    <Fact>
+    Public Sub LayUpDownLastBetMarkOnTheFirstBet()
+        Dim w = GraphTests.Loaded({Header, "Alpha <LB>,2,L", "Bravo <LB>,3,L"}, 1)
+        Module1.layupdownlb = True
+        Try
+            Dim shown = Run(w, 5)
+            Assert.Equal(5, shown.Rows.Cast(Of DataRow)().First(Function(r) CStr(r(0)) = "Lay % Up Down")("Runs"))
+        Finally
+            Module1.layupdownlb = False
         End Try
     End Sub
 
