@@ -24,6 +24,8 @@ Module exportcsv
                     Dim dTable As DataTable = CType(results.DataGrid2.DataSource, DataSet).Tables(0)
                     Dim i As Integer
                     Dim j As Integer
+                    ' The separator as written between fields, for quoting the values that hold it.
+                    Dim sep As String = If(exportsepno = 4, Microsoft.VisualBasic.Chr(exportsepglobal), exportsepglobal)
                     ' The header row is written only when exportcsvheader is True. Data rows are
                     ' written either way.
                     If exportcsvheader = True Then
@@ -64,7 +66,7 @@ Module exportcsv
                             ' quoted when they contain the separator so that they read back as one
                             ' field.
                             If Not Convert.IsDBNull(dRow(j)) Then
-                                objWriter.Write(QuoteField(dRow(j).ToString, If(exportsepno = 4, Microsoft.VisualBasic.Chr(exportsepglobal), exportsepglobal)))
+                                objWriter.Write(QuoteField(dRow(j).ToString, sep))
                             End If
                             ' The separator goes between fields only, never after the third one.
                             If j < 3 Then
@@ -126,6 +128,8 @@ Module exportcsv
                     Dim dTable As DataTable = CType(results.DataGrid2.DataSource, DataSet).Tables(0)
                     Dim i As Integer
                     Dim j As Integer
+                    ' The separator as written between fields, for quoting the values that hold it.
+                    Dim sep As String = If(exportsepno = 4, Microsoft.VisualBasic.Chr(exportsepglobal), exportsepglobal)
                     If exportcsvheader = True Then
                         For i = 1 To 3 'total headers from column headers
                             objWriter.Write(dTable.Columns(i))
@@ -150,7 +154,7 @@ Module exportcsv
                             ' A DBNull cell writes nothing, but its separator still follows, so
                             ' every row keeps three fields.
                             If Not Convert.IsDBNull(dRow(j)) Then
-                                objWriter.Write(QuoteField(dRow(j).ToString, If(exportsepno = 4, Microsoft.VisualBasic.Chr(exportsepglobal), exportsepglobal)))
+                                objWriter.Write(QuoteField(dRow(j).ToString, sep))
                             End If
                             If j < 3 Then
                                 If exportsepno = 4 Then
